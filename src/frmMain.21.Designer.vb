@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtTripsAndVMTRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button52 As System.Windows.Forms.Button
+    Friend WithEvents Button53 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button29 As System.Windows.Forms.Button
+    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents DataGridTripsAndVMT As System.Windows.Forms.DataGridView
+    Friend WithEvents SubModuleOnRoadDust As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtOnRoadDustRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button54 As System.Windows.Forms.Button
+    Friend WithEvents Button55 As System.Windows.Forms.Button
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents DataGridOnRoadDust As System.Windows.Forms.DataGridView
+    Friend WithEvents SubModuleDemolition As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtDemolitionRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents DataGridDemolition As System.Windows.Forms.DataGridView
+    Friend WithEvents SubModuleGrading As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtGradingRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button56 As System.Windows.Forms.Button
+    Friend WithEvents Button57 As System.Windows.Forms.Button
+    Friend WithEvents Button41 As System.Windows.Forms.Button
+    Friend WithEvents Button44 As System.Windows.Forms.Button
+    Friend WithEvents Button45 As System.Windows.Forms.Button
+    Friend WithEvents DataGridGrading As System.Windows.Forms.DataGridView
+    Friend WithEvents SubModuleArchitecturalCoating As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtArchitecturalCoatingRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button58 As System.Windows.Forms.Button
+    Friend WithEvents Button59 As System.Windows.Forms.Button
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents Button49 As System.Windows.Forms.Button
+    Friend WithEvents Button50 As System.Windows.Forms.Button
+    Friend WithEvents DataGridArchitecturalCoating As System.Windows.Forms.DataGridView
+    Friend WithEvents ModuleMobile As System.Windows.Forms.TabPage
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents TabMobile As System.Windows.Forms.TabControl
+    Friend WithEvents SubModuleVehicleTrips As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+End Class

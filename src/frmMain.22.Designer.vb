@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtVehicleTripsRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents DataGridVehicleTrips As System.Windows.Forms.DataGridView
+    Friend WithEvents Button64 As System.Windows.Forms.Button
+    Friend WithEvents Button65 As System.Windows.Forms.Button
+    Friend WithEvents Button66 As System.Windows.Forms.Button
+    Friend WithEvents Button69 As System.Windows.Forms.Button
+    Friend WithEvents Button70 As System.Windows.Forms.Button
+    Friend WithEvents SubModuleVehicleEF As System.Windows.Forms.TabPage
+    Friend WithEvents TabVehicleEF As System.Windows.Forms.TabControl
+    Friend WithEvents SubModuleVehicleEFAnnual As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtVehicleEFAnnualRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents DataGridVehicleEFAnnual As System.Windows.Forms.DataGridView
+    Friend WithEvents SubModuleVehicleEFSummer As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtVehicleEFSummerRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button83 As System.Windows.Forms.Button
+    Friend WithEvents Button84 As System.Windows.Forms.Button
+    Friend WithEvents Button85 As System.Windows.Forms.Button
+    Friend WithEvents Button86 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents DataGridVehicleEFSummer As System.Windows.Forms.DataGridView
+    Friend WithEvents SubModuleVehicleEFWinter As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtVehicleEFWinterRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents DataGridVehicleEFWinter As System.Windows.Forms.DataGridView
+    Friend WithEvents SubModuleRoadDust As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtRoadDustRemarks As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtRoadPercentPave As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtMobileAverageVehicleWeight As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtRoadSiltLoading As System.Windows.Forms.TextBox
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button40 As System.Windows.Forms.Button
+End Class
