@@ -1,0 +1,2 @@
+Namespace Breeze.Common.Logging
+End Namespace
