@@ -758,4 +758,10 @@ err:
     Friend gLandUseIndex As Double
     ' ******** END   Mitigation Globals ***************************
 
+    ''' <summary>
+    ''' Indexes into gActiveSubModules on a page that shows more than one submodule.
+    ''' </summary>
+    Public Enum eSubModule
+        OffRoadEquipment = 1
+    End Enum
 End Module

@@ -119,6 +119,14 @@ Partial Public Class frmMain
         End If
     End Sub
 
+    Private Sub TimerElapsed(sender As Object, e As System.Timers.ElapsedEventArgs)
+        Time_Elapsed_Handler()
+    End Sub
+
+    Private Sub StartdatetimerElapsed(sender As Object, e As System.Timers.ElapsedEventArgs)
+        StartDate_Time_Elapsed_Handler()
+    End Sub
+
     Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Text = String.Format("CalEEMod.{0}", GetDisplayedVersion)
 
