@@ -1,0 +1,55 @@
+-- Emission factor lookups read by Calculations.CalculateTable (Calculations.CalculateTable.vb) for the
+-- construction sources. Plainest working form: a few rows each, covering the choices the pages offer.
+
+-- Off-road equipment exhaust, g per brake-horsepower-hour, by horsepower range [HorsePowerMin, HorsePowerMax).
+CREATE TABLE [lkpOffRoadEquipmentEF] ([HorsePowerMin] int NULL, [HorsePowerMax] int NULL, [ROG] float NULL, [NOx] float NULL, [CO] float NULL, [SO2] float NULL, [PM10] float NULL, [PM25] float NULL, [CO2] float NULL, [CH4] float NULL, [N2O] float NULL);
+INSERT INTO [lkpOffRoadEquipmentEF] VALUES (0, 25, 1.2, 5.0, 4.5, 0.005, 0.40, 0.37, 568, 0.02, 0.015);
+INSERT INTO [lkpOffRoadEquipmentEF] VALUES (25, 50, 1.0, 4.5, 3.5, 0.005, 0.35, 0.32, 568, 0.02, 0.015);
+INSERT INTO [lkpOffRoadEquipmentEF] VALUES (50, 120, 0.6, 4.0, 3.0, 0.005, 0.30, 0.28, 530, 0.02, 0.015);
+INSERT INTO [lkpOffRoadEquipmentEF] VALUES (120, 175, 0.45, 3.5, 1.5, 0.005, 0.20, 0.18, 530, 0.02, 0.015);
+INSERT INTO [lkpOffRoadEquipmentEF] VALUES (175, 750, 0.35, 3.0, 1.2, 0.005, 0.15, 0.14, 530, 0.02, 0.015);
+INSERT INTO [lkpOffRoadEquipmentEF] VALUES (750, 100000, 0.3, 4.5, 1.5, 0.005, 0.15, 0.14, 530, 0.02, 0.015);
+
+-- Construction equipment mitigation: multipliers of the off-road factors for the equipment mitigated,
+-- by measure (MitigationType = the tblConstEquipMitigation column) and its value. Values not listed count as 1.
+CREATE TABLE [lkpConstEquipMitigationEF] ([MitigationType] nvarchar(20) COLLATE NOCASE NULL, [MitigationValue] nvarchar(50) COLLATE NOCASE NULL, [ROG] float NULL, [NOx] float NULL, [CO] float NULL, [SO2] float NULL, [PM10] float NULL, [PM25] float NULL, [CO2] float NULL, [CH4] float NULL, [N2O] float NULL);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('Tier', 'No Change', 1, 1, 1, 1, 1, 1, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('Tier', 'Tier 1', 0.9, 0.85, 1, 1, 0.9, 0.9, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('Tier', 'Tier 2', 0.7, 0.6, 0.8, 1, 0.6, 0.6, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('Tier', 'Tier 3', 0.6, 0.4, 0.8, 1, 0.5, 0.5, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('Tier', 'Tier 4 Interim', 0.3, 0.3, 0.8, 1, 0.1, 0.1, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('Tier', 'Tier 4 Final', 0.1, 0.06, 0.8, 1, 0.05, 0.05, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('DPF', 'No Change', 1, 1, 1, 1, 1, 1, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('DPF', 'Level 1', 1, 1, 1, 1, 0.75, 0.75, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('DPF', 'Level 2', 1, 1, 1, 1, 0.5, 0.5, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('DPF', 'Level 3', 1, 1, 1, 1, 0.15, 0.15, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('FuelType', 'Diesel', 1, 1, 1, 1, 1, 1, 1, 1, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('FuelType', 'CNG', 1.2, 0.7, 1.5, 0, 0.1, 0.1, 0.8, 5, 1);
+INSERT INTO [lkpConstEquipMitigationEF] VALUES ('FuelType', 'Electric', 0, 0, 0, 0, 0, 0, 0, 0, 0);
+
+-- Construction worker, vendor and hauling vehicle exhaust, g per vehicle mile, by vehicle class; the rows
+-- named Worker, Vendor and Hauling are each trip type's own factors, used when its class is not listed.
+CREATE TABLE [lkpConstTripEF] ([VehicleClass] nvarchar(50) COLLATE NOCASE NULL, [ROG] float NULL, [NOx] float NULL, [CO] float NULL, [SO2] float NULL, [PM10] float NULL, [PM25] float NULL, [CO2] float NULL, [CH4] float NULL, [N2O] float NULL);
+INSERT INTO [lkpConstTripEF] VALUES ('Worker', 0.05, 0.1, 1.2, 0.003, 0.003, 0.003, 330, 0.01, 0.008);
+INSERT INTO [lkpConstTripEF] VALUES ('Vendor', 0.15, 3.0, 0.9, 0.012, 0.06, 0.055, 1200, 0.008, 0.05);
+INSERT INTO [lkpConstTripEF] VALUES ('Hauling', 0.2, 4.5, 1.0, 0.016, 0.08, 0.075, 1700, 0.01, 0.06);
+INSERT INTO [lkpConstTripEF] VALUES ('LD_Mix', 0.05, 0.1, 1.2, 0.003, 0.003, 0.003, 330, 0.01, 0.008);
+INSERT INTO [lkpConstTripEF] VALUES ('HDT_Mix', 0.15, 3.0, 0.9, 0.012, 0.06, 0.055, 1200, 0.008, 0.05);
+INSERT INTO [lkpConstTripEF] VALUES ('HHDT', 0.2, 4.5, 1.0, 0.016, 0.08, 0.075, 1700, 0.01, 0.06);
+
+-- Construction area sources: Demolition PM in lb per ton of debris, Grading PM in lb per acre graded,
+-- Material Handling PM in lb per cubic yard moved, Paving ROG in lb per acre paved.
+CREATE TABLE [lkpConstSourceEF] ([SourceName] nvarchar(50) COLLATE NOCASE NULL, [Units] nvarchar(50) COLLATE NOCASE NULL, [ROG] float NULL, [PM10] float NULL, [PM25] float NULL);
+INSERT INTO [lkpConstSourceEF] VALUES ('Demolition', 'lb/ton', NULL, 0.0028, 0.00042);
+INSERT INTO [lkpConstSourceEF] VALUES ('Grading', 'lb/acre', NULL, 15.0, 2.25);
+INSERT INTO [lkpConstSourceEF] VALUES ('Material Handling', 'lb/cubic yard', NULL, 0.0035, 0.00053);
+INSERT INTO [lkpConstSourceEF] VALUES ('Paving', 'lb/acre', 2.62, NULL, NULL);
+
+-- Construction architectural coating: VOC content (g/L) and coverage (sq ft/gal) by coated area category
+-- (the tblArchitecturalCoating column ConstArea_<CoatingCategory>).
+CREATE TABLE [lkpConstCoatingEF] ([CoatingCategory] nvarchar(50) COLLATE NOCASE NULL, [VOCContent] float NULL, [CoverageSquareFeetPerGallon] float NULL);
+INSERT INTO [lkpConstCoatingEF] VALUES ('Residential_Interior', 50, 180);
+INSERT INTO [lkpConstCoatingEF] VALUES ('Residential_Exterior', 100, 180);
+INSERT INTO [lkpConstCoatingEF] VALUES ('Nonresidential_Interior', 100, 180);
+INSERT INTO [lkpConstCoatingEF] VALUES ('Nonresidential_Exterior', 150, 180);
+INSERT INTO [lkpConstCoatingEF] VALUES ('Parking', 100, 180);
