@@ -247,8 +247,9 @@ Partial Public Class Calculations
 
     ''' <summary>
     ''' Architectural coating ROG of a tblArchitecturalCoating line, spread over the phase's working
-    ''' days: sum over the coated areas (sq ft) / coverage (sq ft/gal) x VOC content (g/L) x 3.78541
-    ''' L/gal / 453.59237 g/lb (lkpConstCoatingEF). No construction measure: mitigated = unmitigated.
+    ''' days: sum over the coated areas (sq ft) / coverage (sq ft/gal) x VOC content (g/L, the line's
+    ''' Const_EF_ column, else lkpConstCoatingEF's) x 3.78541 L/gal / 453.59237 g/lb (coverage from
+    ''' lkpConstCoatingEF). No construction measure: mitigated = unmitigated.
     ''' </summary>
     Private Shared Sub ConstructionCoatingEmissions(ByVal id As Integer, ByVal phase As Long)
         Dim fromClause As String = "from tblArchitecturalCoating as a inner join clcPhaseYearBreakdown as z on z.PhaseName=a.PhaseName" & PhaseDaysJoin
@@ -256,7 +257,7 @@ Partial Public Class Calculations
         Dim i As Integer
         For i = 0 To UBound(CoatingCategories)
             fromClause = fromClause & " left join lkpConstCoatingEF as c" & i & " on c" & i & ".CoatingCategory='" & CoatingCategories(i) & "'"
-            rog = rog & "+coalesce(a.ConstArea_" & CoatingCategories(i) & ",0)/c" & i & ".CoverageSquareFeetPerGallon*coalesce(c" & i & ".VOCContent,0)"
+            rog = rog & "+coalesce(a.ConstArea_" & CoatingCategories(i) & ",0)/c" & i & ".CoverageSquareFeetPerGallon*coalesce(a.Const_EF_" & CoatingCategories(i) & ",c" & i & ".VOCContent,0)"
         Next
         rog = "(" & rog & ")*3.78541/" & GramsPerPound & "/(case when n.PhaseDays>0 then n.PhaseDays else 1 end)"
         InsertConstructionRows(id, phase, "null", "", "", {"ROG"}, {rog}, Nothing, fromClause)
@@ -264,14 +265,13 @@ Partial Public Class Calculations
     End Sub
 
     ''' <summary>
-    ''' Paving off-gas ROG for each phase of type Paving: parking lot acres of the land uses x lb/acre
-    ''' (lkpConstSourceEF 'Paving'), spread over the phase's working days; LineID is the phase's.
-    ''' No construction measure: mitigated = unmitigated.
+    ''' Paving off-gas ROG of a tblPaving line: acres paved x lb/acre (lkpConstSourceEF 'Paving'),
+    ''' spread over the phase's working days. No construction measure: mitigated = unmitigated.
     ''' </summary>
     Private Shared Sub ConstructionPavingEmissions(ByVal id As Integer, ByVal phase As Long)
-        Dim fromClause As String = "from tblConstructionPhase as a inner join clcPhaseYearBreakdown as z on z.PhaseName=a.PhaseName and a.PhaseType='Paving'" & PhaseDaysJoin &
-            " inner join (select coalesce(sum(LotAcreage),0) as Acres from tblLandUse where LandUseType='Parking') as l on 1=1 left join lkpConstSourceEF as e on e.SourceName='Paving'"
-        Dim rog As String = "l.Acres*coalesce(e.ROG,0)/(case when n.PhaseDays>0 then n.PhaseDays else 1 end)"
+        Dim fromClause As String = "from tblPaving as a inner join clcPhaseYearBreakdown as z on z.PhaseName=a.PhaseName" & PhaseDaysJoin &
+            " left join lkpConstSourceEF as e on e.SourceName='Paving'"
+        Dim rog As String = "coalesce(a.PavingAcres,0)*coalesce(e.ROG,0)/(case when n.PhaseDays>0 then n.PhaseDays else 1 end)"
         InsertConstructionRows(id, phase, "null", "", "", {"ROG"}, {rog}, Nothing, fromClause)
         InsertConstructionRows(id, phase, "'M'", "", "", {"ROG"}, {rog}, Nothing, fromClause)
     End Sub

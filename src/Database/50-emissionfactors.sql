@@ -53,3 +53,14 @@ INSERT INTO [lkpConstCoatingEF] VALUES ('Residential_Exterior', 100, 180);
 INSERT INTO [lkpConstCoatingEF] VALUES ('Nonresidential_Interior', 100, 180);
 INSERT INTO [lkpConstCoatingEF] VALUES ('Nonresidential_Exterior', 150, 180);
 INSERT INTO [lkpConstCoatingEF] VALUES ('Parking', 100, 180);
+
+-- The eight road-dust factor columns (lb per vehicle mile) that DustRoad_Const and DustRoad_ConstMit write
+-- into clcEmissionsScratchTable; CalculateTable names them (its factor list, each name + "_EF").
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM25_PavedRain_EF] float NULL;
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM10_PavedRain_EF] float NULL;
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM25_Paved_EF] float NULL;
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM10_Paved_EF] float NULL;
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM25_UnpavedRain_EF] float NULL;
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM10_UnpavedRain_EF] float NULL;
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM25_Unpaved_EF] float NULL;
+ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM10_Unpaved_EF] float NULL;
