@@ -259,7 +259,14 @@ Partial Public Class frmMain
         LandUseChangeToolStripMenuItem.Click,
         SequestrationToolStripMenuItem.Click,
         OperationalOffRoadEquipmentToolStripMenuItem.Click,
-        FleetMixToolStripMenuItem.Click
+        FleetMixToolStripMenuItem.Click,
+        ProjectCharacteristicsToolStripMenuItem.Click, LandUseToolStripMenuItem.Click, ConstructionPhaseToolStripMenuItem.Click,
+        OffRoadEquipmentToolStripMenuItem.Click, GradingToolStripMenuItem.Click, DemolitionToolStripMenuItem.Click,
+        TripsAndVMTToolStripMenuItem.Click, OnRoadDustToolStripMenuItem.Click, ArchitecturalCoatingToolStripMenuItem.Click,
+        VehicleTripsToolStripMenuItem.Click, RoadDustToolStripMenuItem.Click, WoodstovesToolStripMenuItem.Click,
+        ConsumerProductsToolStripMenuItem.Click, AreaCoatingToolStripMenuItem.Click, LandscapeEquipmentToolStripMenuItem.Click,
+        EnergyUseToolStripMenuItem.Click, WaterToolStripMenuItem.Click, SolidWasteToolStripMenuItem.Click,
+        ConstEquipMitigationToolStripMenuItem.Click, AreaMitigationToolStripMenuItem.Click, ReportingToolStripMenuItem.Click
 
         ' Each menu item name minus its suffix must equal the sub-module name. For example,
         ' "FleetMixToolStripMenuItem" becomes "FleetMix".
@@ -306,7 +313,7 @@ Partial Public Class frmMain
             gSubModule(i).DirtyFieldList = ""
         Next
     End Sub
-    Private Sub NewProjectToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub NewProjectToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles NewProjectToolStripMenuItem.Click
         Dim answer As Integer
 
         answer = MsgBox("CalEEMod can only modify one project at a time.  If you would like to save changes to the current project, press 'Cancel,' go to Home in the menu bar can click 'Save As' in the dropdown menu.  If you would like to skip this step and open a new project, press 'OK'.", MsgBoxStyle.OkCancel, "Make New Project")
@@ -331,7 +338,7 @@ Partial Public Class frmMain
             Cursor.Current = Cursors.Arrow
         End If
     End Sub
-    Private Sub OpenProjectToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OpenProjectToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OpenProjectToolStripMenuItem.Click
         Dim answer As Integer
         Dim FileList() As String
         answer = MsgBox("CalEEMod can only modify one project at a time.  If you would like to save changes to the current project, press 'Cancel,' go to Home in the menu bar can click 'Save As' in the dropdown menu.  If you would like to skip this step and open an existing project, press 'OK'.", MsgBoxStyle.OkCancel, "Open Project")

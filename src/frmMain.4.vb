@@ -18,7 +18,7 @@ Partial Public Class frmMain
 
 
 #End Region
-    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, SaveAsToolStripMenuItem.Click
         Dim sFiles() As String
         Dim i As Integer
 
@@ -69,7 +69,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class frmMain
 
     Private Sub Tab_Selecting(ByVal sender As Object, ByVal e As System.Windows.Forms.TabControlCancelEventArgs) Handles TabVegetation.Selecting, TabMitigation.Selecting, _
                         TabTraffic.Selecting, TabConstruction.Selecting, TabMobile.Selecting, TabVehicleEF.Selecting, _
-                        TabArea.Selecting, TabOperationalStationarySources.Selecting
+                        TabArea.Selecting, TabOperationalStationarySources.Selecting, Tab.Selecting
         Dim sNewModule As String
         Dim pControl As TabControl, pNewControl As TabPage
         Dim sNewSeason As String = gSeason
