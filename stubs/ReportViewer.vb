@@ -1,4 +1,4 @@
-' Stands in for Microsoft.Reporting.WinForms, the ReportViewer control that renders .rdlc report
+' Stand-in for Microsoft.Reporting.WinForms, the ReportViewer control that renders .rdlc report
 ' definitions (not available here). Only the members frmReport uses. RefreshReport shows the report
 ' plainly: its parameters, then one grid per data source under the name the code gives it. Each
 ' subreport the report definition names raises SubreportProcessing, and the data sources the
