@@ -555,6 +555,266 @@ Partial Public Class DataGridHandler
     End Sub
 
     ''' <summary>
+    ''' Inverse of SaveDataEntryGridToDatabase. With no row, the grid of the current season is
+    ''' rebuilt from GetGridDisplayParametersQueryString (one column per field, Name and Tag the
+    ''' field name, hidden Default and lookup columns) and filled from GetGridFillQueryString. The
+    ''' grid is unbound, so the per-row combo cells stay when it is shown or sorted. The LineIDs and
+    ''' phases read are kept for the save, and Timer1 then checks the cells and highlights. With a
+    ''' row, only that row's drop-down cells are rebuilt, and a new row gets the current season.
+    ''' Drop-down and date columns are forced: date columns hold CalendarCells, and each drop-down
+    ''' cell becomes a combo filled from the lookups of its own row.
+    ''' </summary>
+    Friend Sub ReloadGrid(ByRef SubModule As udtSubModuleInfo, ByVal row As DataGridViewRow)
+        Dim j As Long = IIf(SubModule.RequiresSeason, IIf(gSeason = "A", 1, IIf(gSeason = "S", 2, 3)), 1)
+        Dim dg As DataGridView = SubModule.DataGrid(j)
+        Dim dt As New DataTable
+        Dim dd As New DataTable
+        Dim lst As DataTable
+        Dim lists As New Dictionary(Of String, DataTable)
+        Dim dr As DataRow
+        Dim ddRows() As DataRow
+        Dim col As DataGridViewColumn
+        Dim objRow As DataGridViewRow
+        Dim comboCell As DataGridViewComboBoxCell
+        Dim values() As Object
+        Dim lookupvalues() As String
+        Dim DefaultTextField As String
+        Dim DefaultValueField As String
+        Dim SaveStatement As String
+        Dim FieldName As String
+        Dim CellValue As String
+        Dim DropDownFields As String = ","
+        Dim n As Integer
+
+        If dg Is Nothing Then Exit Sub
+        gDisableFieldChanges = True
+        Try
+            If row Is Nothing Then
+                queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), dd)
+                queries.RunQuery(queries.GetGridFillQueryString(SubModule), dt)
+                dg.Columns.Clear()
+                dg.AllowUserToAddRows = SubModule.UserCanAddToTable
+                dg.AllowUserToDeleteRows = SubModule.UserCanAddToTable
+                For Each dr In dd.Rows
+                    FieldName = dr("DataFieldName")
+                    ' The lookup rows are not limited to this submodule, so a name can repeat.
+                    If Not dg.Columns.Contains(FieldName) Then
+                        If DbValueToBoolean(dr("IsDateField")) Then
+                            col = New DataGridViewColumn(New CalendarCell)
+                        ElseIf DbValueToBoolean(dr("IsCheckBox")) Then
+                            col = New DataGridViewCheckBoxColumn
+                        Else
+                            col = New DataGridViewTextBoxColumn
+                        End If
+                        col.Name = FieldName
+                        col.Tag = FieldName
+                        col.HeaderText = DbValueToString(dr("GridColumnHeader"))
+                        col.Visible = DbValueToBoolean(dr("IsVisible"))
+                        If Val(DbValueToString(dr("GridFieldWidth"))) >= col.MinimumWidth Then col.Width = Val(DbValueToString(dr("GridFieldWidth")))
+                        If DbValueToString(dr("DropDownTypeName")) <> "" Then DropDownFields = DropDownFields & FieldName & ","
+                        ' ButtonRecalculatePhase writes and sorts the display order in column 0.
+                        dg.Columns.Insert(IIf(FieldName = "PhaseDisplayOrder", 0, dg.Columns.Count), col)
+                    End If
+                Next
+                ReDim SubModule.ForceComboboxColumns(dg.Columns.Count)
+                For Each col In dg.Columns
+                    SubModule.ForceComboboxColumns(col.Index) = TypeOf col.CellTemplate Is CalendarCell Or InStr(DropDownFields, "," & col.Name & ",") > 0
+                Next
+
+                ' Rows are read by column name. A land-use lookup column, tagged LandUseType, is
+                ' selected as LandUseSubType. The arrays are 1-based in grid order.
+                ReDim SubModule.OriginalLineIDs(dt.Rows.Count)
+                ReDim SubModule.OriginalPhaseNumbers(dt.Rows.Count)
+                ReDim SubModule.OriginalPhaseNames(dt.Rows.Count)
+                For n = 1 To dt.Rows.Count
+                    dr = dt.Rows(n - 1)
+                    ReDim values(dg.Columns.Count - 1)
+                    For Each col In dg.Columns
+                        FieldName = IIf(col.Name = "LandUseType" And Not dt.Columns.Contains(col.Name), "LandUseSubType", col.Name)
+                        If dt.Columns.Contains(FieldName) Then
+                            values(col.Index) = IIf(TypeOf col Is DataGridViewCheckBoxColumn, DbValueToBoolean(dr(FieldName)), dr(FieldName))
+                        End If
+                    Next
+                    dg.Rows.Add(values)
+                    SubModule.OriginalLineIDs(n) = Val(DbValueToString(dr("LineID")))
+                    If dt.Columns.Contains("PhaseNumber") Then SubModule.OriginalPhaseNumbers(n) = CStr(Val(DbValueToString(dr("PhaseNumber"))))
+                    If dt.Columns.Contains("PhaseName") Then SubModule.OriginalPhaseNames(n) = DbValueToString(dr("PhaseName"))
+                Next
+            ElseIf row.IsNewRow And SubModule.RequiresSeason And dg.Columns.Contains("Season") Then
+                ' Nothing else stamps the season on a new seasonal row.
+                row.Cells("Season").Value = gSeason
+            End If
+
+            ' A failure leaves an editable combo holding the value, so Timer1 does not reload again.
+            For Each col In dg.Columns
+                If SubModule.ForceComboboxColumns(col.Index) And Not TypeOf col.CellTemplate Is CalendarCell Then
+                    ddRows = Nothing
+                    For Each objRow In IIf(row Is Nothing, dg.Rows, New DataGridViewRow() {row})
+                        If objRow.IsNewRow And row Is Nothing Then Continue For
+                        objRow.Tag = SubModule.DataTableName
+                        comboCell = New DataGridViewComboBoxCell
+                        comboCell.Tag = "UserCanEdit"
+                        CellValue = DbValueToString(objRow.Cells(col.Index).Value)
+                        Try
+                            If ddRows Is Nothing Then
+                                ddRows = New DataRow() {}
+                                queries.RunQuery(queries.GetFieldsAffectedByDropDownQueryString(SubModule, col.Tag, "", True), dd)
+                                ddRows = dd.Select("SubModuleID=" & SubModule.SubModuleID & " and IsDropDown=1")
+                            End If
+                            SaveStatement = ""
+                            If ddRows.Length > 0 Then
+                                queries.GetLookupValuesForDefaultOrDropDown(ddRows(0), objRow.Cells(col.Index), objRow, False, lookupvalues)
+                                SaveStatement = queries.GetDropDownQueryString(ddRows(0)("dropdowntypename"), False, lookupvalues, DefaultTextField, DefaultValueField)
+                            End If
+                            ' Rows with the same lookups share one list.
+                            If lists.ContainsKey(SaveStatement) Then
+                                lst = lists(SaveStatement)
+                            Else
+                                lst = New DataTable
+                                lists.Add(SaveStatement, lst)
+                                queries.RunQuery(SaveStatement, lst)
+                            End If
+                            If lst.Columns.Count = 0 OrElse DbValueToBoolean(ddRows(0)("UserCanOverride")) Then
+                                FillComboManually(comboCell, lst, "TextField", "ValueField")
+                            Else
+                                comboCell.DisplayMember = "TextField"
+                                comboCell.ValueMember = "ValueField"
+                                comboCell.DataSource = lst
+                                ' A stored value missing from a fixed list is added to a copy, so
+                                ' DataError does not clear it.
+                                If CellValue <> "" AndAlso Not ComboContains(comboCell, CellValue) Then
+                                    lst = lst.Copy
+                                    lst.Rows.Add(CellValue, CellValue)
+                                    comboCell.DataSource = lst
+                                End If
+                                comboCell.Tag = "UserCannotEdit"
+                            End If
+                        Catch ex As Exception
+                            Logger.Log(LoggerType.Error, "Error in ReloadGrid.", ex)
+                        End Try
+                        If comboCell.Tag = "UserCanEdit" Then ExpandComboToIncludeValue(comboCell, CellValue)
+                        comboCell.DisplayStyleForCurrentCellOnly = True
+                        comboCell.AutoComplete = True
+                        objRow.Cells(col.Index) = comboCell
+                        comboCell.Value = CellValue
+                    Next
+                End If
+            Next
+
+            If row Is Nothing Then
+                SubModule.SuccessfullyLoadedGrid(j) = False
+                SubModule.LoadedAtLeastOnce = True
+                frmMain.Timer1.Enabled = True
+            End If
+        Catch ex As Exception
+            Logger.Log(LoggerType.Error, "Error in ReloadGrid.", ex)
+        End Try
+        gDisableFieldChanges = False
+
+    End Sub
+
+    ''' <summary>
+    ''' Inverse of SaveFormBasedFieldsToDatabase: the module's row and its defaults go into the
+    ''' chk/cbx/dtp/txt controls with the type codes the save reads them by. Plain and default
+    ''' fields come first, since drop-down lists look up other fields on the form. An empty table
+    ''' leaves the controls blank, and a blank date leaves its picker. Each field control carries
+    ''' the gSubModule index in Tag, is highlighted against its default, and on the first load is
+    ''' connected to Field_Change and Field_GotFocus.
+    ''' </summary>
+    Friend Sub ReloadFormBasedFields(ByRef SubModule As udtSubModuleInfo)
+        Dim dtFields As New DataTable
+        Dim dt As New DataTable
+        Dim dd As New DataTable
+        Dim lst As DataTable
+        Dim dr As DataRow
+        Dim ddRows() As DataRow
+        Dim ctl As Control
+        Dim combo As ComboBox
+        Dim FieldName As String
+        Dim FieldType As String
+        Dim FieldValue As String
+        Dim lookupvalues() As String
+        Dim DefaultTextField As String
+        Dim DefaultValueField As String
+        Dim ModuleNum As Long
+        Dim pass As Integer
+        Dim n As Integer
+
+        For ModuleNum = 1 To UBound(gSubModule)
+            If gSubModule(ModuleNum).SubModuleID = SubModule.SubModuleID Then Exit For
+        Next
+
+        gDisableFieldChanges = True
+        Try
+            queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), dtFields)
+            queries.RunQuery(queries.GetGridFillQueryString(SubModule), dt)
+            For pass = 1 To 2
+                For Each dr In dtFields.Rows
+                    ' The type codes of GetFormCellsToTableQueryString. Default rows have no
+                    ' drop-down, and a date field is the one shown in a date picker.
+                    FieldName = dr("DataFieldName")
+                    FieldType = IIf(DbValueToBoolean(dr("IsCheckBox")), "B", IIf(DbValueToString(dr("DropDownTypeName")) <> "", "DD", IIf(frmMain.GetControlByName("dtp" & FieldName) Is Nothing, "T", "Z")))
+                    ctl = frmMain.GetControlByName(IIf(FieldType = "B", "chk", IIf(FieldType = "DD", "cbx", IIf(FieldType = "Z", "dtp", "txt"))) & FieldName)
+                    If ctl Is Nothing Or Not dt.Columns.Contains(FieldName) Then Continue For
+                    FieldValue = ""
+                    If dt.Rows.Count > 0 Then FieldValue = DbValueToString(dt.Rows(0)(FieldName))
+
+                    If FieldType = "DD" And pass = 2 Then
+                        combo = ctl
+                        lst = New DataTable
+                        queries.RunQuery(queries.GetFieldsAffectedByDropDownQueryString(SubModule, FieldName, "", True), dd)
+                        ddRows = dd.Select("SubModuleID=" & SubModule.SubModuleID & " and IsDropDown=1")
+                        If ddRows.Length > 0 Then
+                            queries.GetLookupValuesForDefaultOrDropDown(ddRows(0), Nothing, Nothing, False, lookupvalues)
+                            queries.RunQuery(queries.GetDropDownQueryString(ddRows(0)("dropdowntypename"), False, lookupvalues, DefaultTextField, DefaultValueField), lst)
+                        End If
+                        ' Filled as PutValueInCell fills lists: an editable list gets the texts and
+                        ' takes any value, a fixed list is bound and selected by value.
+                        If lst.Columns.Count = 0 OrElse DbValueToBoolean(ddRows(0)("UserCanOverride")) Then
+                            combo.DataSource = Nothing
+                            combo.Items.Clear()
+                            FillComboManually(combo, lst, "TextField", "ValueField")
+                            ExpandComboToIncludeValue(combo, FieldValue)
+                            combo.Text = FieldValue
+                        Else
+                            combo.DisplayMember = "TextField"
+                            combo.ValueMember = "ValueField"
+                            combo.DataSource = lst
+                            combo.SelectedIndex = IIf(lst.Rows.Count = 1, 0, -1)
+                            For n = 0 To lst.Rows.Count - 1
+                                If DbValueToString(lst.Rows(n)("ValueField")) = FieldValue Then combo.SelectedIndex = n
+                            Next
+                        End If
+                    ElseIf FieldType <> "DD" And pass = 1 And (FieldType <> "Z" Or FieldValue <> "") Then
+                        frmMain.SetControlValueByName(FieldName, FieldType, IIf(FieldType = "B", IIf(DbValueToBoolean(FieldValue), "1", "0"), FieldValue))
+                    End If
+
+                    ' HasDefaultValue 1 marks a Default row; the others are the fields themselves.
+                    If pass = 2 And DbValueToString(dr("HasDefaultValue")) <> "1" Then
+                        ctl.Tag = ModuleNum
+                        If Not SubModule.LoadedAtLeastOnce Then
+                            AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
+                            If TypeOf ctl Is CheckBox Then
+                                AddHandler CType(ctl, CheckBox).CheckedChanged, AddressOf frmMain.Field_Change
+                            ElseIf TypeOf ctl Is ComboBox Then
+                                AddHandler CType(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change
+                            Else
+                                AddHandler ctl.TextChanged, AddressOf frmMain.Field_Change
+                            End If
+                        End If
+                        CheckHighlight(Nothing, ctl)
+                    End If
+                Next
+            Next
+            SubModule.LoadedAtLeastOnce = True
+        Catch ex As Exception
+            Logger.Log(LoggerType.Error, "Error in ReloadFormBasedFields.", ex)
+        End Try
+        gDisableFieldChanges = False
+
+    End Sub
+
+    ''' <summary>
     ''' Only form-based modules are saved here. A grid module or a failed query build returns False
     ''' without writing. Exceptions are shown, logged and returned as False.
     ''' </summary>
