@@ -696,7 +696,7 @@ Partial Public Class DataGridHandler
                         comboCell.DisplayStyleForCurrentCellOnly = True
                         comboCell.AutoComplete = True
                         objRow.Cells(col.Index) = comboCell
-                        comboCell.Value = CellValue
+                        comboCell.Value = IIf(CellValue = "" And comboCell.Tag = "UserCannotEdit", DBNull.Value, CellValue)
                     Next
                 End If
             Next
