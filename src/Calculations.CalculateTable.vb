@@ -85,32 +85,43 @@ Partial Public Class Calculations
     ''' per year expressions in the same order; when Nothing, each is the daily value x
     ''' z.NumberOfDaysAnnual / 2000. FromClause names the source as a (LineID, PhaseName) and
     ''' clcPhaseYearBreakdown as z. DescColumns/DescValues add descriptor columns (each with a leading
-    ''' comma). CO2E = CO2_NBIO + 25 CH4 + 298 N2O is added when those three columns are written.
+    ''' comma).
     ''' </summary>
     Private Shared Sub InsertConstructionRows(ByVal id As Integer, ByVal phase As Long, ByVal Flag As String, ByVal DescColumns As String, ByVal DescValues As String,
                                               ByVal Columns() As String, ByVal Daily() As String, ByVal Annual() As String, ByVal FromClause As String)
-        Dim season As String
+        Dim yearly(UBound(Columns)) As String
         Dim i As Integer
-        Dim values As String
-        Dim v(UBound(Columns)) As String
-        Dim co2e As Boolean = Columns.Contains("CO2_NBIO") And Columns.Contains("CH4") And Columns.Contains("N2O")
-        For Each season In {"S", "W", "A"}
-            values = ""
+        For i = 0 To UBound(Columns)
+            yearly(i) = If(Annual Is Nothing, "(" & Daily(i) & ")*z.NumberOfDaysAnnual/2000.0", Annual(i))
+        Next
+        InsertRows(id, phase, Flag, "a.LineID,a.PhaseName,z.EmissionsYear", DescColumns, DescValues, Columns, {Daily, Daily, yearly}, FromClause & PhaseWhere)
+    End Sub
+
+    ''' <summary>
+    ''' Inserts one clcEmissionsDetail row per source row for each season S, W, A, the values of
+    ''' season k (0 = S, 1 = W, 2 = A) in Values(k). Keys gives LineID, PhaseName and EmissionsYear.
+    ''' CO2E = CO2_BIO + CO2_NBIO + 25 CH4 + 298 N2O over the greenhouse gas columns written.
+    ''' </summary>
+    Private Shared Sub InsertRows(ByVal id As Integer, ByVal phase As Long, ByVal Flag As String, ByVal Keys As String, ByVal DescColumns As String, ByVal DescValues As String,
+                                  ByVal Columns() As String, ByVal Values()() As String, ByVal FromWhere As String)
+        Dim seasons() As String = {"S", "W", "A"}
+        Dim gases() As String = {"CO2_BIO", "CO2_NBIO", "CH4", "N2O"}
+        Dim weights() As String = {"1", "1", "25", "298"}
+        Dim k As Integer
+        Dim i As Integer
+        Dim list As String
+        Dim co2e As String
+        For k = 0 To 2
+            list = ""
+            co2e = ""
             For i = 0 To UBound(Columns)
-                If season <> "A" Then
-                    v(i) = "(" & Daily(i) & ")"
-                ElseIf Annual Is Nothing Then
-                    v(i) = "(" & Daily(i) & ")*z.NumberOfDaysAnnual/2000.0"
-                Else
-                    v(i) = "(" & Annual(i) & ")"
+                list = list & ",(" & Values(k)(i) & ")"
+                If gases.Contains(Columns(i)) Then
+                    co2e = co2e & "+" & weights(Array.IndexOf(gases, Columns(i))) & "*coalesce(" & Values(k)(i) & ",0)"
                 End If
-                values = values & "," & v(i)
             Next
-            If co2e Then
-                values = values & "," & v(Array.IndexOf(Columns, "CO2_NBIO")) & "+25*" & v(Array.IndexOf(Columns, "CH4")) & "+298*" & v(Array.IndexOf(Columns, "N2O"))
-            End If
-            RunCalcQuery("insert into clcEmissionsDetail (SubModuleID,LineID,PhaseName,Season,EmissionsYear,MitigationFlag" & DescColumns & ",[" & Join(Columns, "],[") & "]" & IIf(co2e, ",[CO2E]", "") & ") " &
-                         "select @SubModuleID,a.LineID,a.PhaseName,'" & season & "',z.EmissionsYear," & Flag & DescValues & values & " " & FromClause & PhaseWhere, id, phase)
+            RunCalcQuery("insert into clcEmissionsDetail (SubModuleID,LineID,PhaseName,EmissionsYear,Season,MitigationFlag" & DescColumns & ",[" & Join(Columns, "],[") & "]" & If(co2e = "", "", ",[CO2E]") & ") " &
+                         "select @SubModuleID," & Keys & ",'" & seasons(k) & "'," & Flag & DescValues & list & If(co2e = "", "", ",0" & co2e) & " " & FromWhere, id, phase)
         Next
     End Sub
 
