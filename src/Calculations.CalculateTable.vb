@@ -48,6 +48,18 @@ Partial Public Class Calculations
                     ConstructionCoatingEmissions(id, phase)
                 Case "tblPaving"
                     ConstructionPavingEmissions(id, phase)
+                Case "tblVehicleTrips"
+                    MobileEmissions(id)
+                Case "tblRoadDust"
+                    RoadDustEmissions(id)
+                Case "tblWoodstoves", "tblFireplaces"
+                    HearthEmissions(id, SubModule.DataTableName)
+                Case "tblConsumerProducts"
+                    ConsumerProductEmissions(id)
+                Case "tblAreaCoating"
+                    AreaCoatingEmissions(id)
+                Case "tblLandscapeEquipment"
+                    LandscapeEmissions(id)
             End Select
         Catch ex As Exception
             Logger.Log(LoggerType.Error, "Error calculating " & SubModule.SubModuleName & " emissions.", ex)
@@ -285,6 +297,247 @@ Partial Public Class Calculations
         Dim rog As String = "coalesce(a.PavingAcres,0)*coalesce(e.ROG,0)/(case when n.PhaseDays>0 then n.PhaseDays else 1 end)"
         InsertConstructionRows(id, phase, "null", "", "", {"ROG"}, {rog}, Nothing, fromClause)
         InsertConstructionRows(id, phase, "'M'", "", "", {"ROG"}, {rog}, Nothing, fromClause)
+    End Sub
+
+    ' Joins the project's single tblProjectCharacteristics row (o): operational rows carry its
+    ' OperationalYear as EmissionsYear and no PhaseName.
+    Private Const ProjectJoin As String = " inner join tblProjectCharacteristics as o on 1=1"
+    ' Mobile exhaust types run through EmfactCalcs and the annual builders: each is a
+    ' clcEmissionsDetail column and, without "_EX", the tblVehicleEF EmissionType prefix.
+    Private Shared ReadOnly MobileTypes() As String = {"NOx", "CO", "SO2", "PM10_EX", "PM25_EX", "CO2_NBIO", "CH4", "N2O"}
+    Private Shared ReadOnly TripPurposes() As String = {"HW", "HS", "HO", "CC", "CW", "CNW"}
+
+    ''' <summary>
+    ''' Sum of the six trip purposes' columns of a clcEmissionsScratchTable row for one day type,
+    ''' e.g. DayColumns("v.", "WkDy", "_VMT") = v.WkDy_HW_VMT+...+v.WkDy_CNW_VMT.
+    ''' </summary>
+    Private Shared Function DayColumns(ByVal Alias_ As String, ByVal Day As String, ByVal Suffix As String) As String
+        Dim s As String = ""
+        For Each purpose As String In TripPurposes
+            s = s & "+coalesce(" & Alias_ & Day & "_" & purpose & Suffix & ",0)"
+        Next
+        Return "(" & Mid(s, 2) & ")"
+    End Function
+
+    ''' <summary>
+    ''' Vehicle exhaust per tblVehicleTrips line: GetReportTripSummaryQueryString fills
+    ''' clcEmissionsScratchTable with daily trips and VMT (and mitigated VMT) per land use; the
+    ''' emission builders then write S and W rows (lb/day of the peak day type) and A rows (short
+    ''' tons/yr) per pollutant from tblVehicleEF and tblFleetMix. Mitigated: the same builders after
+    ''' the mitigated VMT is copied over the VMT (trips unchanged).
+    ''' </summary>
+    Private Shared Sub MobileEmissions(ByVal id As Integer)
+        Dim pass As Integer
+        Dim season As String
+        Dim chem As String
+        Dim copy As String = ""
+        reports.GetReportTripSummaryQueryString()
+        For Each day As String In {"WkDy", "SatDy", "SunDy"}
+            For Each purpose As String In TripPurposes
+                copy = copy & "," & day & "_" & purpose & "_VMT=" & day & "_" & purpose & "_VMTm"
+            Next
+        Next
+        For pass = 0 To 1
+            If pass = 1 Then
+                RunCalcQuery("update clcEmissionsScratchTable set " & Mid(copy, 2), id, 0)
+                RunCalcQuery("update clcEmissionsDetail set MitigationFlag='U' where SubModuleID=@SubModuleID and MitigationFlag is null", id, 0)
+            End If
+            For Each chem In MobileTypes
+                For Each season In {"S", "W"}
+                    RunCalcQuery(If(pass = 0, EmfactCalcs(season, chem), EmfactCalcsMitigated(season, chem)), id, 0)
+                Next
+                RunCalcQuery(If(pass = 0, EmfactAnnualCalcs(chem), EmfactAnnualCalcsMitigated(chem)), id, 0)
+            Next
+            For Each chem In {"ROG", "TOG"}
+                For Each season In {"S", "W"}
+                    RunCalcQuery(EmFactCalcsTOGROG(season, chem), id, 0)
+                Next
+                RunCalcQuery(If(pass = 0, EmfactAnnualCalcsTOGROG(chem), EmfactAnnualCalcsTOGROGMitigated(chem)), id, 0)
+            Next
+        Next
+        ' The daily ROG/TOG builder has no mitigated twin: its second-pass rows (flag NULL) become
+        ' 'M', and the first pass's rows (parked as 'U') unmitigated again.
+        RunCalcQuery("update clcEmissionsDetail set MitigationFlag=case when MitigationFlag='U' then null else 'M' end where SubModuleID=@SubModuleID", id, 0)
+        RunCalcQuery("update clcEmissionsDetail set EmissionsYear=(select max(OperationalYear) from tblProjectCharacteristics) where SubModuleID=@SubModuleID", id, 0)
+        RunCalcQuery("delete from clcEmissionsScratchTable", id, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Paved and unpaved road dust of the operational vehicle trips, per tblVehicleTrips line: the
+    ''' road factors from DustRoad_Op (lb/VMT) go into clcEmissionsScratchTable beside the trip
+    ''' rows; then lb/day = weekday VMT x (paved share x paved factor + unpaved share x unpaved
+    ''' factor) with the dry factors, tons/yr = (5 x weekday + Saturday + Sunday VMT) x 52 x the
+    ''' same with the rain-adjusted factors / 2000. Mitigated: with the mitigated VMT.
+    ''' </summary>
+    Private Shared Sub RoadDustEmissions(ByVal id As Integer)
+        Dim dt As New DataTable
+        Dim columns() As String = {"PM10_FUG", "PM25_FUG"}
+        Dim pave As String = "coalesce(r.RoadPercentPave,0)/100.0"
+        Dim fromWhere As String = "from clcEmissionsScratchTable as a inner join clcEmissionsScratchTable as v on v.LineID=a.LineID and v.SubModuleID<>a.SubModuleID inner join tblRoadDust as r on 1=1" & ProjectJoin & " where a.SubModuleID=@SubModuleID"
+        Dim daily As String
+        Dim yearly As String
+        queries.RunQuery("select coalesce(max(PrecipitationFrequency),0) as Rain from tblProjectCharacteristics", dt)
+        reports.GetReportTripSummaryQueryString()
+        RunCalcQuery("insert into clcEmissionsScratchTable (SubModuleID,LineID,LandUseSubType," & Replace(DustFactorList, "]", "_EF]") & ") select @SubModuleID,d.LineID,d.VehicleTripsLandUseSubType" & DustRoad_Op("tblRoadDust", CDbl(dt.Rows(0)("Rain"))), id, 0)
+        For Each m As String In {"", "m"}
+            daily = DayColumns("v.", "WkDy", "_VMT" & m)
+            yearly = "(5*" & daily & "+" & DayColumns("v.", "SatDy", "_VMT" & m) & "+" & DayColumns("v.", "SunDy", "_VMT" & m) & ")*52"
+            Dim values()() As String = {New String(1) {}, New String(1) {}, New String(1) {}}
+            For i As Integer = 0 To 1
+                Dim p As String = Choose(i + 1, "PM10", "PM25")
+                values(0)(i) = daily & "*(" & pave & "*a." & p & "_Paved_EF+(1-" & pave & ")*a." & p & "_Unpaved_EF)"
+                values(1)(i) = values(0)(i)
+                values(2)(i) = yearly & "*(" & pave & "*a." & p & "_PavedRain_EF+(1-" & pave & ")*a." & p & "_UnpavedRain_EF)/2000.0"
+            Next
+            InsertRows(id, 0, If(m = "", "null", "'M'"), "a.LineID,null,o.OperationalYear", ",LandUseSubType", ",a.LandUseSubType", columns, values, fromWhere)
+        Next
+        RunCalcQuery("delete from clcEmissionsScratchTable", id, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Combustion exhaust of one area source with per-unit factors from lkpAreaSourceEF: Terms pairs
+    ''' each lkpAreaSourceEF alias with the activity it multiplies (factor units x activity = lb).
+    ''' Returns one expression per ExhaustFactors entry; CO2 of the terms in Biogenic goes to
+    ''' CO2_BIO (last element), the rest to CO2_NBIO.
+    ''' </summary>
+    Private Shared Function AreaExhaust(ByVal Terms(,) As String, ByVal Biogenic As String) As String()
+        Dim e(UBound(ExhaustFactors) + 1) As String
+        Dim i As Integer
+        Dim j As Integer
+        For i = 0 To UBound(e)
+            e(i) = "0"
+            For j = 0 To UBound(Terms, 1)
+                If i > UBound(ExhaustFactors) Then
+                    If InStr(Biogenic, "," & Terms(j, 0) & ",") > 0 Then e(i) = e(i) & "+" & Terms(j, 1) & "*coalesce(" & Terms(j, 0) & ".CO2,0)"
+                ElseIf ExhaustFactors(i) <> "CO2" Or InStr(Biogenic, "," & Terms(j, 0) & ",") = 0 Then
+                    e(i) = e(i) & "+" & Terms(j, 1) & "*coalesce(" & Terms(j, 0) & "." & ExhaustFactors(i) & ",0)"
+                End If
+            Next
+        Next
+        Return e
+    End Function
+
+    ''' <summary>
+    ''' Woodstoves and fireplaces per line, heating on winter days only (S rows 0). Wood: units x
+    ''' wood burned per unit (lb/yr) / 2000 x factor (lb/ton of wood) gives lb/yr; a burn day
+    ''' is that / days per year. Gas and propane fireplaces: units x hours/day x factor (lb/hour)
+    ''' per day, x days per year per year. Mitigated: no hearths gives 0; natural gas only turns
+    ''' wood units into gas fireplaces.
+    ''' </summary>
+    Private Shared Sub HearthEmissions(ByVal id As Integer, ByVal tableName As String)
+        Dim stoves As Boolean = (tableName = "tblWoodstoves")
+        Dim prefix As String = If(stoves, "a.Woodstove", "a.Fireplace")
+        Dim wood As String = "coalesce(" & prefix & "WoodMass,0)/2000.0"
+        Dim days As String = "coalesce(" & prefix & "DayYear,0)"
+        Dim perDay As String = "/(case when " & days & ">0 then " & days & " else 1 end)"
+        Dim noWood As String = "(case when m.NoHearthCheck=1 or m.HearthOnlyNaturalGasHearthCheck=1 then 0 else 1 end)"
+        Dim fromWhere As String = "from " & tableName & " as a" & ProjectJoin & " left join tblAreaMitigation as m on 1=1"
+        Dim columns() As String = {"ROG", "NOx", "CO", "SO2", "PM10_EX", "PM25_EX", "CO2_NBIO", "CH4", "N2O", "CO2_BIO"}
+        Dim kinds() As String
+        Dim counts() As String
+        If stoves Then
+            kinds = {"Noncatalytic", "Catalytic", "Pellet"}
+            counts = {"a.NumberNoncatalytic", "a.NumberCatalytic", "a.NumberPellet"}
+        Else
+            kinds = {"Wood Fireplace", "Gas Fireplace", "Propane Fireplace"}
+            counts = {"a.NumberWood", "a.NumberGas", "a.NumberPropane"}
+        End If
+        Dim i As Integer
+        For i = 0 To 2
+            fromWhere = fromWhere & " left join lkpAreaSourceEF as h" & i & " on h" & i & ".SourceName='" & kinds(i) & "'"
+        Next
+        For Each flag As String In {"null", "'M'"}
+            Dim terms(2, 1) As String
+            Dim yearTerms(2, 1) As String
+            For i = 0 To 2
+                terms(i, 0) = "h" & i
+                yearTerms(i, 0) = "h" & i
+                Dim n As String = "coalesce(" & counts(i) & ",0)"
+                If flag <> "null" And (stoves Or i = 0) Then n = n & "*" & noWood
+                If flag <> "null" And Not stoves And i = 1 Then n = "(" & n & "+(case when m.HearthOnlyNaturalGasHearthCheck=1 then coalesce(a.NumberWood,0) else 0 end))*(case when m.NoHearthCheck=1 then 0 else 1 end)"
+                If flag <> "null" And Not stoves And i = 2 Then n = n & "*(case when m.NoHearthCheck=1 then 0 else 1 end)"
+                If stoves Or i = 0 Then
+                    terms(i, 1) = n & "*" & wood & perDay
+                    yearTerms(i, 1) = n & "*" & wood & "/2000.0"
+                Else
+                    terms(i, 1) = n & "*coalesce(a.FireplaceHourDay,0)"
+                    yearTerms(i, 1) = terms(i, 1) & "*" & days & "/2000.0"
+                End If
+            Next
+            Dim winter() As String = AreaExhaust(terms, If(stoves, ",h0,h1,h2,", ",h0,"))
+            Dim summer(UBound(winter)) As String
+            For i = 0 To UBound(summer)
+                summer(i) = "0"
+            Next
+            InsertRows(id, 0, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType", If(stoves, ",a.WoodstovesLandUseSubType", ",a.FireplacesLandUseSubType"), columns, {summer, winter, AreaExhaust(yearTerms, If(stoves, ",h0,h1,h2,", ",h0,"))}, fromWhere)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Consumer product ROG per land use (tblLandUse line): building square feet x (ROG_EF +
+    ''' ROG_EF_Degreaser) + green space square feet x ROG_EF_PesticidesFertilizers, factors in lb per
+    ''' square foot per day; tons/yr = lb/day x 365 / 2000. Mitigated: low-VOC cleaning supplies
+    ''' scale ROG_EF by lkpAreaSourceEF 'Low VOC Cleaning Supplies' (fraction remaining).
+    ''' </summary>
+    Private Shared Sub ConsumerProductEmissions(ByVal id As Integer)
+        Dim fromWhere As String = "from tblConsumerProducts as c inner join tblLandUse as a on 1=1" & ProjectJoin &
+            " left join tblAreaMitigation as m on 1=1 left join lkpAreaSourceEF as x on x.SourceName='Low VOC Cleaning Supplies'"
+        For Each flag As String In {"null", "'M'"}
+            Dim rog As String = "coalesce(a.LandUseSquareFeet,0)*(coalesce(c.ROG_EF,0)" & If(flag = "null", "", "*(case when m.UseLowVOCCleaningSuppliesCheck=1 then coalesce(x.ROG,1) else 1 end)") &
+                "+coalesce(c.ROG_EF_Degreaser,0))+coalesce(a.GreenSpaceSquareFeet,0)*coalesce(c.ROG_EF_PesticidesFertilizers,0)"
+            InsertRows(id, 0, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType", ",a.LandUseSubType", {"ROG"}, {New String() {rog}, New String() {rog}, New String() {"(" & rog & ")*365/2000.0"}}, fromWhere)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Operational architectural coating ROG (tblAreaCoating): per category, area (sq ft) x
+    ''' reapplication rate % / 100 / coverage (sq ft/gal, lkpConstCoatingEF) x VOC content (g/L,
+    ''' Area_EF_) x 3.78541 L/gal / 453.59237 g/lb = lb/yr; lb/day = that / 365. Mitigated: the low-VOC
+    ''' paint value replaces the VOC content of each checked category.
+    ''' </summary>
+    Private Shared Sub AreaCoatingEmissions(ByVal id As Integer)
+        Dim fromWhere As String = "from tblAreaCoating as a" & ProjectJoin & " left join tblAreaMitigation as m on 1=1"
+        Dim i As Integer
+        For i = 0 To UBound(CoatingCategories)
+            fromWhere = fromWhere & " left join lkpConstCoatingEF as c" & i & " on c" & i & ".CoatingCategory='" & CoatingCategories(i) & "'"
+        Next
+        For Each flag As String In {"null", "'M'"}
+            Dim rog As String = "0"
+            For i = 0 To UBound(CoatingCategories)
+                Dim voc As String = "coalesce(a.Area_EF_" & CoatingCategories(i) & ",0)"
+                If flag <> "null" Then voc = "(case when m.UseLowVOCPaint" & Replace(CoatingCategories(i), "_", "") & "Check=1 then coalesce(m.UseLowVOCPaint" & Replace(CoatingCategories(i), "_", "") & "Value," & voc & ") else " & voc & " end)"
+                rog = rog & "+coalesce(a.Area_" & CoatingCategories(i) & ",0)*coalesce(a.ReapplicationRatePercent,0)/100.0/c" & i & ".CoverageSquareFeetPerGallon*" & voc
+            Next
+            rog = "(" & rog & ")*3.78541/" & GramsPerPound
+            InsertRows(id, 0, flag, "0,null,o.OperationalYear", "", "", {"ROG"}, {New String() {rog & "/365"}, New String() {rog & "/365"}, New String() {rog & "/2000.0"}}, fromWhere)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Landscape equipment per land use (tblLandUse line): lot acres x the lawnmower, leafblower and
+    ''' chainsaw factors (lb/day per acre, lkpAreaSourceEF) = lb/day on an operating day; tons/yr =
+    ''' lb/day x NumberSummerDays / 2000. Mitigated: each equipment's share made electric (checked on
+    ''' the area mitigation page) emits nothing.
+    ''' </summary>
+    Private Shared Sub LandscapeEmissions(ByVal id As Integer)
+        Dim equipment() As String = {"Lawnmower", "Leafblower", "Chainsaw"}
+        Dim fromWhere As String = "from tblLandscapeEquipment as l inner join tblLandUse as a on 1=1" & ProjectJoin & " left join tblAreaMitigation as m on 1=1"
+        Dim i As Integer
+        For i = 0 To 2
+            fromWhere = fromWhere & " left join lkpAreaSourceEF as q" & i & " on q" & i & ".SourceName='" & equipment(i) & "'"
+        Next
+        For Each flag As String In {"null", "'M'"}
+            Dim terms(2, 1) As String
+            Dim yearTerms(2, 1) As String
+            For i = 0 To 2
+                terms(i, 0) = "q" & i
+                yearTerms(i, 0) = "q" & i
+                terms(i, 1) = "coalesce(a.LotAcreage,0)" & If(flag = "null", "", "*(1-(case when m.Landscape" & equipment(i) & "Check=1 then coalesce(m.Landscape" & equipment(i) & "PercentElectric,0) else 0 end)/100.0)")
+                yearTerms(i, 1) = terms(i, 1) & "*coalesce(l.NumberSummerDays,0)/2000.0"
+            Next
+            Dim daily() As String = AreaExhaust(terms, "")
+            InsertRows(id, 0, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType", ",a.LandUseSubType", {"ROG", "NOx", "CO", "SO2", "PM10_EX", "PM25_EX", "CO2_NBIO", "CH4", "N2O", "CO2_BIO"}, {daily, daily, AreaExhaust(yearTerms, "")}, fromWhere)
+        Next
     End Sub
 
 End Class

@@ -54,6 +54,21 @@ INSERT INTO [lkpConstCoatingEF] VALUES ('Nonresidential_Interior', 100, 180);
 INSERT INTO [lkpConstCoatingEF] VALUES ('Nonresidential_Exterior', 150, 180);
 INSERT INTO [lkpConstCoatingEF] VALUES ('Parking', 100, 180);
 
+-- Area sources. Woodstoves and wood fireplaces: lb per ton of wood burned (CO2 biogenic). Gas and propane
+-- fireplaces: lb per hour of use. Lawnmower, Leafblower, Chainsaw: lb per operating day per acre of lot.
+-- Low VOC Cleaning Supplies: fraction of the consumer product ROG factor that remains (ROG column).
+CREATE TABLE [lkpAreaSourceEF] ([SourceName] nvarchar(50) COLLATE NOCASE NULL, [Units] nvarchar(50) COLLATE NOCASE NULL, [ROG] float NULL, [NOx] float NULL, [CO] float NULL, [SO2] float NULL, [PM10] float NULL, [PM25] float NULL, [CO2] float NULL, [CH4] float NULL, [N2O] float NULL);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Noncatalytic', 'lb/ton', 53, 2.8, 230.8, 0.4, 30.6, 30.6, 3400, 30, 0.3);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Catalytic', 'lb/ton', 15, 2.0, 104.4, 0.4, 20.4, 20.4, 3400, 15, 0.3);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Pellet', 'lb/ton', 1, 7.6, 39.4, 0.4, 4.2, 4.2, 3400, 0.7, 0.3);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Wood Fireplace', 'lb/ton', 229, 2.6, 252.6, 0.4, 34.6, 33.3, 3400, 8, 0.3);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Gas Fireplace', 'lb/hour', 0.00016, 0.0028, 0.0012, 0.000018, 0.00022, 0.00022, 3.5, 0.000066, 0.000066);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Propane Fireplace', 'lb/hour', 0.0003, 0.004, 0.0023, 0.00001, 0.0002, 0.0002, 4.1, 0.00007, 0.0003);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Lawnmower', 'lb/day/acre', 0.02, 0.005, 0.4, 0.00001, 0.0003, 0.0003, 2.0, 0.0003, 0.00005);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Leafblower', 'lb/day/acre', 0.01, 0.002, 0.15, 0.000005, 0.0002, 0.0002, 0.8, 0.0002, 0.00002);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Chainsaw', 'lb/day/acre', 0.005, 0.001, 0.05, 0.000002, 0.0001, 0.0001, 0.3, 0.0001, 0.00001);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Low VOC Cleaning Supplies', 'fraction', 0.9, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL);
+
 -- The eight road-dust factor columns (lb per vehicle mile) that DustRoad_Const and DustRoad_ConstMit write
 -- into clcEmissionsScratchTable; CalculateTable names them (its factor list, each name + "_EF").
 ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM25_PavedRain_EF] float NULL;
