@@ -1,6 +1,6 @@
 ' Stand-in for SQL Server Compact (System.Data.SqlServerCe), kept in an SQLite database file through
 ' Mono's Mono.Data.Sqlite. Each command's final text is translated from T-SQL to SQLite before it runs.
-' Connection string: only "Data Source" is used (backslashes become "/" on Unix); every other keyword
+' Connection string: only "Data Source" is used (|DataDirectory| resolved, backslashes become "/" on Unix); every other keyword
 ' (Password, Persist Security Info, Max Database Size, ...) is ignored, so the file is not encrypted.
 ' Conventions (the installed database follows them):
 ' - datetime values are stored as TEXT 'yyyy-MM-dd HH:mm:ss', bit as INTEGER 0/1, numbers as numbers.
@@ -73,6 +73,8 @@ Namespace System.Data.SqlServerCe
             Dim f As Object = Nothing
             If Not b.TryGetValue("Data Source", f) Then b.TryGetValue("DataSource", f)
             f = CStr(f)
+            ' |DataDirectory| is the application domain's DataDirectory, else the program's folder.
+            f = f.Replace("|DataDirectory|", If(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), AppDomain.CurrentDomain.BaseDirectory))
             If IO.Path.DirectorySeparatorChar = "/"c Then f = f.Replace("\"c, "/"c)
             Return f
         End Function
