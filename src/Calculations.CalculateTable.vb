@@ -60,6 +60,18 @@ Partial Public Class Calculations
                     AreaCoatingEmissions(id)
                 Case "tblLandscapeEquipment"
                     LandscapeEmissions(id)
+                Case "tblEnergyUse"
+                    EnergyEmissions(id)
+                Case "tblWater"
+                    WaterEmissions(id)
+                Case "tblSolidWaste"
+                    WasteEmissions(id)
+                Case "tblLandUseChange", "tblSequestration"
+                    VegetationEmissions(id, SubModule.DataTableName)
+                Case "tblOperationalOffRoadEquipment"
+                    OperationalOffRoadEmissions(id)
+                Case "tblStationaryGeneratorsPumpsUse", "tblStationaryBoilersUse", "tblStationaryUserDefined"
+                    StationaryEmissions(id, SubModule.DataTableName)
             End Select
         Catch ex As Exception
             Logger.Log(LoggerType.Error, "Error calculating " & SubModule.SubModuleName & " emissions.", ex)
@@ -537,6 +549,197 @@ Partial Public Class Calculations
             Next
             Dim daily() As String = AreaExhaust(terms, "")
             InsertRows(id, 0, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType", ",a.LandUseSubType", {"ROG", "NOx", "CO", "SO2", "PM10_EX", "PM25_EX", "CO2_NBIO", "CH4", "N2O", "CO2_BIO"}, {daily, daily, AreaExhaust(yearTerms, "")}, fromWhere)
+        Next
+    End Sub
+
+    ' Joins the tblLandUse line (l) of a land-use based operational line a.
+    Private Shared Function LandUseJoin(ByVal Column As String) As String
+        Return " inner join tblLandUse as l on l.LandUseSubType=a." & Column & ProjectJoin
+    End Function
+
+    ''' <summary>
+    ''' Greenhouse gases of electricity use, lb per year for kWh/yr: CO2, CH4 and N2O intensity
+    ''' factors of the project (lb/MWh) x kWh / 1000. Order: CO2_NBIO, CH4, N2O.
+    ''' </summary>
+    Private Shared Function ElectricityGHG(ByVal kWh As String) As String()
+        Return {kWh & "*coalesce(o.CO2IntensityFactor,0)/1000.0", kWh & "*coalesce(o.CH4IntensityFactor,0)/1000.0", kWh & "*coalesce(o.N2OIntensityFactor,0)/1000.0"}
+    End Function
+
+    ''' <summary>
+    ''' Writes operational rows from yearly amounts in lb/yr: A = lb/yr / 2000 (short tons), S and W =
+    ''' lb/yr / 365 (lb/day).
+    ''' </summary>
+    Private Shared Sub InsertYearlyRows(ByVal id As Integer, ByVal Flag As String, ByVal Keys As String, ByVal DescColumns As String, ByVal DescValues As String,
+                                        ByVal Columns() As String, ByVal PoundsPerYear() As String, ByVal FromWhere As String)
+        Dim daily(UBound(Columns)) As String
+        Dim yearly(UBound(Columns)) As String
+        Dim i As Integer
+        For i = 0 To UBound(Columns)
+            daily(i) = "(" & PoundsPerYear(i) & ")/365.0"
+            yearly(i) = "(" & PoundsPerYear(i) & ")/2000.0"
+        Next
+        InsertRows(id, 0, Flag, Keys, DescColumns, DescValues, Columns, {daily, daily, yearly}, FromWhere)
+    End Sub
+
+    ''' <summary>
+    ''' Energy use per tblEnergyUse line, one row per EnergyUseType. Electricity (kWh/yr) = land use
+    ''' units x (T24E + NT24E + LightingElect, kWh per unit per year), greenhouse gases only (project
+    ''' intensity factors). Natural gas (kBTU/yr) = units x (T24NG + NT24NG) x factor (lb/MMBtu,
+    ''' lkpAreaSourceEF 'Natural Gas') / 1000. Mitigated: exceeding Title 24 lowers the T24 parts,
+    ''' efficient lighting the lighting part, and on-site generation the electricity, by their percents.
+    ''' </summary>
+    Private Shared Sub EnergyEmissions(ByVal id As Integer)
+        Dim fromWhere As String = "from tblEnergyUse as a" & LandUseJoin("EnergyUseLandUseSubType") & " left join tblEnergyMitigation as m on 1=1 left join lkpAreaSourceEF as g on g.SourceName='Natural Gas'"
+        Dim units As String = "coalesce(l.LandUseUnitAmount,0)"
+        For Each flag As String In {"null", "'M'"}
+            Dim t24 As String = If(flag = "null", "", "*(1-(case when m.ExceedTitle24Check=1 then coalesce(m.ExceedTitle24CheckPercentImprovement,0) else 0 end)/100.0)")
+            Dim light As String = If(flag = "null", "", "*(1-(case when m.InstallHighEfficiencyLightingCheck=1 then coalesce(m.InstallHighEfficiencyLightingPercentEnergyReduction,0) else 0 end)/100.0)")
+            Dim onSite As String = If(flag = "null", "", "*(1-(case when m.PercentOfElectricityUseGeneratedCheck=1 then coalesce(m.PercentOfElectricityUseGenerated,0) else 0 end)/100.0)")
+            Dim kWh As String = "(" & units & "*(coalesce(a.T24E,0)" & t24 & "+coalesce(a.NT24E,0)+coalesce(a.LightingElect,0)" & light & ")" & onSite & ")"
+            Dim kBTU As String = "(" & units & "*(coalesce(a.T24NG,0)" & t24 & "+coalesce(a.NT24NG,0)))"
+            InsertYearlyRows(id, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType,EnergyUseType,ElectricityUse", ",a.EnergyUseLandUseSubType,'Electricity'," & kWh,
+                             {"CO2_NBIO", "CH4", "N2O"}, ElectricityGHG(kWh), fromWhere)
+            Dim gas(UBound(ExhaustFactors)) As String
+            For i As Integer = 0 To UBound(ExhaustFactors)
+                gas(i) = kBTU & "/1000.0*coalesce(g." & ExhaustFactors(i) & ",0)"
+            Next
+            InsertYearlyRows(id, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType,EnergyUseType,NaturalGasUse", ",a.EnergyUseLandUseSubType,'NaturalGas'," & kBTU,
+                             ExhaustColumns, gas, fromWhere)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Water per tblWater line: indoor and outdoor use (gal/yr) = land use units x rates (gal per
+    ''' unit per year). Electricity (kWh/yr) = Mgal x the line's intensities (kWh/Mgal: supply, treat
+    ''' and distribute for both, wastewater treatment for indoor), greenhouse gases from the project
+    ''' intensity factors; wastewater treatment adds CH4 and N2O = indoor Mgal x the treatment shares
+    ''' (%) x factors (lb/Mgal, lkpWaterWasteEF). Mitigated: the water conservation strategy lowers
+    ''' indoor and outdoor use, turf reduction outdoor use, by their percents.
+    ''' </summary>
+    Private Shared Sub WaterEmissions(ByVal id As Integer)
+        Dim fromWhere As String = "from tblWater as a" & LandUseJoin("WaterLandUseSubType") & " left join tblWaterMitigation as m on 1=1" &
+            " left join lkpWaterWasteEF as s on s.SourceName='Septic Tank' left join lkpWaterWasteEF as b on b.SourceName='Aerobic' left join lkpWaterWasteEF as g on g.SourceName='Lagoons'"
+        Dim units As String = "coalesce(l.LandUseUnitAmount,0)"
+        For Each flag As String In {"null", "'M'"}
+            Dim conserve As String = If(flag = "null", "", "*(1-(case when m.ApplyWaterConservationStrategyCheck=1 then coalesce(m.ApplyWaterConservationStrategyPercentReduction{0},0) else 0 end)/100.0)")
+            Dim indoor As String = "(" & units & "*coalesce(a.IndoorWaterUseRate,0)" & String.Format(conserve, "Indoor") & ")"
+            Dim outdoor As String = "(" & units & "*coalesce(a.OutdoorWaterUseRate,0)" & String.Format(conserve, "Outdoor") &
+                If(flag = "null", "", "*(1-(case when m.TurfReductionCheck=1 then coalesce(m.TurfReductionPercentReduction,0) else 0 end)/100.0)") & ")"
+            Dim supply As String = "(coalesce(a.ElectricityIntensityFactorToSupply,0)+coalesce(a.ElectricityIntensityFactorToTreat,0)+coalesce(a.ElectricityIntensityFactorToDistribute,0))"
+            Dim kWh As String = "((" & indoor & "+" & outdoor & ")/1000000.0*" & supply & "+" & indoor & "/1000000.0*coalesce(a.ElectricityIntensityFactorForWastewaterTreatment,0))"
+            Dim ghg() As String = ElectricityGHG(kWh)
+            For i As Integer = 1 To 2
+                Dim p As String = Choose(i, "CH4", "N2O")
+                ghg(i) = ghg(i) & "+" & indoor & "/1000000.0*(coalesce(a.SepticTankPercent,0)*coalesce(s." & p & ",0)+coalesce(a.AerobicPercent,0)*coalesce(b." & p & ",0)+coalesce(a.AnaerobicandFacultativeLagoonsPercent,0)*coalesce(g." & p & ",0))/100.0"
+            Next
+            InsertYearlyRows(id, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType," & indoor & "," & outdoor,
+                             {"CO2_NBIO", "CH4", "N2O"}, ghg, fromWhere)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Solid waste per tblSolidWaste line: waste (tons/yr) = land use units x generation rate (tons per
+    ''' unit per year); CH4 = tons x factor (tons CH4 per ton, lkpWaterWasteEF 'Landfill') x (1 -
+    ''' captured share: (flare % + energy recovery %) / 100 x 'Landfill Gas Capture' efficiency);
+    ''' biogenic CO2 = tons x factor. Mitigated: recycling and composting lowers the waste by its percent.
+    ''' </summary>
+    Private Shared Sub WasteEmissions(ByVal id As Integer)
+        Dim fromWhere As String = "from tblSolidWaste as a" & LandUseJoin("SolidWasteLandUseSubType") & " left join tblWasteMitigation as m on 1=1" &
+            " left join lkpWaterWasteEF as f on f.SourceName='Landfill' left join lkpWaterWasteEF as c on c.SourceName='Landfill Gas Capture'"
+        For Each flag As String In {"null", "'M'"}
+            Dim tons As String = "(coalesce(l.LandUseUnitAmount,0)*coalesce(a.SolidWasteGenerationRate,0)" &
+                If(flag = "null", "", "*(1-(case when m.InstituteRecyclingAndCompostingServicesCheck=1 then coalesce(m.InstituteRecyclingAndCompostingServicesWastePercentReduction,0) else 0 end)/100.0)") & ")"
+            Dim ch4 As String = tons & "*coalesce(f.CH4,0)*(1-(coalesce(a.LandFillCaptureGasFlare,0)+coalesce(a.LandFillCaptureGasEnergyRecovery,0))/100.0*coalesce(c.CH4,0))*2000"
+            InsertYearlyRows(id, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType,SolidWasteGenerationRate", ",a.SolidWasteLandUseSubType," & tons,
+                             {"CO2_BIO", "CH4"}, {tons & "*coalesce(f.CO2,0)*2000", ch4}, fromWhere)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' One-time vegetation carbon, Season A only (short tons; 0.90718474 metric tons each). Land use
+    ''' change: (initial acres - final acres) x CO2peracre (metric tons/acre). New trees: -(number x
+    ''' CO2perTree (metric tons per tree per year) x 20 years of growth). Written as biogenic CO2 and
+    ''' CO2E. No mitigation: mitigated = unmitigated.
+    ''' </summary>
+    Private Shared Sub VegetationEmissions(ByVal id As Integer, ByVal tableName As String)
+        Dim co2 As String
+        Dim descColumns As String
+        Dim descValues As String
+        If tableName = "tblLandUseChange" Then
+            co2 = "(coalesce(a.AcresBegin,0)-coalesce(a.AcresEnd,0))*coalesce(a.CO2peracre,0)/0.90718474"
+            descColumns = ",VegetationLandUseSubType,AcresBegin,AcresEnd"
+            descValues = ",a.VegetationLandUseSubType,a.AcresBegin,a.AcresEnd"
+        Else
+            co2 = "-coalesce(a.NumberOfNewTrees,0)*coalesce(a.CO2perTree,0)*20/0.90718474"
+            descColumns = ",BroadSpeciesClass,NumberOfNewTrees"
+            descValues = ",a.BroadSpeciesClass,a.NumberOfNewTrees"
+        End If
+        For Each flag As String In {"null", "'M'"}
+            RunCalcQuery("insert into clcEmissionsDetail (SubModuleID,LineID,EmissionsYear,Season,MitigationFlag" & descColumns & ",CO2_BIO,CO2E) select @SubModuleID,a.LineID,o.OperationalYear,'A'," & flag & descValues & "," & co2 & "," & co2 &
+                         " from " & tableName & " as a" & ProjectJoin, id, 0)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Operational off-road equipment per line: lb/day = number x hours/day x horsepower x load
+    ''' factor x factor (g/bhp-hr, lkpOffRoadEquipmentEF by horsepower, x the fuel's multipliers in
+    ''' lkpConstEquipMitigationEF) / 453.59237; tons/yr = lb/day x days/yr / 2000. No mitigation.
+    ''' </summary>
+    Private Shared Sub OperationalOffRoadEmissions(ByVal id As Integer)
+        Dim fromWhere As String = "from tblOperationalOffRoadEquipment as a" & ProjectJoin &
+            " left join lkpOffRoadEquipmentEF as e on a.OperHorsePower>=e.HorsePowerMin and a.OperHorsePower<e.HorsePowerMax" &
+            " left join lkpConstEquipMitigationEF as f on f.MitigationType='FuelType' and f.MitigationValue=a.OperFuelType"
+        Dim daily(UBound(ExhaustFactors)) As String
+        Dim yearly(UBound(ExhaustFactors)) As String
+        For i As Integer = 0 To UBound(ExhaustFactors)
+            daily(i) = "coalesce(a.OperOffRoadEquipmentNumber,0)*coalesce(a.OperHoursPerDay,0)*coalesce(a.OperHorsePower,0)*coalesce(a.OperLoadFactor,0)*coalesce(e." & ExhaustFactors(i) & ",0)*coalesce(f." & ExhaustFactors(i) & ",1)/" & GramsPerPound
+            yearly(i) = "(" & daily(i) & ")*coalesce(a.OperDaysPerYear,0)/2000.0"
+        Next
+        For Each flag As String In {"null", "'M'"}
+            InsertRows(id, 0, flag, "a.LineID,null,o.OperationalYear", ",EquipmentType", ",a.OperOffRoadEquipmentType", ExhaustColumns, {daily, daily, yearly}, fromWhere)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Stationary sources per line. Generators and pumps: number x hours (per day; per year) x
+    ''' horsepower x load factor x factor x its conversion to lb (tblStationaryGeneratorsPumpsEF of
+    ''' the same LineID). Boilers: number x heat input (MMBtu per day; per year) x factor x its
+    ''' conversion to lb/MMBtu (tblStationaryBoilersEF). User defined: the lb/day and tons/yr entered.
+    ''' No mitigation: mitigated = unmitigated.
+    ''' </summary>
+    Private Shared Sub StationaryEmissions(ByVal id As Integer, ByVal tableName As String)
+        Dim sources() As String = {"TOG", "ROG", "CO", "NOX", "SO2", "PM10", "PM2_5", "CO2", "CH4"}
+        Dim columns() As String = {"TOG", "ROG", "CO", "NOx", "SO2", "PM10_EX", "PM25_EX", "CO2_NBIO", "CH4"}
+        Dim daily(UBound(sources)) As String
+        Dim yearly(UBound(sources)) As String
+        Dim fromWhere As String = "from " & tableName & " as a" & ProjectJoin
+        Dim equipment As String
+        Dim i As Integer
+        For i = 0 To UBound(sources)
+            Select Case tableName
+                Case "tblStationaryGeneratorsPumpsUse"
+                    daily(i) = "coalesce(a.NumberOfEquipment,0)*coalesce(a.HoursPerDay,0)*coalesce(a.HorsePowerValue,0)*coalesce(a.Load_Factor,0)*coalesce(f." & sources(i) & "_EF,0)*coalesce(f." & sources(i) & "_EF_Conversion,0)"
+                    yearly(i) = "coalesce(a.NumberOfEquipment,0)*coalesce(a.HoursPerYear,0)*coalesce(a.HorsePowerValue,0)*coalesce(a.Load_Factor,0)*coalesce(f." & sources(i) & "_EF,0)*coalesce(f." & sources(i) & "_EF_Conversion,0)/2000.0"
+                Case "tblStationaryBoilersUse"
+                    daily(i) = "coalesce(a.NumberOfEquipment,0)*coalesce(a.DailyHeatInput,0)*coalesce(f." & sources(i) & "_EF,0)*coalesce(f." & sources(i) & "_EF_Conversion,0)"
+                    yearly(i) = "coalesce(a.NumberOfEquipment,0)*coalesce(a.AnnualHeatInput,0)*coalesce(f." & sources(i) & "_EF,0)*coalesce(f." & sources(i) & "_EF_Conversion,0)/2000.0"
+                Case Else
+                    daily(i) = "a." & sources(i) & "_lb_day"
+                    yearly(i) = "a." & sources(i) & "_tpy"
+            End Select
+        Next
+        Select Case tableName
+            Case "tblStationaryGeneratorsPumpsUse"
+                equipment = "a.GeneratorsPumpsEquipmentType"
+                fromWhere = fromWhere & " left join tblStationaryGeneratorsPumpsEF as f on f.LineID=a.LineID"
+            Case "tblStationaryBoilersUse"
+                equipment = "a.BoilerEquipmentType"
+                fromWhere = fromWhere & " left join tblStationaryBoilersEF as f on f.LineID=a.LineID"
+            Case Else
+                equipment = "a.UserDefinedEquipmentType"
+        End Select
+        For Each flag As String In {"null", "'M'"}
+            InsertRows(id, 0, flag, "a.LineID,null,o.OperationalYear", ",EquipmentType", "," & equipment, columns, {daily, daily, yearly}, fromWhere)
         Next
     End Sub
 

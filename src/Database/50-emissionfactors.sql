@@ -68,6 +68,17 @@ INSERT INTO [lkpAreaSourceEF] VALUES ('Lawnmower', 'lb/day/acre', 0.02, 0.005, 0
 INSERT INTO [lkpAreaSourceEF] VALUES ('Leafblower', 'lb/day/acre', 0.01, 0.002, 0.15, 0.000005, 0.0002, 0.0002, 0.8, 0.0002, 0.00002);
 INSERT INTO [lkpAreaSourceEF] VALUES ('Chainsaw', 'lb/day/acre', 0.005, 0.001, 0.05, 0.000002, 0.0001, 0.0001, 0.3, 0.0001, 0.00001);
 INSERT INTO [lkpAreaSourceEF] VALUES ('Low VOC Cleaning Supplies', 'fraction', 0.9, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL);
+INSERT INTO [lkpAreaSourceEF] VALUES ('Natural Gas', 'lb/MMBtu', 0.0054, 0.098, 0.082, 0.0006, 0.0075, 0.0075, 117.6, 0.0023, 0.0022);
+
+-- Wastewater treatment (Septic Tank, Aerobic, Lagoons): CH4 and N2O in lb per million gallons treated.
+-- Landfill: CH4 and biogenic CO2 in short tons per ton of waste; Landfill Gas Capture: share of the CH4 that a
+-- gas capture system (flare or energy recovery) collects (CH4 column).
+CREATE TABLE [lkpWaterWasteEF] ([SourceName] nvarchar(50) COLLATE NOCASE NULL, [Units] nvarchar(50) COLLATE NOCASE NULL, [CH4] float NULL, [N2O] float NULL, [CO2] float NULL);
+INSERT INTO [lkpWaterWasteEF] VALUES ('Septic Tank', 'lb/Mgal', 500, 0.5, NULL);
+INSERT INTO [lkpWaterWasteEF] VALUES ('Aerobic', 'lb/Mgal', 0, 0.3, NULL);
+INSERT INTO [lkpWaterWasteEF] VALUES ('Lagoons', 'lb/Mgal', 200, 0.3, NULL);
+INSERT INTO [lkpWaterWasteEF] VALUES ('Landfill', 'tons/ton', 0.06, NULL, 0.165);
+INSERT INTO [lkpWaterWasteEF] VALUES ('Landfill Gas Capture', 'fraction', 0.75, NULL, NULL);
 
 -- The eight road-dust factor columns (lb per vehicle mile) that DustRoad_Const and DustRoad_ConstMit write
 -- into clcEmissionsScratchTable; CalculateTable names them (its factor list, each name + "_EF").
