@@ -422,7 +422,7 @@ Namespace System.Data.SqlServerCe
                 Using c = Make(Nothing)
                     Return c.ExecuteNonQuery()
                 End Using
-            Catch ex As SqliteException
+            Catch ex As Exception When TypeOf ex IsNot SqlCeException
                 Throw New SqlCeException(ex.Message, ex)
             End Try
         End Function
@@ -439,7 +439,7 @@ Namespace System.Data.SqlServerCe
                 Using c = Make(hints), r = c.ExecuteReader()
                     Return New SqlCeDataReader(r, hints)
                 End Using
-            Catch ex As SqliteException
+            Catch ex As Exception When TypeOf ex IsNot SqlCeException
                 Throw New SqlCeException(ex.Message, ex)
             End Try
         End Function
