@@ -934,9 +934,13 @@ Namespace System.Data.SqlServerCe
                            Dim t As String = Nothing
                            If v.Count = 0 OrElse Not cols.TryGetValue(col, t) Then Return v
                            t = t.ToLowerInvariant()
-                           If t.StartsWith("bit") Then Return Fn("tsql_bit", v)
-                           If t.Contains("date") OrElse t.Contains("time") Then Return Fn("tsql_date", v)
-                           Return v
+                           Dim f = If(t.StartsWith("bit"), "tsql_bit", If(t.Contains("date") OrElse t.Contains("time"), "tsql_date", ""))
+                           If f = "" Then Return v
+                           Dim al = v.FindIndex(Function(x) x.W() = "as")
+                           If al < 0 Then Return Fn(f, v)
+                           Dim r = Fn(f, v.GetRange(0, al))
+                           r.AddRange(v.GetRange(al, v.Count - al))
+                           Return r
                        End Function
             If a(0).W() = "update" Then
                 Dim s = a.FindIndex(Function(n) n.W() = "set"), e = a.FindIndex(Function(n) n.W() = "where")
