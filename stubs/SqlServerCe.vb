@@ -6,8 +6,8 @@
 ' - datetime values are stored as TEXT 'yyyy-MM-dd HH:mm:ss', bit as INTEGER 0/1, numbers as numbers.
 '   Values written by INSERT/UPDATE/ResultSet to a bit or datetime column are converted as SQL Server
 '   Compact converts them ('True' -> 1, '' -> 1900-01-01, a number n -> 1900-01-01 + n days).
-'   Every quoted literal that reads as a date ('yyyy/M/d', 'M/d/yyyy [h:mm:ss tt]', 'yyyy-MM-dd ...')
-'   is rewritten as 'yyyy-MM-dd HH:mm:ss', also where it goes to a text column.
+'   Every other quoted literal that reads as a date ('yyyy/M/d', 'M/d/yyyy [h:mm:ss tt]', 'yyyy-MM-dd ...')
+'   is rewritten as 'yyyy-MM-dd HH:mm:ss', except a whole value written to a column that is not datetime.
 ' - CREATE TABLE keeps the declared types as written; each nvarchar/nchar/ntext/varchar/char/text column
 '   gets " COLLATE NOCASE" appended to its definition. Every ORDER BY and GROUP BY term gets COLLATE NOCASE.
 ' - CREATE INDEX X ON T (...) makes the index "T__X"; INFORMATION_SCHEMA.INDEXES reports X for table T
@@ -747,6 +747,7 @@ Namespace System.Data.SqlServerCe
     Friend Class Nd
         Public T As String
         Public K As List(Of Nd)
+        Public Raw As Boolean ' a literal written as it is (to a column that is not datetime)
 
         Sub New(t As String, Optional k As List(Of Nd) = Nothing)
             Me.T = t
@@ -937,6 +938,7 @@ Namespace System.Data.SqlServerCe
                            If v.Count = 0 OrElse Not cols.TryGetValue(col, t) Then Return v
                            t = t.ToLowerInvariant()
                            Dim f = If(t.StartsWith("bit"), "tsql_bit", If(t.Contains("date") OrElse t.Contains("time"), "tsql_date", ""))
+                           If f = "" AndAlso v.Count = 1 Then v(0).Raw = True
                            If f = "" Then Return v
                            Dim al = v.FindIndex(Function(x) x.W() = "as")
                            If al < 0 Then Return Fn(f, v)
@@ -1032,7 +1034,7 @@ Namespace System.Data.SqlServerCe
                     n.K = Level(n.K)
                 ElseIf n.K IsNot Nothing Then
                     n.K = Level(n.K)
-                ElseIf DateLit.IsMatch(n.T) Then
+                ElseIf Not n.Raw AndAlso DateLit.IsMatch(n.T) Then
                     n = New Nd("'" & Iso(Date.Parse(n.T.Trim("'"c), US)) & "'")
                 End If
                 r.Add(n)
