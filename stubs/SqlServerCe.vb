@@ -11,7 +11,9 @@
 ' - CREATE TABLE keeps the declared types as written; each nvarchar/nchar/ntext/varchar/char/text column
 '   gets " COLLATE NOCASE" appended to its definition. Every ORDER BY and GROUP BY term gets COLLATE NOCASE.
 ' - CREATE INDEX X ON T (...) makes the index "T__X"; INFORMATION_SCHEMA.INDEXES reports X for table T
-'   and PK_T for the primary key.
+'   and PK_T for the primary key (indexes of UNIQUE constraints keep SQLite's names).
+' Errors from SQLite and from the conversions above surface as SqlCeException with their message.
+' Not rebuilt: nvarchar(n) lengths are not enforced, and division by zero gives NULL (SQLite) instead of an error.
 ' T-SQL translated: + (tsql_add: concatenates two strings, adds otherwise), TOP n (LIMIT n),
 ' datediff/dateadd/datepart (units year, month, day, hour, minute, second), len, replicate, substring,
 ' log (natural log), CONVERT(char type, x, 101|111), CAST to datetime/bit/decimal(p,s)/char types/int/float,
