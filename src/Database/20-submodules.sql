@@ -94,7 +94,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (4,'PhaseType','Phase Type',4,140,'T50','T50','PhaseType',NULL,0,0,1,NULL,1,0),
  (4,'PhaseStartDate','Start Date',5,90,'X','X',NULL,'PhaseStartDate',0,0,1,NULL,1,0),
  (4,'PhaseEndDate','End Date',6,90,'X','X',NULL,'PhaseEndDate',0,0,1,NULL,1,0),
- (4,'NumDaysWeek','Num Days Week',7,60,'I','I','NumDaysWeek','Constant=5',0,0,1,NULL,1,0),
+ (4,'NumDaysWeek','Num Days Week',7,60,'I','I','NumDaysWeek','DefaultNumDaysWeek',0,0,1,NULL,1,0),
  (4,'NumDays','Num Days',8,90,'N','D2',NULL,'PhaseNumDays',0,0,1,NULL,1,0),
  (4,'DCY','DCY',9,0,'N','D2',NULL,NULL,0,0,1,NULL,0,0),
  (4,'PhaseDescription','Phase Description',10,200,'T200','T200',NULL,NULL,0,0,1,NULL,1,0);
@@ -118,9 +118,9 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (6,'WorkerTripLength','Worker Trip Length',7,90,'N','D2',NULL,'Constant=10.8',0,0,1,NULL,1,0),
  (6,'VendorTripLength','Vendor Trip Length',8,90,'N','D2',NULL,'Constant=7.3',0,0,1,NULL,1,0),
  (6,'HaulingTripLength','Hauling Trip Length',9,90,'N','D2',NULL,'Constant=20',0,0,1,NULL,1,0),
- (6,'WorkerVehicleClass','Worker Vehicle Class',10,120,'T50','T50','VehicleClass','Constant=''LD_Mix''',0,0,1,NULL,1,0),
- (6,'VendorVehicleClass','Vendor Vehicle Class',11,120,'T50','T50','VehicleClass','Constant=''HDT_Mix''',0,0,1,NULL,1,0),
- (6,'HaulingVehicleClass','Hauling Vehicle Class',12,120,'T50','T50','VehicleClass','Constant=''HHDT''',0,0,1,NULL,1,0);
+ (6,'WorkerVehicleClass','Worker Vehicle Class',10,120,'T50','T50','VehicleClass','DefaultWorkerVehicleClass',0,0,1,NULL,1,0),
+ (6,'VendorVehicleClass','Vendor Vehicle Class',11,120,'T50','T50','VehicleClass','DefaultVendorVehicleClass',0,0,1,NULL,1,0),
+ (6,'HaulingVehicleClass','Hauling Vehicle Class',12,120,'T50','T50','VehicleClass','DefaultHaulingVehicleClass',0,0,1,NULL,1,0);
 -- OnRoadDust
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (7,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
@@ -137,14 +137,14 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (8,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
  (8,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
- (8,'DemolitionSizeMetric','Size Metric',3,180,'T100','T100','DemolitionSizeMetric','Constant=''Building Square Footage''',0,0,1,NULL,1,0),
+ (8,'DemolitionSizeMetric','Size Metric',3,180,'T100','T100','DemolitionSizeMetric','DefaultDemolitionSizeMetric',0,0,1,NULL,1,0),
  (8,'DemolitionUnitAmount','Amount',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (8,'DemolitionTons','Tons',5,0,'N','D2',NULL,NULL,0,0,1,NULL,0,0);
 -- Grading
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (9,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
  (9,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
- (9,'GradingSizeMetric','Size Metric',3,120,'T50','T50','GradingSizeMetric','Constant=''Cubic Yards''',0,0,1,NULL,1,0),
+ (9,'GradingSizeMetric','Size Metric',3,120,'T50','T50','GradingSizeMetric','DefaultGradingSizeMetric',0,0,1,NULL,1,0),
  (9,'MaterialImported','Material Imported',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (9,'MaterialExported','Material Exported',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (9,'ImportExportPhased','Import Export Phased',6,60,'B','B',NULL,'Constant=0',0,0,1,NULL,1,0),
@@ -169,7 +169,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (11,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
  (11,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
- (11,'PavingAcres','Paving Acres',3,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0);
+ (11,'PavingAcres','Paving Acres',3,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0);
 -- VehicleTrips
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (12,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
