@@ -159,12 +159,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (10,'ConstArea_Residential_Exterior','Area Residential Exterior',6,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (10,'ConstArea_Nonresidential_Interior','Area Nonresidential Interior',7,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (10,'ConstArea_Nonresidential_Exterior','Area Nonresidential Exterior',8,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (10,'ConstArea_Parking','Area Parking',9,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (10,'Const_EF_Residential_Interior','EF Residential Interior',10,90,'N','D2',NULL,'Constant=250',0,0,1,NULL,1,0),
- (10,'Const_EF_Residential_Exterior','EF Residential Exterior',11,90,'N','D2',NULL,'Constant=250',0,0,1,NULL,1,0),
- (10,'Const_EF_Nonresidential_Interior','EF Nonresidential Interior',12,90,'N','D2',NULL,'Constant=250',0,0,1,NULL,1,0),
- (10,'Const_EF_Nonresidential_Exterior','EF Nonresidential Exterior',13,90,'N','D2',NULL,'Constant=250',0,0,1,NULL,1,0),
- (10,'Const_EF_Parking','EF Parking',14,90,'N','D2',NULL,'Constant=250',0,0,1,NULL,1,0);
+ (10,'ConstArea_Parking','Area Parking',9,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0);
 -- Paving
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (11,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),

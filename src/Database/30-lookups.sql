@@ -332,7 +332,7 @@ INSERT INTO lkpChoiceList (ListName,Choice,SortOrder) VALUES
  ('FuelType','Diesel',1),
  ('FuelType','Gasoline',2),
  ('FuelType','CNG',3),
- ('FuelType','Electrical',4),
+ ('FuelType','Electric',4),
  ('Tier','No Change',1),
  ('Tier','Tier 1',2),
  ('Tier','Tier 2',3),

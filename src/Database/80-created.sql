@@ -6,9 +6,9 @@ INSERT INTO sysIndexes (IndexName,IndexedTableName,IndexedField1,IndexedField2,I
  ('IX_SubModuleFields_DataFieldName','sysSubModuleFields','DataFieldName',NULL,NULL,NULL),
  ('IX_EmissionsDetail_SubModuleLine','clcEmissionsDetail','SubModuleID','LineID',NULL,NULL),
  ('IX_Remarks_SubModule','tblRemarks','SubModuleID',NULL,NULL,NULL);
-CREATE INDEX sysSubModuleFields__IX_SubModuleFields_DataFieldName ON sysSubModuleFields (DataFieldName);
-CREATE INDEX clcEmissionsDetail__IX_EmissionsDetail_SubModuleLine ON clcEmissionsDetail (SubModuleID, LineID);
-CREATE INDEX tblRemarks__IX_Remarks_SubModule ON tblRemarks (SubModuleID);
+CREATE INDEX [sysSubModuleFields__IX_SubModuleFields_DataFieldName] ON sysSubModuleFields (DataFieldName);
+CREATE INDEX [clcEmissionsDetail__IX_EmissionsDetail_SubModuleLine] ON clcEmissionsDetail (SubModuleID, LineID);
+CREATE INDEX [tblRemarks__IX_Remarks_SubModule] ON tblRemarks (SubModuleID);
 
 -- Fields in one DefaultValueGrouping share the smallest GridFieldOrder of the grouping (Constant= fields count as 999 and are grouped per
 -- submodule); a field in more than one grouping takes the value of the last grouping the import walks through.
