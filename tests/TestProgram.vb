@@ -1,0 +1,80 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs test bodies on one thread, the thread that started the program's main window, as the
+''' program's own code expects (its default form instances belong to that thread). Message boxes
+''' that the code shows are answered and their text recorded in Messages.
+''' </summary>
+Public Module TestProgram
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private uiThread As Thread
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button a message box is answered with (its text), else its first button.</summary>
+    Public Answer As String = "OK"
+
+    Public ReadOnly Property MainForm As frmMain
+        Get
+            Return CalEEMod.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
+    Public Sub Run(body As Action)
+        SyncLock work
+            If uiThread Is Nothing Then
+                uiThread = New Thread(AddressOf Loop_) With {.IsBackground = True}
+                uiThread.SetApartmentState(ApartmentState.STA)
+                uiThread.Start()
+                Post(Sub() StartProgram())
+            End If
+        End SyncLock
+        Post(body)
+    End Sub
+
+    Private Sub Post(body As Action)
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEvent(False)
+        work.Add(Sub()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         done.Set()
+                     End Try
+                 End Sub)
+        done.WaitOne()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private Sub Loop_()
+        For Each a As Action In work.GetConsumingEnumerable()
+            a()
+        Next
+    End Sub
+
+    Private Sub StartProgram()
+        Dim dismisser As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler dismisser.Tick, AddressOf AnswerMessageBoxes
+        dismisser.Start()
+        Messages.Clear()
+        MainForm.Show()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name <> "MessageBoxForm" Then Continue For
+            Dim text As String = ""
+            For Each fi As FieldInfo In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
+                If fi.FieldType Is GetType(String) Then text &= CStr(fi.GetValue(f)) & " "
+            Next
+            Messages.Add(text)
+            Dim buttons = f.Controls.OfType(Of Button)().ToList()
+            Dim b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = Answer)
+            If b Is Nothing Then b = buttons.FirstOrDefault()
+            If b IsNot Nothing Then b.PerformClick() Else f.Close()
+        Next
+    End Sub
+End Module
