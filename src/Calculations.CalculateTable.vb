@@ -282,9 +282,8 @@ Partial Public Class Calculations
 
     ''' <summary>
     ''' Architectural coating ROG of a tblArchitecturalCoating line, spread over the phase's working
-    ''' days: sum over the coated areas (sq ft) / coverage (sq ft/gal) x VOC content (g/L, the line's
-    ''' Const_EF_ column, else lkpConstCoatingEF's) x 3.78541 L/gal / 453.59237 g/lb (coverage from
-    ''' lkpConstCoatingEF). No construction measure: mitigated = unmitigated.
+    ''' days: sum over the coated areas (sq ft) / coverage (sq ft/gal) x VOC content (g/L) x 3.78541
+    ''' L/gal / 453.59237 g/lb (lkpConstCoatingEF). No construction measure: mitigated = unmitigated.
     ''' </summary>
     Private Shared Sub ConstructionCoatingEmissions(ByVal id As Integer, ByVal phase As Long)
         Dim fromClause As String = "from tblArchitecturalCoating as a inner join clcPhaseYearBreakdown as z on z.PhaseName=a.PhaseName" & PhaseDaysJoin
@@ -292,7 +291,7 @@ Partial Public Class Calculations
         Dim i As Integer
         For i = 0 To UBound(CoatingCategories)
             fromClause = fromClause & " left join lkpConstCoatingEF as c" & i & " on c" & i & ".CoatingCategory='" & CoatingCategories(i) & "'"
-            rog = rog & "+coalesce(a.ConstArea_" & CoatingCategories(i) & ",0)/c" & i & ".CoverageSquareFeetPerGallon*coalesce(a.Const_EF_" & CoatingCategories(i) & ",c" & i & ".VOCContent,0)"
+            rog = rog & "+coalesce(a.ConstArea_" & CoatingCategories(i) & ",0)/c" & i & ".CoverageSquareFeetPerGallon*coalesce(c" & i & ".VOCContent,0)"
         Next
         rog = "(" & rog & ")*3.78541/" & GramsPerPound & "/(case when n.PhaseDays>0 then n.PhaseDays else 1 end)"
         InsertConstructionRows(id, phase, "null", "", "", {"ROG"}, {rog}, Nothing, fromClause)
