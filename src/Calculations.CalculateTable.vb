@@ -312,7 +312,7 @@ Partial Public Class Calculations
 
     ' Joins the project's single tblProjectCharacteristics row (o): operational rows carry its
     ' OperationalYear as EmissionsYear and no PhaseName.
-    Private Const ProjectJoin As String = " inner join tblProjectCharacteristics as o on 1=1"
+    Private Const ProjectJoin As String = " left join tblProjectCharacteristics as o on 1=1"
     ' Mobile exhaust types run through EmfactCalcs and the annual builders: each is a
     ' clcEmissionsDetail column and, without "_EX", the tblVehicleEF EmissionType prefix.
     Private Shared ReadOnly MobileTypes() As String = {"NOx", "CO", "SO2", "PM10_EX", "PM25_EX", "CO2_NBIO", "CH4", "N2O"}
