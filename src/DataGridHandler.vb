@@ -592,6 +592,8 @@ Partial Public Class DataGridHandler
             If row Is Nothing Then
                 queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), dd)
                 queries.RunQuery(queries.GetGridFillQueryString(SubModule), dt)
+                ' Leaving the current cell first lets the new-entry row come back with the columns.
+                dg.CurrentCell = Nothing
                 dg.Columns.Clear()
                 dg.AllowUserToAddRows = SubModule.UserCanAddToTable
                 dg.AllowUserToDeleteRows = SubModule.UserCanAddToTable
@@ -696,6 +698,8 @@ Partial Public Class DataGridHandler
                         comboCell.DisplayStyleForCurrentCellOnly = True
                         comboCell.AutoComplete = True
                         objRow.Cells(col.Index) = comboCell
+                        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped.
+                        If objRow.Cells.Count > dg.Columns.Count Then objRow.Cells.RemoveAt(col.Index + 1)
                         comboCell.Value = IIf(CellValue = "" And comboCell.Tag = "UserCannotEdit", DBNull.Value, CellValue)
                     Next
                 End If
@@ -2156,6 +2160,7 @@ keepgoing:
 
                 Try
                     rowgrid.Cells.Item(dgCellIdx) = comboCell
+                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then rowgrid.Cells.RemoveAt(dgCellIdx + 1)
                 Catch ex1 As Exception
                     Logger.Log(LoggerType.Error, "Error in clsDataGridHandling.", ex1)
                 End Try
