@@ -592,6 +592,8 @@ Partial Public Class DataGridHandler
             If row Is Nothing Then
                 queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), dd)
                 queries.RunQuery(queries.GetGridFillQueryString(SubModule), dt)
+                ' Cancels an edit left on the new-row line, so the grid gives that line again.
+                dg.CancelEdit()
                 dg.Columns.Clear()
                 dg.AllowUserToAddRows = SubModule.UserCanAddToTable
                 dg.AllowUserToDeleteRows = SubModule.UserCanAddToTable
@@ -794,12 +796,13 @@ Partial Public Class DataGridHandler
                         ctl.Tag = ModuleNum
                         If Not SubModule.LoadedAtLeastOnce Then
                             AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
+                            ' Only the user's own edits count: values the code puts in do not re-enter.
                             If TypeOf ctl Is CheckBox Then
-                                AddHandler CType(ctl, CheckBox).CheckedChanged, AddressOf frmMain.Field_Change
+                                AddHandler ctl.Click, AddressOf frmMain.Field_Change
                             ElseIf TypeOf ctl Is ComboBox Then
-                                AddHandler CType(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change
+                                AddHandler CType(ctl, ComboBox).SelectionChangeCommitted, AddressOf frmMain.Field_Change
                             Else
-                                AddHandler ctl.TextChanged, AddressOf frmMain.Field_Change
+                                AddHandler ctl.Validated, AddressOf frmMain.Field_Change
                             End If
                         End If
                         CheckHighlight(Nothing, ctl)

@@ -10,6 +10,7 @@
 '   is rewritten as 'yyyy-MM-dd HH:mm:ss', except a whole value written to a column that is not datetime.
 ' - CREATE TABLE keeps the declared types as written; each nvarchar/nchar/ntext/varchar/char/text column
 '   gets " COLLATE NOCASE" appended to its definition. Every ORDER BY and GROUP BY term gets COLLATE NOCASE.
+'   NOCASE itself is replaced on the stand-in's connections so that text also compares without trailing blanks.
 ' - CREATE INDEX X ON T (...) makes the index "T__X"; INFORMATION_SCHEMA.INDEXES reports X for table T
 '   and PK_T for the primary key (indexes of UNIQUE constraints keep SQLite's names).
 ' Errors from SQLite and from the conversions above surface as SqlCeException with their message.
@@ -1360,6 +1361,16 @@ Namespace System.Data.SqlServerCe
                 If s = "false" Then Return 0L
             End If
             Return If(CDbl(Num(v)) <> 0, 1L, 0L)
+        End Function
+    End Class
+
+    ' Text compares as SQL Server compares it: case-insensitively and without trailing blanks
+    ' ('22S ' = '22s'). Replaces SQLite's NOCASE collation on the stand-in's connections.
+    <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
+    Friend Class CollateNoCase
+        Inherits SqliteFunction
+        Public Overrides Function Compare(a As String, b As String) As Integer
+            Return String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase)
         End Function
     End Class
 

@@ -6,7 +6,7 @@ Public Class StartupTests
     <Fact>
     Public Sub StartsOnTheInstalledDatabase()
         TestProgram.Run(Sub()
-                            Assert.Empty(TestProgram.Messages)
+                            Assert.Empty(TestProgram.StartupMessages)
                             Assert.True(TestProgram.MainForm.Visible)
                             Assert.Equal(ConnectionState.Open, conn.State)
                             Assert.Equal("Land Use", SubModuleOfTable("tblLandUse").SubModuleName)

@@ -11,6 +11,8 @@ Public Module TestProgram
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private uiThread As Thread
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The messages shown while the main window started.</summary>
+    Public StartupMessages As String()
     ''' <summary>The button a message box is answered with (its text), else its first button.</summary>
     Public Answer As String = "OK"
 
@@ -61,6 +63,7 @@ Public Module TestProgram
         Messages.Clear()
         MainForm.Show()
         Application.DoEvents()
+        StartupMessages = Messages.ToArray()
     End Sub
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)

@@ -1,0 +1,57 @@
+Imports System.IO
+
+Public Class HelpTests
+    ''' <summary>
+    ''' Puts on PATH a program named acroRd32.exe that writes the arguments it is given to a file,
+    ''' clicks Help On the Current Page and returns those arguments.
+    ''' </summary>
+    Private Shared Function HelpArguments() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "calEEModHelp" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim record As String = Path.Combine(folder, "args.txt")
+        File.WriteAllText(Path.Combine(folder, "acroRd32.exe"), "#!/bin/sh" & vbLf & "echo ""$@"" > " & record & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(folder, "acroRd32.exe")).WaitForExit()
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
+        Try
+            TestProgram.MainForm.HelpOnTheCurrentPageToolStripMenuItem.PerformClick()
+            For i As Integer = 1 To 50
+                If File.Exists(record) AndAlso File.ReadAllText(record) <> "" Then Return File.ReadAllText(record)
+                Threading.Thread.Sleep(100)
+            Next
+            Return ""
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub HelpOpensTheHelpDocumentAtTheCurrentPage()
+        TestProgram.Run(Sub()
+                            Project.EnterProjectCharacteristics()
+                            Assert.True(TestProgram.MainForm.ChangeToSubModule("LandUse", "", ""))
+                            Dim page As Long = StartupTests.SubModuleOfTable("tblLandUse").HelpFilePageNumber
+                            Dim args As String = HelpArguments()
+                            Assert.Contains("page=" & page & "=OpenActions", args)
+                            Assert.Contains("HelpFileCalEEMod.pdf", args)
+
+                            Assert.True(TestProgram.MainForm.ChangeToSubModule("Reporting", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Contains("page=31=OpenActions", HelpArguments())
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutAcrobatReaderTheCodeSaysSo()
+        TestProgram.Run(Sub()
+                            Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+                            Environment.SetEnvironmentVariable("PATH", "/nonexistent")
+                            TestProgram.Messages.Clear()
+                            Try
+                                TestProgram.MainForm.OpenPDFDocAtPage("ClimateZone", 1)
+                            Finally
+                                Environment.SetEnvironmentVariable("PATH", oldPath)
+                            End Try
+                            Assert.Contains(TestProgram.Messages, Function(m) m.Contains("Acrobat Reader open error"))
+                        End Sub)
+    End Sub
+End Class
