@@ -798,7 +798,7 @@ Partial Public Class DataGridHandler
                             AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
                             ' Only the user's own edits count: values the code puts in do not re-enter.
                             If TypeOf ctl Is CheckBox Then
-                                AddHandler ctl.Click, AddressOf frmMain.Field_Change
+                                AddHandler CType(ctl, CheckBox).Click, AddressOf frmMain.Field_Change
                             ElseIf TypeOf ctl Is ComboBox Then
                                 AddHandler CType(ctl, ComboBox).SelectionChangeCommitted, AddressOf frmMain.Field_Change
                             Else
