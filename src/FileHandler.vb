@@ -492,7 +492,7 @@ Public Class FileHandler
                                                 fielddefs(p).defaultvalue = "0"
                                             ElseIf fielddefs(p).fielddatatype = "N" Then
                                                 fielddefs(p).fielddatatype = "float"
-                                            ElseIf fielddefs(p).fielddatatype = "X" Then
+                                            ElseIf fielddefs(p).fielddatatype = "X" Or fielddefs(p).fielddatatype = "Z" Then
                                                 fielddefs(p).fielddatatype = "datetime"
                                             End If
                                         End If
