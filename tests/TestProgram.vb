@@ -15,6 +15,8 @@ Public Module TestProgram
     Public StartupMessages As String()
     ''' <summary>The button a message box is answered with (its text), else its first button.</summary>
     Public Answer As String = "OK"
+    ''' <summary>The file an open or save dialog is answered with.</summary>
+    Public FileToPick As String = ""
 
     Public ReadOnly Property MainForm As frmMain
         Get
@@ -67,6 +69,14 @@ Public Module TestProgram
     End Sub
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        For Each dialog As FileDialog In {CType(MainForm.OpenFileDialog, FileDialog), MainForm.SaveFileDialog}
+            Dim button As Button = GetType(FileDialog).GetField("openSaveButton", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
+            If button IsNot Nothing AndAlso button.FindForm() IsNot Nothing AndAlso button.FindForm().Visible Then
+                Dim name As ComboBox = GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
+                name.Text = FileToPick
+                button.PerformClick()
+            End If
+        Next
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name <> "MessageBoxForm" Then Continue For
             Dim text As String = ""
