@@ -592,7 +592,9 @@ Partial Public Class DataGridHandler
             If row Is Nothing Then
                 queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), dd)
                 queries.RunQuery(queries.GetGridFillQueryString(SubModule), dt)
-                ' Leaving the current cell first lets the new-entry row come back with the columns.
+                ' Cancels an edit left on the new-row line and leaves the current cell, so the
+                ' grid gives that line again with the new columns.
+                dg.CancelEdit()
                 dg.CurrentCell = Nothing
                 dg.Columns.Clear()
                 dg.AllowUserToAddRows = SubModule.UserCanAddToTable
@@ -798,10 +800,11 @@ Partial Public Class DataGridHandler
                         ctl.Tag = ModuleNum
                         If Not SubModule.LoadedAtLeastOnce Then
                             AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
+                            ' Only the user's own edits count: values the code puts in do not re-enter.
                             If TypeOf ctl Is CheckBox Then
                                 AddHandler CType(ctl, CheckBox).Click, AddressOf frmMain.Field_Change
                             ElseIf TypeOf ctl Is ComboBox Then
-                                AddHandler CType(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change
+                                AddHandler CType(ctl, ComboBox).SelectionChangeCommitted, AddressOf frmMain.Field_Change
                             Else
                                 AddHandler ctl.Validated, AddressOf frmMain.Field_Change
                             End If
