@@ -795,11 +795,11 @@ Partial Public Class DataGridHandler
                         If Not SubModule.LoadedAtLeastOnce Then
                             AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
                             If TypeOf ctl Is CheckBox Then
-                                AddHandler CType(ctl, CheckBox).CheckedChanged, AddressOf frmMain.Field_Change
+                                AddHandler CType(ctl, CheckBox).Click, AddressOf frmMain.Field_Change
                             ElseIf TypeOf ctl Is ComboBox Then
                                 AddHandler CType(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change
                             Else
-                                AddHandler ctl.TextChanged, AddressOf frmMain.Field_Change
+                                AddHandler ctl.Validated, AddressOf frmMain.Field_Change
                             End If
                         End If
                         CheckHighlight(Nothing, ctl)
