@@ -110,7 +110,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- TripsAndVMT
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (6,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (6,'PhaseName','Phase Name',2,160,'T100','T100',NULL,NULL,0,0,1,NULL,1,0),
+ (6,'PhaseName','Phase Name',2,160,'T100','T100','ConstructionPhaseName',NULL,0,0,1,NULL,1,0),
  (6,'OffRoadEquipmentCount','Off-Road Equipment Count',3,60,'I','I',NULL,'OffRoadEquipmentCountByPhase',0,0,1,NULL,1,0),
  (6,'WorkerTripNumber','Worker Trip Number',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (6,'VendorTripNumber','Vendor Trip Number',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
@@ -124,7 +124,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- OnRoadDust
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (7,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (7,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
+ (7,'PhaseName','Phase Name',2,160,'T100','T100','ConstructionPhaseName',NULL,0,0,1,NULL,1,0),
  (7,'WorkerPercentPave','Worker Percent Pave',3,90,'N','D2',NULL,'Constant=100',0,0,1,NULL,1,0),
  (7,'VendorPercentPave','Vendor Percent Pave',4,90,'N','D2',NULL,'Constant=100',0,0,1,NULL,1,0),
  (7,'HaulingPercentPave','Hauling Percent Pave',5,90,'N','D2',NULL,'Constant=100',0,0,1,NULL,1,0),
@@ -136,14 +136,14 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- Demolition
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (8,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (8,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
+ (8,'PhaseName','Phase Name',2,160,'T100','T100','DemolitionPhaseName',NULL,0,0,1,NULL,1,0),
  (8,'DemolitionSizeMetric','Size Metric',3,180,'T100','T100','DemolitionSizeMetric','DefaultDemolitionSizeMetric',0,0,1,NULL,1,0),
  (8,'DemolitionUnitAmount','Amount',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (8,'DemolitionTons','Tons',5,0,'N','D2',NULL,NULL,0,0,1,NULL,0,0);
 -- Grading
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (9,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (9,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
+ (9,'PhaseName','Phase Name',2,160,'T100','T100','GradingPhaseName',NULL,0,0,1,NULL,1,0),
  (9,'GradingSizeMetric','Size Metric',3,120,'T50','T50','GradingSizeMetric','DefaultGradingSizeMetric',0,0,1,NULL,1,0),
  (9,'MaterialImported','Material Imported',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (9,'MaterialExported','Material Exported',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
@@ -152,7 +152,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- ArchitecturalCoating
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (10,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (10,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
+ (10,'PhaseName','Phase Name',2,160,'T100','T100','CoatingPhaseName',NULL,0,0,1,NULL,1,0),
  (10,'ArchitecturalCoatingStartDate','Start Date',3,0,'X','X',NULL,NULL,0,0,1,NULL,0,0),
  (10,'ArchitecturalCoatingEndDate','End Date',4,0,'X','X',NULL,NULL,0,0,1,NULL,0,0),
  (10,'ConstArea_Residential_Interior','Area Residential Interior',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
@@ -168,7 +168,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- VehicleTrips
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (12,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (12,'VehicleTripsLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'VehicleTripsLandUseSubType',0,0,1,NULL,1,0),
+ (12,'VehicleTripsLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','VehicleTripsLandUseSubType',0,0,1,NULL,1,0),
  (12,'WD_TR','Weekday Trip Rate',3,90,'N','D2',NULL,'TripRateWD_TR',0,0,1,NULL,1,0),
  (12,'ST_TR','Saturday Trip Rate',4,90,'N','D2',NULL,'TripRateST_TR',0,0,1,NULL,1,0),
  (12,'SU_TR','Sunday Trip Rate',5,90,'N','D2',NULL,'TripRateSU_TR',0,0,1,NULL,1,0),
@@ -218,7 +218,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- Woodstoves
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (15,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (15,'WoodstovesLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'WoodstovesLandUseSubType',0,0,1,NULL,1,0),
+ (15,'WoodstovesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType','WoodstovesLandUseSubType',0,0,1,NULL,1,0),
  (15,'NumberWoodstoves','Number of Woodstoves',3,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (15,'NumberNoncatalytic','Number Noncatalytic',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (15,'NumberCatalytic','Number Catalytic',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
@@ -228,7 +228,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- Fireplaces
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (16,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (16,'FireplacesLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'FireplacesLandUseSubType',0,0,1,NULL,1,0),
+ (16,'FireplacesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType','FireplacesLandUseSubType',0,0,1,NULL,1,0),
  (16,'NumberWood','Number Wood',3,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (16,'NumberGas','Number Gas',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
  (16,'NumberPropane','Number Propane',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
@@ -262,7 +262,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- EnergyUse
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (20,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (20,'EnergyUseLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'EnergyUseLandUseSubType',0,0,1,NULL,1,0),
+ (20,'EnergyUseLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','EnergyUseLandUseSubType',0,0,1,NULL,1,0),
  (20,'T24E','Title 24 Electricity',3,90,'N','D2',NULL,'EnergyUseT24E',0,0,1,NULL,1,0),
  (20,'NT24E','Non-Title 24 Electricity',4,90,'N','D2',NULL,'EnergyUseNT24E',0,0,1,NULL,1,0),
  (20,'LightingElect','Lighting Electricity',5,90,'N','D2',NULL,'EnergyUseLightingElect',0,0,1,NULL,1,0),
@@ -271,7 +271,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- Water
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (21,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (21,'WaterLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'WaterLandUseSubType',0,0,1,NULL,1,0),
+ (21,'WaterLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','WaterLandUseSubType',0,0,1,NULL,1,0),
  (21,'IndoorWaterUseRate','Indoor Water Use Rate',3,90,'N','D2',NULL,'WaterIndoorWaterUseRate',0,0,1,NULL,1,0),
  (21,'OutdoorWaterUseRate','Outdoor Water Use Rate',4,90,'N','D2',NULL,'WaterOutdoorWaterUseRate',0,0,1,NULL,1,0),
  (21,'ElectricityIntensityFactorToSupply','Electricity to Supply',5,90,'N','D2',NULL,'Constant=9727',0,0,1,NULL,1,0),
@@ -286,7 +286,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- SolidWaste
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (22,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (22,'SolidWasteLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'SolidWasteLandUseSubType',0,0,1,NULL,1,0),
+ (22,'SolidWasteLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','SolidWasteLandUseSubType',0,0,1,NULL,1,0),
  (22,'SolidWasteGenerationRate','Solid Waste Generation Rate',3,90,'N','D2',NULL,'SolidWasteGenerationRate',0,0,1,NULL,1,0),
  (22,'LandFillNoGasCapture','Landfill No Gas Capture',4,90,'N','D2',NULL,'Constant=6',0,0,1,NULL,1,0),
  (22,'LandFillCaptureGasFlare','Landfill Gas Flare',5,90,'N','D2',NULL,'Constant=94',0,0,1,NULL,1,0),
@@ -308,9 +308,9 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- ConstEquipMitigation
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (25,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (25,'ConstMitigationEquipmentType','Equipment Type',2,200,'T100','T100',NULL,NULL,0,0,1,NULL,1,0),
+ (25,'ConstMitigationEquipmentType','Equipment Type',2,200,'T100','T100','ProjectOffRoadEquipmentType',NULL,0,0,1,NULL,1,0),
  (25,'FuelType','Fuel Type',3,120,'T30','T30','FuelType',NULL,0,0,1,NULL,1,0),
- (25,'TotalNumberOfEquipmentMitigated','Total Number of Equipment',4,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
+ (25,'TotalNumberOfEquipmentMitigated','Total Number of Equipment',4,60,'I','I',NULL,'TotalNumberOfEquipment',0,0,1,NULL,1,0),
  (25,'NumberOfEquipmentMitigated','Number of Equipment Mitigated',5,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
  (25,'Tier','Tier',6,120,'T30','T30','Tier',NULL,0,0,1,NULL,1,0),
  (25,'DPF','DPF',7,120,'T30','T30','DPF',NULL,0,0,1,NULL,1,0),
@@ -369,7 +369,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (29,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
  (29,'ApplianceType','Appliance Type',2,120,'T30','T30','ApplianceType',NULL,0,0,1,NULL,1,0),
- (29,'ApplianceLandUseSubType','Land Use Subtype',3,120,'T30','T30','ApplianceLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (29,'ApplianceLandUseSubType','Land Use Subtype',3,120,'T30','T30','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
  (29,'PercentImprovement','Percent Improvement',4,90,'N','D2',NULL,'AppliancePercentImprovement',0,0,1,NULL,1,0);
 -- WaterMitigation
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
@@ -493,7 +493,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- FleetMix
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (35,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (35,'FleetMixLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'FleetMixLandUseSubType',0,0,1,NULL,1,0),
+ (35,'FleetMixLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','FleetMixLandUseSubType',0,0,1,NULL,1,0),
  (35,'FleetMixYear','Year',3,0,'I','I',NULL,'OperationalYearOfProject',0,0,1,NULL,0,0),
  (35,'FleetMixSeason','Season',4,0,'T1','T1',NULL,'Constant=''A''',0,0,1,NULL,0,0),
  (35,'FleetMixEmissionType','Emission Type',5,0,'T100','T100',NULL,'Constant=''FleetMix''',0,0,1,NULL,0,0),
