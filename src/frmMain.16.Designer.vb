@@ -127,7 +127,7 @@ Partial Class frmMain
         Me.lblWaitMessage.Size = New System.Drawing.Size(531, 17)
         Me.lblWaitMessage.TabIndex = 46
         Me.lblWaitMessage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveFileDialog.CheckFileExists = True
+        Me.SaveFileDialog.CheckFileExists = False
         Me.SaveFileDialog.ShowHelp = True
         Me.NewToolStripMenuItem.Image = CType(resources.GetObject("NewToolStripMenuItem.Image"), System.Drawing.Image)
         Me.NewToolStripMenuItem.ImageTransparentColor = System.Drawing.Color.Black
