@@ -5,7 +5,7 @@ Public Class HelpTests
     ''' Puts on PATH a program named acroRd32.exe that writes the arguments it is given to a file,
     ''' clicks Help On the Current Page and returns those arguments.
     ''' </summary>
-    Private Shared Function HelpArguments() As String
+    Private Shared Function HelpArguments(Optional lookup As Button = Nothing) As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "calEEModHelp" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Dim record As String = Path.Combine(folder, "args.txt")
@@ -14,7 +14,7 @@ Public Class HelpTests
         Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", folder & ":" & oldPath)
         Try
-            TestProgram.MainForm.HelpOnTheCurrentPageToolStripMenuItem.PerformClick()
+            If lookup IsNot Nothing Then lookup.PerformClick() Else TestProgram.MainForm.HelpOnTheCurrentPageToolStripMenuItem.PerformClick()
             For i As Integer = 1 To 50
                 If File.Exists(record) AndAlso File.ReadAllText(record) <> "" Then Return File.ReadAllText(record)
                 Threading.Thread.Sleep(100)
@@ -37,6 +37,10 @@ Public Class HelpTests
 
                             Assert.True(TestProgram.MainForm.ChangeToSubModule("Reporting", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.Contains("page=31=OpenActions", HelpArguments())
+                            Assert.True(TestProgram.MainForm.ChangeToSubModule("ProjectCharacteristics", "", ""))
+                            Dim climate As String = HelpArguments(lookup:=TestProgram.MainForm.ButtonClimateZoneLookup)
+                            Assert.Contains("page=1=OpenActions", climate)
+                            Assert.Contains("ClimateZone.pdf", climate)
                         End Sub)
     End Sub
 
