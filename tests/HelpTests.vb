@@ -3,7 +3,7 @@ Imports System.IO
 Public Class HelpTests
     ''' <summary>
     ''' Puts on PATH a program named acroRd32.exe that writes the arguments it is given to a file,
-    ''' clicks Help On the Current Page and returns those arguments.
+    ''' clicks Help On the Current Page (or the given lookup button) and returns those arguments.
     ''' </summary>
     Private Shared Function HelpArguments(Optional lookup As Button = Nothing) As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), "calEEModHelp" & Guid.NewGuid().ToString("N"))
