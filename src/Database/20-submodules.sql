@@ -51,28 +51,28 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (1,'PrecipitationFrequency','Precipitation Frequency',6,90,'N','D2',NULL,'LocationPrecipitationFrequency',0,0,1,NULL,1,0),
  (1,'ClimateZone','Climate Zone',7,60,'I','I','ClimateZone',NULL,0,0,1,NULL,1,0),
  (1,'UrbanizationLevel','Urbanization Level',8,120,'T50','T50','UrbanizationLevel','LocationUrbanizationLevel',0,0,1,NULL,1,0),
- (1,'OperationalYear','Operational Year',9,60,'I','I','OperationalYear','OperationalYearDefault',0,0,1,NULL,1,0),
+ (1,'OperationalYear','Operational Year',9,90,'N','D0','OperationalYear','OperationalYearDefault',0,0,1,NULL,1,0),
  (1,'ConstructionPhaseStartDate','Construction Phase Start Date',10,90,'Z','X',NULL,NULL,0,0,1,NULL,1,0),
  (1,'UtilityCompany','Utility Company',11,120,'T100','T100','UtilityCompany',NULL,0,0,1,NULL,1,0),
  (1,'CO2IntensityFactor','CO2 Intensity Factor',12,90,'N','D2',NULL,'UtilityCO2IntensityFactor',0,0,1,NULL,1,0),
  (1,'CH4IntensityFactor','CH4 Intensity Factor',13,90,'N','D2',NULL,'UtilityCH4IntensityFactor',0,0,1,NULL,1,0),
  (1,'N2OIntensityFactor','N2 O Intensity Factor',14,90,'N','D2',NULL,'UtilityN2OIntensityFactor',0,0,1,NULL,1,0),
- (1,'TotalPopulation','Total Population',15,90,'N','D2',NULL,'LandUseTotalPopulation',0,0,1,NULL,1,0),
- (1,'TotalLotAcreage','Total Lot Acreage',16,90,'N','D2',NULL,'LandUseTotalLotAcreage',0,0,1,NULL,1,0),
- (1,'TotalEmployment','Total Employment',17,90,'N','D2',NULL,'LandUseTotalEmployment',0,0,1,NULL,1,0),
+ (1,'TotalPopulation','Total Population',15,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
+ (1,'TotalLotAcreage','Total Lot Acreage',16,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
+ (1,'TotalEmployment','Total Employment',17,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
  (1,'WorkerTripFactor','Worker Trip Factor',18,90,'N','D2',NULL,'Constant=1.25',0,0,1,NULL,1,0),
  (1,'UsingHistoricalEnergyUseData','Using Historical Energy Use Data',19,60,'B','B',NULL,NULL,0,0,1,NULL,1,0);
 -- Pollutants
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (2,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (2,'PollutantName','Short Name',2,0,'T20','T20',NULL,NULL,0,0,1,NULL,0,0),
+ (2,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (2,'PollutantName','Short Name',2,0,'T20','T20',NULL,NULL,0,0,0,NULL,0,0),
  (2,'PollutantFullName','Pollutant',3,200,'T100','T100',NULL,NULL,0,0,1,NULL,1,0),
  (2,'PollutantType','Type',4,120,'T20','T20',NULL,NULL,0,0,1,NULL,1,0),
  (2,'PollutantSelection','Selected',5,60,'B','B',NULL,NULL,0,0,1,NULL,1,0),
- (2,'DisplayOrder','Display Order',6,0,'I','I',NULL,NULL,0,0,1,NULL,0,0);
+ (2,'DisplayOrder','Display Order',6,0,'I','I',NULL,NULL,0,0,0,NULL,0,0);
 -- LandUse
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (3,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (3,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (3,'LandUseType','Land Use Type',2,120,'T50','T50','LandUseType',NULL,0,0,1,NULL,1,0),
  (3,'LandUseSubType','Land Use Subtype',3,200,'T100','T100','LandUseSubType',NULL,0,0,1,NULL,1,0),
  (3,'LandUseUnitAmount','Unit Amount',4,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
@@ -80,50 +80,50 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (3,'LotAcreage','Lot Acreage',6,90,'N','D2',NULL,'LandUseLotAcreage',0,0,1,NULL,1,0),
  (3,'LandUseSquareFeet','Floor Surface Area',7,90,'N','D2',NULL,'LandUseSquareFeet',0,0,1,NULL,1,0),
  (3,'Population','Population',8,60,'I','I',NULL,'LandUsePopulation',0,0,1,NULL,1,0),
- (3,'Employment','Employment',9,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (3,'BuildingSpaceSquareFeet','Building Space',10,0,'N','D2',NULL,'LandUseSquareFeet',0,0,1,NULL,0,0),
- (3,'GreenSpaceSquareFeet','Green Space',11,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (3,'RecSwimmingAreaSquareFeet','Recreational Swimming Area',12,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (3,'GreenSpaceAllowEdit','Green Space Allowed',13,0,'B','B',NULL,'LandUseGreenSpaceAllowEdit',0,0,1,NULL,0,0),
- (3,'RecSwimmingAreaAllowEdit','Swimming Area Allowed',14,0,'B','B',NULL,'LandUseRecSwimmingAreaAllowEdit',0,0,1,NULL,0,0);
+ (3,'Employment','Employment',9,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
+ (3,'BuildingSpaceSquareFeet','Building Space',10,0,'N','D2',NULL,'LandUseSquareFeet',0,0,0,NULL,0,0),
+ (3,'GreenSpaceSquareFeet','Green Space',11,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (3,'RecSwimmingAreaSquareFeet','Recreational Swimming Area',12,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (3,'GreenSpaceAllowEdit','Green Space Allowed',13,0,'B','B',NULL,'LandUseGreenSpaceAllowEdit',0,0,0,NULL,0,0),
+ (3,'RecSwimmingAreaAllowEdit','Swimming Area Allowed',14,0,'B','B',NULL,'LandUseRecSwimmingAreaAllowEdit',0,0,0,NULL,0,0);
 -- ConstructionPhase
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (4,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (4,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (4,'PhaseNumber','Phase Number',2,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
  (4,'PhaseName','Phase Name',3,160,'T100','T100',NULL,NULL,0,0,1,NULL,1,0),
  (4,'PhaseType','Phase Type',4,140,'T50','T50','PhaseType',NULL,0,0,1,NULL,1,0),
- (4,'PhaseStartDate','Start Date',5,90,'X','X',NULL,'PhaseStartDate',0,0,1,NULL,1,0),
+ (4,'PhaseStartDate','Start Date',5,90,'X','X',NULL,'Constant=null',0,0,1,NULL,1,0),
  (4,'PhaseEndDate','End Date',6,90,'X','X',NULL,'PhaseEndDate',0,0,1,NULL,1,0),
- (4,'NumDaysWeek','Num Days Week',7,60,'I','I','NumDaysWeek','DefaultNumDaysWeek',0,0,1,NULL,1,0),
+ (4,'NumDaysWeek','Num Days Week',7,60,'I','I','NumDaysWeek','PhaseNumDaysWeek',0,0,1,NULL,1,0),
  (4,'NumDays','Num Days',8,90,'N','D2',NULL,'PhaseNumDays',0,0,1,NULL,1,0),
- (4,'DCY','DCY',9,0,'N','D2',NULL,NULL,0,0,1,NULL,0,0),
+ (4,'DCY','DCY',9,0,'N','D2',NULL,NULL,0,0,0,NULL,0,0),
  (4,'PhaseDescription','Phase Description',10,200,'T200','T200',NULL,NULL,0,0,1,NULL,1,0);
 -- OffRoadEquipment
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (5,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (5,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
+ (5,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (5,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,0,NULL,0,0),
  (5,'OffRoadEquipmentType','Off-Road Equipment Type',3,200,'T100','T100','OffRoadEquipmentType',NULL,1,0,1,NULL,1,0),
- (5,'OffRoadEquipmentUnitAmount','Amount',4,60,'I','I',NULL,'EquipListUnitAmount',0,0,1,NULL,1,0),
- (5,'UsageHours','Usage Hours',5,90,'N','D2',NULL,'EquipListUsageHours',0,0,1,NULL,1,0),
+ (5,'OffRoadEquipmentUnitAmount','Amount',4,60,'I','I',NULL,'Constant=1',0,0,1,NULL,1,0),
+ (5,'UsageHours','Usage Hours',5,90,'N','D2',NULL,'Constant=8',0,0,1,NULL,1,0),
  (5,'HorsePower','Horse Power',6,60,'I','I',NULL,'OffRoadEquipmentHorsePower',0,0,1,NULL,1,0),
  (5,'LoadFactor','Load Factor',7,90,'N','D2',NULL,'OffRoadEquipmentLoadFactor',0,0,1,NULL,1,0);
 -- TripsAndVMT
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (6,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (6,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (6,'PhaseName','Phase Name',2,160,'T100','T100','ConstructionPhaseName',NULL,0,0,1,NULL,1,0),
- (6,'OffRoadEquipmentCount','Off-Road Equipment Count',3,60,'I','I',NULL,'OffRoadEquipmentCountByPhase',0,0,1,NULL,1,0),
- (6,'WorkerTripNumber','Worker Trip Number',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (6,'VendorTripNumber','Vendor Trip Number',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (6,'HaulingTripNumber','Hauling Trip Number',6,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
+ (6,'OffRoadEquipmentCount','Off-Road Equipment Count',3,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
+ (6,'WorkerTripNumber','Worker Trip Number',4,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (6,'VendorTripNumber','Vendor Trip Number',5,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (6,'HaulingTripNumber','Hauling Trip Number',6,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
  (6,'WorkerTripLength','Worker Trip Length',7,90,'N','D2',NULL,'Constant=10.8',0,0,1,NULL,1,0),
  (6,'VendorTripLength','Vendor Trip Length',8,90,'N','D2',NULL,'Constant=7.3',0,0,1,NULL,1,0),
  (6,'HaulingTripLength','Hauling Trip Length',9,90,'N','D2',NULL,'Constant=20',0,0,1,NULL,1,0),
- (6,'WorkerVehicleClass','Worker Vehicle Class',10,120,'T50','T50','VehicleClass','DefaultWorkerVehicleClass',0,0,1,NULL,1,0),
- (6,'VendorVehicleClass','Vendor Vehicle Class',11,120,'T50','T50','VehicleClass','DefaultVendorVehicleClass',0,0,1,NULL,1,0),
- (6,'HaulingVehicleClass','Hauling Vehicle Class',12,120,'T50','T50','VehicleClass','DefaultHaulingVehicleClass',0,0,1,NULL,1,0);
+ (6,'WorkerVehicleClass','Worker Vehicle Class',10,120,'T50','T50','VehicleClass',NULL,0,0,1,NULL,1,0),
+ (6,'VendorVehicleClass','Vendor Vehicle Class',11,120,'T50','T50','VehicleClass',NULL,0,0,1,NULL,1,0),
+ (6,'HaulingVehicleClass','Hauling Vehicle Class',12,120,'T50','T50','VehicleClass',NULL,0,0,1,NULL,1,0);
 -- OnRoadDust
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (7,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (7,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (7,'PhaseName','Phase Name',2,160,'T100','T100','ConstructionPhaseName',NULL,0,0,1,NULL,1,0),
  (7,'WorkerPercentPave','Worker Percent Pave',3,90,'N','D2',NULL,'Constant=100',0,0,1,NULL,1,0),
  (7,'VendorPercentPave','Vendor Percent Pave',4,90,'N','D2',NULL,'Constant=100',0,0,1,NULL,1,0),
@@ -135,40 +135,40 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (7,'MeanVehicleSpeed','Mean Vehicle Speed',10,90,'N','D2',NULL,'Constant=40',0,0,1,NULL,1,0);
 -- Demolition
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (8,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (8,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (8,'PhaseName','Phase Name',2,160,'T100','T100','DemolitionPhaseName',NULL,0,0,1,NULL,1,0),
- (8,'DemolitionSizeMetric','Size Metric',3,180,'T100','T100','DemolitionSizeMetric','DefaultDemolitionSizeMetric',0,0,1,NULL,1,0),
- (8,'DemolitionUnitAmount','Amount',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (8,'DemolitionTons','Tons',5,0,'N','D2',NULL,NULL,0,0,1,NULL,0,0);
+ (8,'DemolitionSizeMetric','Size Metric',3,180,'T100','T100','DemolitionSizeMetric',NULL,0,0,1,NULL,1,0),
+ (8,'DemolitionUnitAmount','Amount',4,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (8,'DemolitionTons','Tons',5,0,'N','D2',NULL,NULL,0,0,0,NULL,0,0);
 -- Grading
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (9,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (9,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (9,'PhaseName','Phase Name',2,160,'T100','T100','GradingPhaseName',NULL,0,0,1,NULL,1,0),
- (9,'GradingSizeMetric','Size Metric',3,120,'T50','T50','GradingSizeMetric','DefaultGradingSizeMetric',0,0,1,NULL,1,0),
- (9,'MaterialImported','Material Imported',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (9,'MaterialExported','Material Exported',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (9,'ImportExportPhased','Import Export Phased',6,60,'B','B',NULL,'Constant=0',0,0,1,NULL,1,0),
- (9,'AcresOfGrading','Acres of Grading',7,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0);
+ (9,'GradingSizeMetric','Size Metric',3,120,'T50','T50','GradingSizeMetric',NULL,0,0,1,NULL,1,0),
+ (9,'MaterialImported','Material Imported',4,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (9,'MaterialExported','Material Exported',5,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (9,'ImportExportPhased','Import Export Phased',6,60,'B','B',NULL,NULL,0,0,1,NULL,1,0),
+ (9,'AcresOfGrading','Acres of Grading',7,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0);
 -- ArchitecturalCoating
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (10,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (10,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (10,'PhaseName','Phase Name',2,160,'T100','T100','CoatingPhaseName',NULL,0,0,1,NULL,1,0),
- (10,'ArchitecturalCoatingStartDate','Start Date',3,0,'X','X',NULL,NULL,0,0,1,NULL,0,0),
- (10,'ArchitecturalCoatingEndDate','End Date',4,0,'X','X',NULL,NULL,0,0,1,NULL,0,0),
- (10,'ConstArea_Residential_Interior','Area Residential Interior',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (10,'ConstArea_Residential_Exterior','Area Residential Exterior',6,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (10,'ConstArea_Nonresidential_Interior','Area Nonresidential Interior',7,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (10,'ConstArea_Nonresidential_Exterior','Area Nonresidential Exterior',8,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (10,'ConstArea_Parking','Area Parking',9,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0);
+ (10,'ArchitecturalCoatingStartDate','Start Date',3,0,'X','X',NULL,NULL,0,0,0,NULL,0,0),
+ (10,'ArchitecturalCoatingEndDate','End Date',4,0,'X','X',NULL,NULL,0,0,0,NULL,0,0),
+ (10,'ConstArea_Residential_Interior','Area Residential Interior',5,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (10,'ConstArea_Residential_Exterior','Area Residential Exterior',6,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (10,'ConstArea_Nonresidential_Interior','Area Nonresidential Interior',7,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (10,'ConstArea_Nonresidential_Exterior','Area Nonresidential Exterior',8,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (10,'ConstArea_Parking','Area Parking',9,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0);
 -- Paving
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (11,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (11,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,1,NULL,0,0),
- (11,'PavingAcres','Paving Acres',3,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0);
+ (11,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (11,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,0,NULL,0,0),
+ (11,'PavingAcres','Paving Acres',3,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0);
 -- VehicleTrips
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (12,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (12,'VehicleTripsLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','VehicleTripsLandUseSubType',0,0,1,NULL,1,0),
+ (12,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (12,'VehicleTripsLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
  (12,'WD_TR','Weekday Trip Rate',3,90,'N','D2',NULL,'TripRateWD_TR',0,0,1,NULL,1,0),
  (12,'ST_TR','Saturday Trip Rate',4,90,'N','D2',NULL,'TripRateST_TR',0,0,1,NULL,1,0),
  (12,'SU_TR','Sunday Trip Rate',5,90,'N','D2',NULL,'TripRateSU_TR',0,0,1,NULL,1,0),
@@ -189,10 +189,10 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (12,'PB_TP','Pass-by Trip Percent',20,90,'N','D2',NULL,'TripRatePB_TP',0,0,1,NULL,1,0);
 -- VehicleEF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (13,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (13,'Season','Season',2,0,'T1','T1',NULL,NULL,0,0,1,NULL,0,0),
+ (13,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (13,'Season','Season',2,0,'T1','T1',NULL,NULL,0,0,0,NULL,0,0),
  (13,'EmissionType','Emission Type',3,140,'T100','T100',NULL,NULL,0,0,1,NULL,1,0),
- (13,'DisplayOrder','Display Order',4,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (13,'DisplayOrder','Display Order',4,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (13,'LDA','LDA',5,70,'N','S4',NULL,NULL,0,0,1,NULL,1,0),
  (13,'LDT1','LDT1',6,70,'N','S4',NULL,NULL,0,0,1,NULL,1,0),
  (13,'LDT2','LDT2',7,70,'N','S4',NULL,NULL,0,0,1,NULL,1,0),
@@ -217,22 +217,22 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (14,'RoadSiltLoading','Road Silt Loading',7,90,'N','D2',NULL,'Constant=0.1',0,0,1,NULL,1,0);
 -- Woodstoves
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (15,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (15,'WoodstovesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType','WoodstovesLandUseSubType',0,0,1,NULL,1,0),
- (15,'NumberWoodstoves','Number of Woodstoves',3,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (15,'NumberNoncatalytic','Number Noncatalytic',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (15,'NumberCatalytic','Number Catalytic',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (15,'NumberPellet','Number Pellet',6,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
+ (15,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (15,'WoodstovesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (15,'NumberWoodstoves','Number of Woodstoves',3,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (15,'NumberNoncatalytic','Number Noncatalytic',4,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (15,'NumberCatalytic','Number Catalytic',5,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (15,'NumberPellet','Number Pellet',6,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
  (15,'WoodstoveDayYear','Days per Year',7,90,'N','D2',NULL,'Constant=82',0,0,1,NULL,1,0),
  (15,'WoodstoveWoodMass','Wood Mass per Year',8,90,'N','D2',NULL,'Constant=999.6',0,0,1,NULL,1,0);
 -- Fireplaces
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (16,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (16,'FireplacesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType','FireplacesLandUseSubType',0,0,1,NULL,1,0),
- (16,'NumberWood','Number Wood',3,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (16,'NumberGas','Number Gas',4,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (16,'NumberPropane','Number Propane',5,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (16,'NumberNoFireplace','Number No Fireplace',6,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
+ (16,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (16,'FireplacesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (16,'NumberWood','Number Wood',3,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (16,'NumberGas','Number Gas',4,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (16,'NumberPropane','Number Propane',5,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (16,'NumberNoFireplace','Number No Fireplace',6,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
  (16,'FireplaceDayYear','Days per Year',7,90,'N','D2',NULL,'Constant=82',0,0,1,NULL,1,0),
  (16,'FireplaceHourDay','Hours per Day',8,90,'N','D2',NULL,'Constant=3',0,0,1,NULL,1,0),
  (16,'FireplaceWoodMass','Wood Mass per Year',9,90,'N','D2',NULL,'Constant=1019.2',0,0,1,NULL,1,0);
@@ -243,17 +243,17 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (17,'ROG_EF_PesticidesFertilizers','ROG EF Pesticides Fertilizers',3,90,'N','D2',NULL,'Constant=5.152E-08',0,0,1,NULL,1,0);
 -- AreaCoating
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (18,'AreaCoatingYear','Area Coating Year',1,60,'I','I',NULL,'OperationalYearOfProject',0,0,1,NULL,1,0),
+ (18,'AreaCoatingYear','Area Coating Year',1,60,'I','I',NULL,'AreaCoatingYearOfProject',0,0,1,NULL,1,0),
  (18,'Area_EF_Nonresidential_Exterior','Area EF Nonresidential Exterior',2,90,'N','D2',NULL,'Constant=150',0,0,1,NULL,1,0),
  (18,'Area_EF_Nonresidential_Interior','Area EF Nonresidential Interior',3,90,'N','D2',NULL,'Constant=100',0,0,1,NULL,1,0),
  (18,'Area_EF_Parking','Area EF Parking',4,90,'N','D2',NULL,'Constant=150',0,0,1,NULL,1,0),
  (18,'Area_EF_Residential_Exterior','Area EF Residential Exterior',5,90,'N','D2',NULL,'Constant=100',0,0,1,NULL,1,0),
  (18,'Area_EF_Residential_Interior','Area EF Residential Interior',6,90,'N','D2',NULL,'Constant=50',0,0,1,NULL,1,0),
- (18,'Area_Nonresidential_Exterior','Area Nonresidential Exterior',7,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (18,'Area_Nonresidential_Interior','Area Nonresidential Interior',8,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (18,'Area_Parking','Area Parking',9,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (18,'Area_Residential_Exterior','Area Residential Exterior',10,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
- (18,'Area_Residential_Interior','Area Residential Interior',11,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0),
+ (18,'Area_Nonresidential_Exterior','Area Nonresidential Exterior',7,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (18,'Area_Nonresidential_Interior','Area Nonresidential Interior',8,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (18,'Area_Parking','Area Parking',9,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (18,'Area_Residential_Exterior','Area Residential Exterior',10,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (18,'Area_Residential_Interior','Area Residential Interior',11,90,'N','D2',NULL,'Constant=null',0,0,1,NULL,1,0),
  (18,'ReapplicationRatePercent','Reapplication Rate Percent',12,90,'N','D2',NULL,'Constant=10',0,0,1,NULL,1,0);
 -- LandscapeEquipment
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
@@ -261,8 +261,8 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (19,'NumberSummerDays','Number Summer Days',2,60,'I','I',NULL,'Constant=250',0,0,1,NULL,1,0);
 -- EnergyUse
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (20,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (20,'EnergyUseLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','EnergyUseLandUseSubType',0,0,1,NULL,1,0),
+ (20,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (20,'EnergyUseLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
  (20,'T24E','Title 24 Electricity',3,90,'N','D2',NULL,'EnergyUseT24E',0,0,1,NULL,1,0),
  (20,'NT24E','Non-Title 24 Electricity',4,90,'N','D2',NULL,'EnergyUseNT24E',0,0,1,NULL,1,0),
  (20,'LightingElect','Lighting Electricity',5,90,'N','D2',NULL,'EnergyUseLightingElect',0,0,1,NULL,1,0),
@@ -270,8 +270,8 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (20,'NT24NG','Non-Title 24 Natural Gas',7,90,'N','D2',NULL,'EnergyUseNT24NG',0,0,1,NULL,1,0);
 -- Water
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (21,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (21,'WaterLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','WaterLandUseSubType',0,0,1,NULL,1,0),
+ (21,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (21,'WaterLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
  (21,'IndoorWaterUseRate','Indoor Water Use Rate',3,90,'N','D2',NULL,'WaterIndoorWaterUseRate',0,0,1,NULL,1,0),
  (21,'OutdoorWaterUseRate','Outdoor Water Use Rate',4,90,'N','D2',NULL,'WaterOutdoorWaterUseRate',0,0,1,NULL,1,0),
  (21,'ElectricityIntensityFactorToSupply','Electricity to Supply',5,90,'N','D2',NULL,'Constant=9727',0,0,1,NULL,1,0),
@@ -285,15 +285,15 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (21,'AnaDigestCogenCombDigestGasPercent','Anaerobic Digestion Cogeneration Percent',13,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0);
 -- SolidWaste
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (22,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (22,'SolidWasteLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','SolidWasteLandUseSubType',0,0,1,NULL,1,0),
+ (22,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (22,'SolidWasteLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
  (22,'SolidWasteGenerationRate','Solid Waste Generation Rate',3,90,'N','D2',NULL,'SolidWasteGenerationRate',0,0,1,NULL,1,0),
  (22,'LandFillNoGasCapture','Landfill No Gas Capture',4,90,'N','D2',NULL,'Constant=6',0,0,1,NULL,1,0),
  (22,'LandFillCaptureGasFlare','Landfill Gas Flare',5,90,'N','D2',NULL,'Constant=94',0,0,1,NULL,1,0),
  (22,'LandFillCaptureGasEnergyRecovery','Landfill Gas Energy Recovery',6,90,'N','D2',NULL,'Constant=0',0,0,1,NULL,1,0);
 -- LandUseChange
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (23,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (23,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (23,'VegetationLandUseType','Vegetation Land Use Type',2,160,'T100','T100','VegetationLandUseType',NULL,0,0,1,NULL,1,0),
  (23,'VegetationLandUseSubType','Vegetation Land Use Subtype',3,160,'T100','T100','VegetationLandUseSubType',NULL,0,0,1,NULL,1,0),
  (23,'AcresBegin','Initial Acres',4,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
@@ -301,16 +301,16 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (23,'CO2peracre','CO2 per Acre',6,90,'N','D2',NULL,'VegetationCO2peracre',0,0,1,NULL,1,0);
 -- Sequestration
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (24,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (24,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (24,'BroadSpeciesClass','Broad Species Class',2,160,'T100','T100','BroadSpeciesClass',NULL,0,0,1,NULL,1,0),
  (24,'NumberOfNewTrees','Number of New Trees',3,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
  (24,'CO2perTree','Annual CO2 accumulation per tree',4,90,'N','D2',NULL,'SequestrationCO2perTree',0,0,1,NULL,1,0);
 -- ConstEquipMitigation
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (25,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (25,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (25,'ConstMitigationEquipmentType','Equipment Type',2,200,'T100','T100','ProjectOffRoadEquipmentType',NULL,0,0,1,NULL,1,0),
  (25,'FuelType','Fuel Type',3,120,'T30','T30','FuelType',NULL,0,0,1,NULL,1,0),
- (25,'TotalNumberOfEquipmentMitigated','Total Number of Equipment',4,60,'I','I',NULL,'TotalNumberOfEquipment',0,0,1,NULL,1,0),
+ (25,'TotalNumberOfEquipmentMitigated','Total Number of Equipment',4,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
  (25,'NumberOfEquipmentMitigated','Number of Equipment Mitigated',5,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
  (25,'Tier','Tier',6,120,'T30','T30','Tier',NULL,0,0,1,NULL,1,0),
  (25,'DPF','DPF',7,120,'T30','T30','DPF',NULL,0,0,1,NULL,1,0),
@@ -367,7 +367,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (28,'PercentOfElectricityUseGeneratedCheck','Percent Of Electricity Use Generated Check',9,60,'B','B',NULL,NULL,0,0,1,NULL,1,0);
 -- ApplianceMitigation
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (29,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (29,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (29,'ApplianceType','Appliance Type',2,120,'T30','T30','ApplianceType',NULL,0,0,1,NULL,1,0),
  (29,'ApplianceLandUseSubType','Land Use Subtype',3,120,'T30','T30','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
  (29,'PercentImprovement','Percent Improvement',4,90,'N','D2',NULL,'AppliancePercentImprovement',0,0,1,NULL,1,0);
@@ -482,7 +482,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (33,'WorkplaceParkingChargePercentReduction','Workplace Parking Charge Percent Reduction',33,90,'N','D2',NULL,'Constant=8.2',0,0,1,NULL,1,0);
 -- OperationalOffRoadEquipment
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (34,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (34,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (34,'OperOffRoadEquipmentType','Equipment Type',2,200,'T100','T100','OperOffRoadEquipmentType',NULL,1,0,1,NULL,1,0),
  (34,'OperOffRoadEquipmentNumber','Number of Equipment',3,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
  (34,'OperHoursPerDay','Hours per Day',4,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
@@ -492,11 +492,11 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (34,'OperFuelType','Fuel Type',8,120,'T30','T30','FuelType',NULL,0,0,1,NULL,1,0);
 -- FleetMix
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (35,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
- (35,'FleetMixLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType','FleetMixLandUseSubType',0,0,1,NULL,1,0),
- (35,'FleetMixYear','Year',3,0,'I','I',NULL,'OperationalYearOfProject',0,0,1,NULL,0,0),
- (35,'FleetMixSeason','Season',4,0,'T1','T1',NULL,'Constant=''A''',0,0,1,NULL,0,0),
- (35,'FleetMixEmissionType','Emission Type',5,0,'T100','T100',NULL,'Constant=''FleetMix''',0,0,1,NULL,0,0),
+ (35,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (35,'FleetMixLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (35,'FleetMixYear','Year',3,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
+ (35,'FleetMixSeason','Season',4,0,'T1','T1',NULL,'Constant=''A''',0,0,0,NULL,0,0),
+ (35,'FleetMixEmissionType','Emission Type',5,0,'T100','T100',NULL,'Constant=''FleetMix''',0,0,0,NULL,0,0),
  (35,'LDA','LDA',6,70,'N','D6',NULL,'FleetMixLDA',0,0,1,NULL,1,0),
  (35,'LDT1','LDT1',7,70,'N','D6',NULL,'FleetMixLDT1',0,0,1,NULL,1,0),
  (35,'LDT2','LDT2',8,70,'N','D6',NULL,'FleetMixLDT2',0,0,1,NULL,1,0),
@@ -512,7 +512,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (35,'MH','MH',18,70,'N','D6',NULL,'FleetMixMH',0,0,1,NULL,1,0);
 -- StationaryGeneratorsPumpsUse
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (36,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (36,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (36,'GeneratorsPumpsEquipmentType','Equipment Type',2,120,'T100','T100','GeneratorsPumpsEquipmentType',NULL,0,0,1,NULL,1,0),
  (36,'GeneratorsPumpsFuelType','Fuel Type',3,120,'T100','T100','GeneratorsPumpsFuelType',NULL,0,0,1,NULL,1,0),
  (36,'GeneratorsPumpsEquipmentDescription','Equipment Description',4,220,'T200','T200','GeneratorsPumpsEquipmentDescription',NULL,0,0,1,NULL,1,0),
@@ -523,7 +523,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (36,'Load_Factor','Load Factor',9,90,'N','D2',NULL,'Constant=0.73',0,0,1,NULL,1,0);
 -- StationaryBoilersUse
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (37,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (37,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (37,'BoilerEquipmentType','Equipment Type',2,120,'T100','T100','BoilerEquipmentType',NULL,0,0,1,NULL,1,0),
  (37,'BoilerFuelType','Fuel Type',3,120,'T100','T100','BoilerFuelType',NULL,0,0,1,NULL,1,0),
  (37,'BoilerEquipmentDescription','Equipment Description',4,220,'T200','T200','BoilerEquipmentDescription',NULL,0,0,1,NULL,1,0),
@@ -534,7 +534,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (37,'AnnualHeatInput','Annual Heat Input',9,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0);
 -- StationaryUserDefined
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (38,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (38,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (38,'UserDefinedEquipmentType','Equipment Type',2,120,'T100','T100',NULL,NULL,0,0,1,NULL,1,0),
  (38,'UserDefinedFuelTypes','Fuel Type',3,120,'T100','T100',NULL,NULL,0,0,1,NULL,1,0),
  (38,'TOG_lb_day','TOG lb/day',4,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0),
@@ -557,64 +557,64 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (38,'CH4_tpy','CH4 tons/yr',21,90,'N','D2',NULL,NULL,0,0,1,NULL,1,0);
 -- StationaryGeneratorsPumpsEF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (39,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (39,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (39,'GeneratorsPumpsEquipmentDescriptionEF','Equipment Description',2,220,'T200','T200',NULL,'GeneratorsPumpsEFDescription',0,0,1,NULL,1,0),
  (39,'TOG_EF','TOG EF',3,90,'N','S4',NULL,'GeneratorsPumpsEFTOG_EF',0,0,1,NULL,1,0),
  (39,'TOG_EF_UOM','TOG Units',4,120,'T100','T100',NULL,'GeneratorsPumpsEFTOG_EF_UOM',0,0,1,NULL,1,0),
- (39,'TOG_EF_Conversion','TOG Conversion',5,0,'N','D2',NULL,'GeneratorsPumpsEFTOG_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'TOG_EF_Conversion','TOG Conversion',5,0,'N','D2',NULL,'GeneratorsPumpsEFTOG_EF_Conversion',0,0,0,NULL,0,0),
  (39,'ROG_EF','ROG EF',6,90,'N','S4',NULL,'GeneratorsPumpsEFROG_EF',0,0,1,NULL,1,0),
  (39,'ROG_EF_UOM','ROG Units',7,120,'T100','T100',NULL,'GeneratorsPumpsEFROG_EF_UOM',0,0,1,NULL,1,0),
- (39,'ROG_EF_Conversion','ROG Conversion',8,0,'N','D2',NULL,'GeneratorsPumpsEFROG_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'ROG_EF_Conversion','ROG Conversion',8,0,'N','D2',NULL,'GeneratorsPumpsEFROG_EF_Conversion',0,0,0,NULL,0,0),
  (39,'CO_EF','CO EF',9,90,'N','S4',NULL,'GeneratorsPumpsEFCO_EF',0,0,1,NULL,1,0),
  (39,'CO_EF_UOM','CO Units',10,120,'T100','T100',NULL,'GeneratorsPumpsEFCO_EF_UOM',0,0,1,NULL,1,0),
- (39,'CO_EF_Conversion','CO Conversion',11,0,'N','D2',NULL,'GeneratorsPumpsEFCO_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'CO_EF_Conversion','CO Conversion',11,0,'N','D2',NULL,'GeneratorsPumpsEFCO_EF_Conversion',0,0,0,NULL,0,0),
  (39,'NOX_EF','NOX EF',12,90,'N','S4',NULL,'GeneratorsPumpsEFNOX_EF',0,0,1,NULL,1,0),
  (39,'NOX_EF_UOM','NOX Units',13,120,'T100','T100',NULL,'GeneratorsPumpsEFNOX_EF_UOM',0,0,1,NULL,1,0),
- (39,'NOX_EF_Conversion','NOX Conversion',14,0,'N','D2',NULL,'GeneratorsPumpsEFNOX_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'NOX_EF_Conversion','NOX Conversion',14,0,'N','D2',NULL,'GeneratorsPumpsEFNOX_EF_Conversion',0,0,0,NULL,0,0),
  (39,'SO2_EF','SO2 EF',15,90,'N','S4',NULL,'GeneratorsPumpsEFSO2_EF',0,0,1,NULL,1,0),
  (39,'SO2_EF_UOM','SO2 Units',16,120,'T100','T100',NULL,'GeneratorsPumpsEFSO2_EF_UOM',0,0,1,NULL,1,0),
- (39,'SO2_EF_Conversion','SO2 Conversion',17,0,'N','D2',NULL,'GeneratorsPumpsEFSO2_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'SO2_EF_Conversion','SO2 Conversion',17,0,'N','D2',NULL,'GeneratorsPumpsEFSO2_EF_Conversion',0,0,0,NULL,0,0),
  (39,'PM10_EF','PM10 EF',18,90,'N','S4',NULL,'GeneratorsPumpsEFPM10_EF',0,0,1,NULL,1,0),
  (39,'PM10_EF_UOM','PM10 Units',19,120,'T100','T100',NULL,'GeneratorsPumpsEFPM10_EF_UOM',0,0,1,NULL,1,0),
- (39,'PM10_EF_Conversion','PM10 Conversion',20,0,'N','D2',NULL,'GeneratorsPumpsEFPM10_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'PM10_EF_Conversion','PM10 Conversion',20,0,'N','D2',NULL,'GeneratorsPumpsEFPM10_EF_Conversion',0,0,0,NULL,0,0),
  (39,'PM2_5_EF','PM2_5 EF',21,90,'N','S4',NULL,'GeneratorsPumpsEFPM2_5_EF',0,0,1,NULL,1,0),
  (39,'PM2_5_EF_UOM','PM2_5 Units',22,120,'T100','T100',NULL,'GeneratorsPumpsEFPM2_5_EF_UOM',0,0,1,NULL,1,0),
- (39,'PM2_5_EF_Conversion','PM2_5 Conversion',23,0,'N','D2',NULL,'GeneratorsPumpsEFPM2_5_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'PM2_5_EF_Conversion','PM2_5 Conversion',23,0,'N','D2',NULL,'GeneratorsPumpsEFPM2_5_EF_Conversion',0,0,0,NULL,0,0),
  (39,'CO2_EF','CO2 EF',24,90,'N','S4',NULL,'GeneratorsPumpsEFCO2_EF',0,0,1,NULL,1,0),
  (39,'CO2_EF_UOM','CO2 Units',25,120,'T100','T100',NULL,'GeneratorsPumpsEFCO2_EF_UOM',0,0,1,NULL,1,0),
- (39,'CO2_EF_Conversion','CO2 Conversion',26,0,'N','D2',NULL,'GeneratorsPumpsEFCO2_EF_Conversion',0,0,1,NULL,0,0),
+ (39,'CO2_EF_Conversion','CO2 Conversion',26,0,'N','D2',NULL,'GeneratorsPumpsEFCO2_EF_Conversion',0,0,0,NULL,0,0),
  (39,'CH4_EF','CH4 EF',27,90,'N','S4',NULL,'GeneratorsPumpsEFCH4_EF',0,0,1,NULL,1,0),
  (39,'CH4_EF_UOM','CH4 Units',28,120,'T100','T100',NULL,'GeneratorsPumpsEFCH4_EF_UOM',0,0,1,NULL,1,0),
- (39,'CH4_EF_Conversion','CH4 Conversion',29,0,'N','D2',NULL,'GeneratorsPumpsEFCH4_EF_Conversion',0,0,1,NULL,0,0);
+ (39,'CH4_EF_Conversion','CH4 Conversion',29,0,'N','D2',NULL,'GeneratorsPumpsEFCH4_EF_Conversion',0,0,0,NULL,0,0);
 -- StationaryBoilersEF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
- (40,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,1,NULL,0,0),
+ (40,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (40,'BoilerEquipmentDescriptionEF','Equipment Description',2,220,'T200','T200',NULL,'BoilersEFDescription',0,0,1,NULL,1,0),
  (40,'TOG_EF','TOG EF',3,90,'N','S4',NULL,'BoilersEFTOG_EF',0,0,1,NULL,1,0),
  (40,'TOG_EF_UOM','TOG Units',4,120,'T100','T100',NULL,'BoilersEFTOG_EF_UOM',0,0,1,NULL,1,0),
- (40,'TOG_EF_Conversion','TOG Conversion',5,0,'N','D2',NULL,'BoilersEFTOG_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'TOG_EF_Conversion','TOG Conversion',5,0,'N','D2',NULL,'BoilersEFTOG_EF_Conversion',0,0,0,NULL,0,0),
  (40,'ROG_EF','ROG EF',6,90,'N','S4',NULL,'BoilersEFROG_EF',0,0,1,NULL,1,0),
  (40,'ROG_EF_UOM','ROG Units',7,120,'T100','T100',NULL,'BoilersEFROG_EF_UOM',0,0,1,NULL,1,0),
- (40,'ROG_EF_Conversion','ROG Conversion',8,0,'N','D2',NULL,'BoilersEFROG_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'ROG_EF_Conversion','ROG Conversion',8,0,'N','D2',NULL,'BoilersEFROG_EF_Conversion',0,0,0,NULL,0,0),
  (40,'CO_EF','CO EF',9,90,'N','S4',NULL,'BoilersEFCO_EF',0,0,1,NULL,1,0),
  (40,'CO_EF_UOM','CO Units',10,120,'T100','T100',NULL,'BoilersEFCO_EF_UOM',0,0,1,NULL,1,0),
- (40,'CO_EF_Conversion','CO Conversion',11,0,'N','D2',NULL,'BoilersEFCO_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'CO_EF_Conversion','CO Conversion',11,0,'N','D2',NULL,'BoilersEFCO_EF_Conversion',0,0,0,NULL,0,0),
  (40,'NOX_EF','NOX EF',12,90,'N','S4',NULL,'BoilersEFNOX_EF',0,0,1,NULL,1,0),
  (40,'NOX_EF_UOM','NOX Units',13,120,'T100','T100',NULL,'BoilersEFNOX_EF_UOM',0,0,1,NULL,1,0),
- (40,'NOX_EF_Conversion','NOX Conversion',14,0,'N','D2',NULL,'BoilersEFNOX_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'NOX_EF_Conversion','NOX Conversion',14,0,'N','D2',NULL,'BoilersEFNOX_EF_Conversion',0,0,0,NULL,0,0),
  (40,'SO2_EF','SO2 EF',15,90,'N','S4',NULL,'BoilersEFSO2_EF',0,0,1,NULL,1,0),
  (40,'SO2_EF_UOM','SO2 Units',16,120,'T100','T100',NULL,'BoilersEFSO2_EF_UOM',0,0,1,NULL,1,0),
- (40,'SO2_EF_Conversion','SO2 Conversion',17,0,'N','D2',NULL,'BoilersEFSO2_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'SO2_EF_Conversion','SO2 Conversion',17,0,'N','D2',NULL,'BoilersEFSO2_EF_Conversion',0,0,0,NULL,0,0),
  (40,'PM10_EF','PM10 EF',18,90,'N','S4',NULL,'BoilersEFPM10_EF',0,0,1,NULL,1,0),
  (40,'PM10_EF_UOM','PM10 Units',19,120,'T100','T100',NULL,'BoilersEFPM10_EF_UOM',0,0,1,NULL,1,0),
- (40,'PM10_EF_Conversion','PM10 Conversion',20,0,'N','D2',NULL,'BoilersEFPM10_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'PM10_EF_Conversion','PM10 Conversion',20,0,'N','D2',NULL,'BoilersEFPM10_EF_Conversion',0,0,0,NULL,0,0),
  (40,'PM2_5_EF','PM2_5 EF',21,90,'N','S4',NULL,'BoilersEFPM2_5_EF',0,0,1,NULL,1,0),
  (40,'PM2_5_EF_UOM','PM2_5 Units',22,120,'T100','T100',NULL,'BoilersEFPM2_5_EF_UOM',0,0,1,NULL,1,0),
- (40,'PM2_5_EF_Conversion','PM2_5 Conversion',23,0,'N','D2',NULL,'BoilersEFPM2_5_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'PM2_5_EF_Conversion','PM2_5 Conversion',23,0,'N','D2',NULL,'BoilersEFPM2_5_EF_Conversion',0,0,0,NULL,0,0),
  (40,'CO2_EF','CO2 EF',24,90,'N','S4',NULL,'BoilersEFCO2_EF',0,0,1,NULL,1,0),
  (40,'CO2_EF_UOM','CO2 Units',25,120,'T100','T100',NULL,'BoilersEFCO2_EF_UOM',0,0,1,NULL,1,0),
- (40,'CO2_EF_Conversion','CO2 Conversion',26,0,'N','D2',NULL,'BoilersEFCO2_EF_Conversion',0,0,1,NULL,0,0),
+ (40,'CO2_EF_Conversion','CO2 Conversion',26,0,'N','D2',NULL,'BoilersEFCO2_EF_Conversion',0,0,0,NULL,0,0),
  (40,'CH4_EF','CH4 EF',27,90,'N','S4',NULL,'BoilersEFCH4_EF',0,0,1,NULL,1,0),
  (40,'CH4_EF_UOM','CH4 Units',28,120,'T100','T100',NULL,'BoilersEFCH4_EF_UOM',0,0,1,NULL,1,0),
- (40,'CH4_EF_Conversion','CH4 Conversion',29,0,'N','D2',NULL,'BoilersEFCH4_EF_Conversion',0,0,1,NULL,0,0);
+ (40,'CH4_EF_Conversion','CH4 Conversion',29,0,'N','D2',NULL,'BoilersEFCH4_EF_Conversion',0,0,0,NULL,0,0);
 COMMIT;
