@@ -592,6 +592,10 @@ Partial Public Class DataGridHandler
             If row Is Nothing Then
                 queries.RunQuery(queries.GetGridDisplayParametersQueryString(SubModule), dd)
                 queries.RunQuery(queries.GetGridFillQueryString(SubModule), dt)
+                ' Cancels an edit left on the new-row line and leaves the current cell, so the
+                ' grid gives that line again with the new columns.
+                dg.CancelEdit()
+                dg.CurrentCell = Nothing
                 dg.Columns.Clear()
                 dg.AllowUserToAddRows = SubModule.UserCanAddToTable
                 dg.AllowUserToDeleteRows = SubModule.UserCanAddToTable
@@ -696,6 +700,8 @@ Partial Public Class DataGridHandler
                         comboCell.DisplayStyleForCurrentCellOnly = True
                         comboCell.AutoComplete = True
                         objRow.Cells(col.Index) = comboCell
+                        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped.
+                        If objRow.Cells.Count > dg.Columns.Count Then objRow.Cells.RemoveAt(col.Index + 1)
                         comboCell.Value = IIf(CellValue = "" And comboCell.Tag = "UserCannotEdit", DBNull.Value, CellValue)
                     Next
                 End If
@@ -794,10 +800,11 @@ Partial Public Class DataGridHandler
                         ctl.Tag = ModuleNum
                         If Not SubModule.LoadedAtLeastOnce Then
                             AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
+                            ' Only the user's own edits count: values the code puts in do not re-enter.
                             If TypeOf ctl Is CheckBox Then
                                 AddHandler CType(ctl, CheckBox).Click, AddressOf frmMain.Field_Change
                             ElseIf TypeOf ctl Is ComboBox Then
-                                AddHandler CType(ctl, ComboBox).SelectedIndexChanged, AddressOf frmMain.Field_Change
+                                AddHandler CType(ctl, ComboBox).SelectionChangeCommitted, AddressOf frmMain.Field_Change
                             Else
                                 AddHandler ctl.Validated, AddressOf frmMain.Field_Change
                             End If
@@ -2156,6 +2163,7 @@ keepgoing:
 
                 Try
                     rowgrid.Cells.Item(dgCellIdx) = comboCell
+                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then rowgrid.Cells.RemoveAt(dgCellIdx + 1)
                 Catch ex1 As Exception
                     Logger.Log(LoggerType.Error, "Error in clsDataGridHandling.", ex1)
                 End Try

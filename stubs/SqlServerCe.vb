@@ -6,12 +6,15 @@
 ' - datetime values are stored as TEXT 'yyyy-MM-dd HH:mm:ss', bit as INTEGER 0/1, numbers as numbers.
 '   Values written by INSERT/UPDATE/ResultSet to a bit or datetime column are converted as SQL Server
 '   Compact converts them ('True' -> 1, '' -> 1900-01-01, a number n -> 1900-01-01 + n days).
-'   Every quoted literal that reads as a date ('yyyy/M/d', 'M/d/yyyy [h:mm:ss tt]', 'yyyy-MM-dd ...')
-'   is rewritten as 'yyyy-MM-dd HH:mm:ss', also where it goes to a text column.
+'   Every other quoted literal that reads as a date ('yyyy/M/d', 'M/d/yyyy [h:mm:ss tt]', 'yyyy-MM-dd ...')
+'   is rewritten as 'yyyy-MM-dd HH:mm:ss', except a whole value written to a column that is not datetime.
 ' - CREATE TABLE keeps the declared types as written; each nvarchar/nchar/ntext/varchar/char/text column
 '   gets " COLLATE NOCASE" appended to its definition. Every ORDER BY and GROUP BY term gets COLLATE NOCASE.
+'   NOCASE itself is replaced on the stand-in's connections so that text also compares without trailing blanks.
 ' - CREATE INDEX X ON T (...) makes the index "T__X"; INFORMATION_SCHEMA.INDEXES reports X for table T
-'   and PK_T for the primary key.
+'   and PK_T for the primary key (indexes of UNIQUE constraints keep SQLite's names).
+' Errors from SQLite and from the conversions above surface as SqlCeException with their message.
+' Not rebuilt: nvarchar(n) lengths are not enforced, and division by zero gives NULL (SQLite) instead of an error.
 ' T-SQL translated: + (tsql_add: concatenates two strings, adds otherwise), TOP n (LIMIT n),
 ' datediff/dateadd/datepart (units year, month, day, hour, minute, second), len, replicate, substring,
 ' log (natural log), CONVERT(char type, x, 101|111), CAST to datetime/bit/decimal(p,s)/char types/int/float,
@@ -424,7 +427,7 @@ Namespace System.Data.SqlServerCe
                 Using c = Make(Nothing)
                     Return c.ExecuteNonQuery()
                 End Using
-            Catch ex As SqliteException
+            Catch ex As Exception When TypeOf ex IsNot SqlCeException
                 Throw New SqlCeException(ex.Message, ex)
             End Try
         End Function
@@ -441,7 +444,7 @@ Namespace System.Data.SqlServerCe
                 Using c = Make(hints), r = c.ExecuteReader()
                     Return New SqlCeDataReader(r, hints)
                 End Using
-            Catch ex As SqliteException
+            Catch ex As Exception When TypeOf ex IsNot SqlCeException
                 Throw New SqlCeException(ex.Message, ex)
             End Try
         End Function
@@ -747,6 +750,7 @@ Namespace System.Data.SqlServerCe
     Friend Class Nd
         Public T As String
         Public K As List(Of Nd)
+        Public Raw As Boolean ' a literal written as it is (to a column that is not datetime)
 
         Sub New(t As String, Optional k As List(Of Nd) = Nothing)
             Me.T = t
@@ -936,9 +940,14 @@ Namespace System.Data.SqlServerCe
                            Dim t As String = Nothing
                            If v.Count = 0 OrElse Not cols.TryGetValue(col, t) Then Return v
                            t = t.ToLowerInvariant()
-                           If t.StartsWith("bit") Then Return Fn("tsql_bit", v)
-                           If t.Contains("date") OrElse t.Contains("time") Then Return Fn("tsql_date", v)
-                           Return v
+                           Dim f = If(t.StartsWith("bit"), "tsql_bit", If(t.Contains("date") OrElse t.Contains("time"), "tsql_date", ""))
+                           If f = "" AndAlso v.Count = 1 Then v(0).Raw = True
+                           If f = "" Then Return v
+                           Dim al = v.FindIndex(Function(x) x.W() = "as")
+                           If al < 0 Then Return Fn(f, v)
+                           Dim r = Fn(f, v.GetRange(0, al))
+                           r.AddRange(v.GetRange(al, v.Count - al))
+                           Return r
                        End Function
             If a(0).W() = "update" Then
                 Dim s = a.FindIndex(Function(n) n.W() = "set"), e = a.FindIndex(Function(n) n.W() = "where")
@@ -1028,7 +1037,7 @@ Namespace System.Data.SqlServerCe
                     n.K = Level(n.K)
                 ElseIf n.K IsNot Nothing Then
                     n.K = Level(n.K)
-                ElseIf DateLit.IsMatch(n.T) Then
+                ElseIf Not n.Raw AndAlso DateLit.IsMatch(n.T) Then
                     n = New Nd("'" & Iso(Date.Parse(n.T.Trim("'"c), US)) & "'")
                 End If
                 r.Add(n)
@@ -1352,6 +1361,16 @@ Namespace System.Data.SqlServerCe
                 If s = "false" Then Return 0L
             End If
             Return If(CDbl(Num(v)) <> 0, 1L, 0L)
+        End Function
+    End Class
+
+    ' Text compares as SQL Server compares it: case-insensitively and without trailing blanks
+    ' ('22S ' = '22s'). Replaces SQLite's NOCASE collation on the stand-in's connections.
+    <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
+    Friend Class CollateNoCase
+        Inherits SqliteFunction
+        Public Overrides Function Compare(a As String, b As String) As Integer
+            Return String.Compare(a.TrimEnd(" "c), b.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase)
         End Function
     End Class
 
