@@ -1,10 +1,10 @@
 Imports System.IO
 
 Public Class ProjectFileTests
-    Private Shared Function Count(sql As String) As Integer
+    Private Shared Function Rows(sql As String) As String
         Dim t As New DataTable
         queries.RunQuery(sql, t)
-        Return CInt(t.Rows(0)(0))
+        Return String.Join(";", t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("=", r.ItemArray)))
     End Function
 
     <Fact>
@@ -15,7 +15,11 @@ Public Class ProjectFileTests
                             queries.RunQuery("delete from tblLandUse")
                             queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Residential', 'Single Family Housing', 12, 'Dwelling Unit')")
                             queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
-                            Dim phases As Integer = Count("select count(*) from tblConstructionPhase")
+                            ' The defaults a new project gets follow from its land uses (construction phases among them).
+                            datagridhandling.RecalcAllDefaults(True)
+                            Dim landUses As String = Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID")
+                            Dim phases As String = Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName")
+                            Assert.NotEqual("", phases)
                             Dim file As String = Path.Combine(Path.GetTempPath(), "calEEModProject" & Guid.NewGuid().ToString("N") & ".xls")
                             TestProgram.FileToPick = file
                             TestProgram.Messages.Clear()
@@ -26,9 +30,9 @@ Public Class ProjectFileTests
                             queries.RunQuery("delete from tblLandUse")
                             queries.RunQuery("delete from tblConstructionPhase")
                             f.OpenProjectToolStripMenuItem.PerformClick()
-                            Assert.Equal(2, Count("select count(*) from tblLandUse"))
-                            Assert.Equal(3.5, CDbl(Count("select count(*) from tblLandUse where LandUseSubType = 'Strip Mall' and LandUseUnitAmount = 3.5")) + 2.5)
-                            Assert.Equal(phases, Count("select count(*) from tblConstructionPhase"))
+                            Assert.Equal("Single Family Housing=12;Strip Mall=3.5", landUses)
+                            Assert.Equal(landUses, Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID"))
+                            Assert.Equal(phases, Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName"))
                             Assert.Equal(file, gProjectFileName)
                         End Sub)
     End Sub
