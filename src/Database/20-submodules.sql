@@ -407,7 +407,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (32,'ImprovePedestrianNetworkSelection','Improve Pedestrian Network Selection',1,120,'T50','T50','ImprovePedestrianNetworkSelection',NULL,0,0,1,NULL,1,0),
  (32,'IncreaseTransitFrequencyImplementationLevel','Increase Transit Frequency Implementation Level',2,120,'T50','T50','ImplementationLevel',NULL,0,0,1,NULL,1,0),
- (32,'ProjectSetting','Project Setting',3,120,'T30','T30','ProjectSetting',NULL,0,0,1,NULL,1,0),
+ (32,'ProjectSetting','Project Setting',3,120,'T30','T30','ProjectSetting','Constant=''Suburban Center''',0,0,1,NULL,1,0),
  (32,'ProvideTrafficCalmingMeasuresPercentIntersection','Provide Traffic Calming Measures Percent Intersection',4,120,'T50','T50','PercentChoice',NULL,0,0,1,NULL,1,0),
  (32,'ProvideTrafficCalmingMeasuresPercentStreet','Provide Traffic Calming Measures Percent Street',5,120,'T50','T50','PercentChoice',NULL,0,0,1,NULL,1,0),
  (32,'ElasticityRespectToIncreasedTrasitFreq','Elasticity Respect To Increased Trasit Freq',6,90,'N','D10',NULL,'Constant=0.5',0,0,1,NULL,1,0),
