@@ -1,0 +1,54 @@
+Public Class ReportTests
+    ' The tables the report viewer shows, by data source name (the label above each grid; the first of a name).
+    Private Shared Function Shown(viewer As Control) As Dictionary(Of String, DataTable)
+        Dim result As New Dictionary(Of String, DataTable)
+        Dim name As String = ""
+        For Each c As Control In viewer.Controls(0).Controls
+            If TypeOf c Is Label Then name = c.Text
+            If TypeOf c Is DataGridView AndAlso Not result.ContainsKey(name) Then result(name) = CType(CType(c, DataGridView).DataSource, DataTable)
+        Next
+        Return result
+    End Function
+
+    Private Shared Function Sum(sql As String) As Double
+        Dim t As New DataTable
+        queries.RunQuery(sql, t)
+        Return CDbl(t.Rows(0)(0))
+    End Function
+
+    <Fact>
+    Public Sub RunReportShowsTheProjectsEmissions()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            Project.EnterProjectCharacteristics()
+                            queries.RunQuery("delete from tblLandUse")
+                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Residential', 'Single Family Housing', 12, 'Dwelling Unit')")
+                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
+                            datagridhandling.RecalcAllDefaults(True)
+                            Assert.True(f.ChangeToSubModule("Reporting", "", ""))
+                            datagridhandling.LoadSeasonChoices()
+                            f.cbxSeason.SelectedIndex = f.cbxSeason.FindStringExact("Annual")
+                            TestProgram.Messages.Clear()
+                            GetType(frmMain).GetMethod("btnRunReport_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                            Application.DoEvents()
+                            Dim report = Application.OpenForms.OfType(Of frmReport)().Single()
+                            Dim tables = If(TestProgram.Messages.Count = 0, Shown(report.rptReport), Nothing)
+                            report.Close()
+                            Assert.Empty(TestProgram.Messages)
+                            Assert.Equal({"Single Family Housing", "Strip Mall"}, tables("CalEEModDataSet_rptLandUse").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("LandUseSubType"))))
+                            ' Overall operational Area, unmitigated tons/yr: the year's area source rows of the project.
+                            Dim area = tables("CalEEModDataSet_rptReportGenericEmissions").Select("RowDescription='Area' and FilteringInfo like '22A%' and DescriptionColumnHeader='Unmitigated Operational'").Single()
+                            Dim rog = Sum("select sum(ROG) from clcEmissionsDetail as d inner join sysSubModule as s on s.SubModuleID=d.SubModuleID where s.ModuleName='Area' and Season='A' and MitigationFlag is null")
+                            Assert.True(rog > 0)
+                            Assert.Equal(rog, CDbl(area("ROG")), 4)
+
+                            ' Low VOC cleaning supplies lower the mitigated consumer product ROG only.
+                            Dim consumer = "select sum(ROG) from clcEmissionsDetail where Season='A' and SubModuleID=" & StartupTests.SubModuleOfTable("tblConsumerProducts").SubModuleID & " and MitigationFlag is "
+                            Dim empty As udtSubModuleInfo
+                            queries.RunQuery("update tblAreaMitigation set UseLowVOCCleaningSuppliesCheck=1")
+                            calcs.RecalculateEmissions(empty, "", "")
+                            queries.RunQuery("update tblAreaMitigation set UseLowVOCCleaningSuppliesCheck=0")
+                            Assert.True(Sum(consumer & "not null") < Sum(consumer & "null"))
+                        End Sub)
+    End Sub
+End Class
