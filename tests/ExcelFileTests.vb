@@ -30,6 +30,7 @@ Public Class ExcelFileTests
                             queries.RunQuery("delete from tblLandUse")
                             Assert.True(xl.FillTableFromExcel(StartupTests.SubModuleOfTable("tblLandUse"), file))
                             Assert.Equal("Single Family Housing=12;Strip Mall=3.5", LandUses())
+                            datagridhandling.ReloadPage()
                         End Sub)
     End Sub
 
