@@ -12,17 +12,17 @@ INSERT INTO sysSubModule (SubModuleID,ModuleName,SubModuleName,DataTableName,Hel
  (9,'Construction','Grading','tblGrading',10,0,1,0,0,1,1,1,'PhaseDisplayOrder,LineID',1),
  (10,'Construction','Architectural Coating','tblArchitecturalCoating',11,0,1,0,0,1,1,1,'PhaseDisplayOrder,LineID',1),
  (11,'Construction','Paving','tblPaving',12,0,1,0,0,0,1,1,'LineID',1),
- (12,'Mobile','Vehicle Trips','tblVehicleTrips',13,0,0,0,1,1,1,1,'LineID',1),
+ (12,'Mobile','Vehicle Trips','tblVehicleTrips',13,0,0,0,1,1,1,0,'LineID',1),
  (13,'Mobile','Vehicle Emission Factors','tblVehicleEF',14,1,0,0,0,1,0,0,'DisplayOrder,LineID',1),
  (14,'Mobile','Road Dust','tblRoadDust',15,0,0,0,0,1,1,0,'',1),
- (15,'Area','Woodstoves','tblWoodstoves',16,0,0,0,1,0,1,1,'LineID',1),
- (16,'Area','Fireplaces','tblFireplaces',17,0,0,0,1,0,1,1,'LineID',1),
+ (15,'Area','Woodstoves','tblWoodstoves',16,0,0,0,1,0,1,0,'LineID',1),
+ (16,'Area','Fireplaces','tblFireplaces',17,0,0,0,1,0,1,0,'LineID',1),
  (17,'Area','Consumer Products','tblConsumerProducts',18,0,0,0,0,1,1,0,'',1),
  (18,'Area','Area Coating','tblAreaCoating',19,0,0,0,0,1,1,0,'',1),
  (19,'Area','Landscape Equipment','tblLandscapeEquipment',20,0,0,0,0,1,1,0,'',1),
- (20,'EnergyUse','Energy Use','tblEnergyUse',21,0,0,0,1,1,1,1,'LineID',1),
- (21,'Water','Water and Wastewater','tblWater',22,0,0,0,1,1,1,1,'LineID',1),
- (22,'SolidWaste','Solid Waste','tblSolidWaste',23,0,0,0,1,1,1,1,'LineID',1),
+ (20,'EnergyUse','Energy Use','tblEnergyUse',21,0,0,0,1,1,1,0,'LineID',1),
+ (21,'Water','Water and Wastewater','tblWater',22,0,0,0,1,1,1,0,'LineID',1),
+ (22,'SolidWaste','Solid Waste','tblSolidWaste',23,0,0,0,1,1,1,0,'LineID',1),
  (23,'Vegetation','Land Use Change','tblLandUseChange',24,0,0,0,0,1,1,1,'LineID',1),
  (24,'Vegetation','Sequestration','tblSequestration',25,0,0,0,0,1,1,1,'LineID',1),
  (25,'Mitigation','Construction Equipment Mitigation','tblConstEquipMitigation',26,0,0,0,0,1,0,1,'LineID',1),
@@ -168,7 +168,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- VehicleTrips
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (12,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (12,'VehicleTripsLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (12,'VehicleTripsLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'VehicleTripsLandUseSubType',0,0,1,NULL,1,0),
  (12,'WD_TR','Weekday Trip Rate',3,90,'N','D10',NULL,'TripRateWD_TR',0,0,1,NULL,1,0),
  (12,'ST_TR','Saturday Trip Rate',4,90,'N','D10',NULL,'TripRateST_TR',0,0,1,NULL,1,0),
  (12,'SU_TR','Sunday Trip Rate',5,90,'N','D10',NULL,'TripRateSU_TR',0,0,1,NULL,1,0),
@@ -218,7 +218,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- Woodstoves
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (15,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (15,'WoodstovesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (15,'WoodstovesLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'WoodstovesLandUseSubType',0,0,1,NULL,1,0),
  (15,'NumberWoodstoves','Number of Woodstoves',3,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (15,'NumberNoncatalytic','Number Noncatalytic',4,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (15,'NumberCatalytic','Number Catalytic',5,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
@@ -228,7 +228,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- Fireplaces
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (16,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (16,'FireplacesLandUseSubType','Land Use Subtype',2,200,'T100','T100','ResidentialLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (16,'FireplacesLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'FireplacesLandUseSubType',0,0,1,NULL,1,0),
  (16,'NumberWood','Number Wood',3,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (16,'NumberGas','Number Gas',4,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (16,'NumberPropane','Number Propane',5,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
@@ -262,7 +262,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- EnergyUse
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (20,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (20,'EnergyUseLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (20,'EnergyUseLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'EnergyUseLandUseSubType',0,0,1,NULL,1,0),
  (20,'T24E','Title 24 Electricity',3,90,'N','D10',NULL,'EnergyUseT24E',0,0,1,NULL,1,0),
  (20,'NT24E','Non-Title 24 Electricity',4,90,'N','D10',NULL,'EnergyUseNT24E',0,0,1,NULL,1,0),
  (20,'LightingElect','Lighting Electricity',5,90,'N','D10',NULL,'EnergyUseLightingElect',0,0,1,NULL,1,0),
@@ -271,7 +271,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- Water
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (21,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (21,'WaterLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (21,'WaterLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'WaterLandUseSubType',0,0,1,NULL,1,0),
  (21,'IndoorWaterUseRate','Indoor Water Use Rate',3,90,'N','D10',NULL,'WaterIndoorWaterUseRate',0,0,1,NULL,1,0),
  (21,'OutdoorWaterUseRate','Outdoor Water Use Rate',4,90,'N','D10',NULL,'WaterOutdoorWaterUseRate',0,0,1,NULL,1,0),
  (21,'ElectricityIntensityFactorToSupply','Electricity to Supply',5,90,'N','D10',NULL,'Constant=9727',0,0,1,NULL,1,0),
@@ -286,7 +286,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- SolidWaste
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (22,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (22,'SolidWasteLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (22,'SolidWasteLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'SolidWasteLandUseSubType',0,0,1,NULL,1,0),
  (22,'SolidWasteGenerationRate','Solid Waste Generation Rate',3,90,'N','D10',NULL,'SolidWasteGenerationRate',0,0,1,NULL,1,0),
  (22,'LandFillNoGasCapture','Landfill No Gas Capture',4,90,'N','D10',NULL,'Constant=6',0,0,1,NULL,1,0),
  (22,'LandFillCaptureGasFlare','Landfill Gas Flare',5,90,'N','D10',NULL,'Constant=94',0,0,1,NULL,1,0),
