@@ -13,7 +13,7 @@ Public Class ExcelFileTests
                             queries.RunQuery("delete from tblLandUse")
                             queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Residential', 'Single Family Housing', 12, 'Dwelling Unit')")
                             queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
-                            Dim file As String = Path.Combine(Path.GetTempPath(), "calEEModXl" & Guid.NewGuid().ToString("N") & ".xls")
+                            Dim file As String = TestProgram.NewFile("calEEModXl", ".xls")
                             Assert.True(xl.PutAllTablesIntoExcel(file))
 
                             Dim names() As String = Nothing, tables() As DataTable = Nothing
@@ -37,7 +37,7 @@ Public Class ExcelFileTests
     <Fact>
     Public Sub AFileThatIsNoWorkbookIsRefusedWithTheProvidersMessage()
         TestProgram.Run(Sub()
-                            Dim file As String = Path.Combine(Path.GetTempPath(), "calEEModBad" & Guid.NewGuid().ToString("N") & ".xls")
+                            Dim file As String = TestProgram.NewFile("calEEModBad", ".xls")
                             IO.File.WriteAllText(file, "not a workbook")
                             TestProgram.Messages.Clear()
                             Dim names() As String = Nothing, tables() As DataTable = Nothing

@@ -20,7 +20,7 @@ Public Class ProjectFileTests
                             Dim landUses As String = Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID")
                             Dim phases As String = Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName")
                             Assert.NotEqual("", phases)
-                            Dim file As String = Path.Combine(Path.GetTempPath(), "calEEModProject" & Guid.NewGuid().ToString("N") & ".xls")
+                            Dim file As String = TestProgram.NewFile("calEEModProject", ".xls")
                             TestProgram.FileToPick = file
                             TestProgram.Messages.Clear()
                             f.SaveAsToolStripMenuItem.PerformClick()
@@ -34,6 +34,38 @@ Public Class ProjectFileTests
                             Assert.Equal(landUses, Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID"))
                             Assert.Equal(phases, Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName"))
                             Assert.Equal(file, gProjectFileName)
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PageImportReadsACsvFileAndRefusesAnUnknownColumn()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            Project.EnterProjectCharacteristics()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Dim file As String = TestProgram.NewFile("calEEModLandUse", ".csv")
+                            IO.File.WriteAllText(file, "LandUseType,LandUseSubType,LandUseUnitAmount,LandUseSizeMetric" & vbLf & "Commercial,Strip Mall,7,1000sqft" & vbLf)
+                            TestProgram.FileToPick = file
+                            f.Button169.PerformClick()
+                            Assert.Equal("Strip Mall=7", Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse"))
+                            Assert.Equal("Strip Mall", f.DataGridLandUse.Rows(0).Cells("LandUseSubType").Value)
+
+                            IO.File.WriteAllText(file, "LandUseType,Colour" & vbLf & "Commercial,Red" & vbLf)
+                            TestProgram.Messages.Clear()
+                            f.Button169.PerformClick()
+                            Assert.Contains(TestProgram.Messages, Function(m) m.Contains("Error: Field Colour not found in the table."))
+                            Assert.Equal("", Rows("select LandUseSubType from tblLandUse"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewProjectClearsTheProject()
+        TestProgram.Run(Sub()
+                            queries.RunQuery("delete from tblLandUse")
+                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
+                            TestProgram.MainForm.NewProjectToolStripMenuItem.PerformClick()
+                            Assert.Equal("", Rows("select LandUseSubType from tblLandUse"))
+                            Assert.Equal("", Rows("select EMFAC_ID from tblProjectCharacteristics where EMFAC_ID is not null"))
                         End Sub)
     End Sub
 End Class

@@ -24,6 +24,16 @@ Public Module TestProgram
         End Get
     End Property
 
+    ''' <summary>
+    ''' A new file path in a folder of the test run's own (file dialogs open there, away from
+    ''' whatever else lies in the system's temporary folder).
+    ''' </summary>
+    Public Function NewFile(name As String, extension As String) As String
+        Dim folder As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "files")
+        IO.Directory.CreateDirectory(folder)
+        Return IO.Path.Combine(folder, name & Guid.NewGuid().ToString("N") & extension)
+    End Function
+
     Public Sub Run(body As Action)
         SyncLock work
             If uiThread Is Nothing Then
@@ -53,9 +63,13 @@ Public Module TestProgram
     End Sub
 
     Private Sub Loop_()
-        For Each a As Action In work.GetConsumingEnumerable()
-            a()
-        Next
+        ' Between test bodies the thread keeps handling window messages, as the program's own
+        ' message loop would (its timers' threads Invoke onto it), until the test run ends.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() work.CompleteAdding()
+        Dim a As Action = Nothing
+        Do Until work.IsCompleted
+            If work.TryTake(a, 50) Then a() Else Application.DoEvents()
+        Loop
     End Sub
 
     Private Sub StartProgram()
