@@ -493,7 +493,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 -- FleetMix
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (35,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (35,'FleetMixLandUseSubType','Land Use Subtype',2,200,'T100','T100','ProjectLandUseSubType',NULL,0,0,1,NULL,1,0),
+ (35,'FleetMixLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'FleetMixLandUseSubType',0,0,1,NULL,1,0),
  (35,'FleetMixYear','Year',3,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (35,'FleetMixSeason','Season',4,0,'T1','T1',NULL,'Constant=''A''',0,0,0,NULL,0,0),
  (35,'FleetMixEmissionType','Emission Type',5,0,'T100','T100',NULL,'Constant=''FleetMix''',0,0,0,NULL,0,0),
