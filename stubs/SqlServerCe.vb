@@ -930,7 +930,7 @@ Namespace System.Data.SqlServerCe
             Return a
         End Function
 
-        ' Wraps values written to bit and datetime columns in tsql_bit / tsql_date.
+        ' Wraps values written to bit, datetime and number columns in tsql_bit / tsql_date / tsql_num.
         Private Shared Sub Coerce(a As List(Of Nd), con As SqlCeConnection)
             Dim ti = If(a(0).W() = "update", 1, If(a.Count > 1 AndAlso a(1).W() = "into", 2, 1))
             If ti >= a.Count Then Return
@@ -940,7 +940,7 @@ Namespace System.Data.SqlServerCe
                            Dim t As String = Nothing
                            If v.Count = 0 OrElse Not cols.TryGetValue(col, t) Then Return v
                            t = t.ToLowerInvariant()
-                           Dim f = If(t.StartsWith("bit"), "tsql_bit", If(t.Contains("date") OrElse t.Contains("time"), "tsql_date", ""))
+                           Dim f = If(t.StartsWith("bit"), "tsql_bit", If(t.Contains("date") OrElse t.Contains("time"), "tsql_date", If({"int", "float", "real", "decimal", "numeric", "money"}.Any(Function(n) t.StartsWith(n)), "tsql_num", "")))
                            If f = "" AndAlso v.Count = 1 Then v(0).Raw = True
                            If f = "" Then Return v
                            Dim al = v.FindIndex(Function(x) x.W() = "as")
@@ -1353,6 +1353,13 @@ Namespace System.Data.SqlServerCe
             Return s.Substring(CInt(b - 1), CInt(Math.Min(n, s.Length - b + 1)))
         End Function
 
+        ' Text written to a number column: '' is 0, as SQL Server Compact converts it.
+        Friend Shared Function ToNumber(v As Object) As Object
+            If v Is DBNull.Value Then Return Nothing
+            If TypeOf v Is String AndAlso CStr(v).Trim() = "" Then Return 0L
+            Return If(TypeOf v Is String, Num(v), v)
+        End Function
+
         Friend Shared Function Bit(v As Object) As Object
             If v Is DBNull.Value Then Return Nothing
             If TypeOf v Is String Then
@@ -1429,6 +1436,14 @@ Namespace System.Data.SqlServerCe
         Public Overrides Function Invoke(a() As Object) As Object
             Dim d = Tsql.ToDate(a(0))
             Return If(d Is Nothing, Nothing, Tsql.Iso(d.Value))
+        End Function
+    End Class
+
+    <SqliteFunction(Name:="tsql_num", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Friend Class FnNum
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(a() As Object) As Object
+            Return Tsql.ToNumber(a(0))
         End Function
     End Class
 
