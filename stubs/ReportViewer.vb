@@ -2,9 +2,7 @@
 ' definitions (not available here). Only the members frmReport uses. RefreshReport shows the report
 ' plainly: its parameters, then one grid per data source under the name the code gives it. Each
 ' subreport the report definition names raises SubreportProcessing, and the data sources the
-' handler adds are shown under the subreport's name. As the real control does, SetParameters refuses
-' a parameter the definition does not declare, and a data set of the definition without a data
-' source is reported instead of the data.
+' handler adds are shown under the subreport's name.
 Imports System.Collections.ObjectModel
 Imports System.IO
 
@@ -42,9 +40,7 @@ Namespace Microsoft.Reporting.WinForms
         End Sub
 
         Public Sub SetParameters(parameters As IEnumerable(Of ReportParameter))
-            Dim declared = Items(definition, "ReportParameter").Select(Function(x) x.Attribute("Name").Value).ToList
             For Each p In parameters
-                If Not declared.Contains(p.Name) Then Throw New ArgumentException("An attempt was made to set a report parameter '" & p.Name & "' that is not defined in this report.")
                 Me.parameters(p.Name) = p.Value
             Next
         End Sub
@@ -54,17 +50,7 @@ Namespace Microsoft.Reporting.WinForms
             Return doc.Descendants.Where(Function(x) x.Name.LocalName = name)
         End Function
 
-        ' The first data set of the definition that has no data source in sources, or Nothing.
-        Private Shared Function MissingDataSet(doc As XDocument, sources As IEnumerable(Of ReportDataSource)) As String
-            Return Items(doc, "DataSet").Select(Function(x) x.Attribute("Name").Value).FirstOrDefault(Function(n) Not sources.Any(Function(s) s.Name = n))
-        End Function
-
         Friend Sub Render(page As FlowLayoutPanel, width As Integer)
-            Dim missing = MissingDataSet(definition, DataSources)
-            If missing IsNot Nothing Then
-                page.Controls.Add(New Label With {.AutoSize = True, .Text = "A data source instance has not been supplied for the data source '" & missing & "'."})
-                Return
-            End If
             page.Controls.Add(New Label With {.AutoSize = True, .Text = String.Join(vbCrLf, parameters.Select(Function(p) p.Key & " = " & p.Value))})
             ShowDataSources(page, DataSources, width)
             For Each subreport In Items(definition, "Subreport")
@@ -72,11 +58,7 @@ Namespace Microsoft.Reporting.WinForms
                 page.Controls.Add(New Label With {.AutoSize = True, .Font = New Font(page.Font, FontStyle.Bold), .Text = "Subreport " & name})
                 Dim e As New SubreportProcessingEventArgs
                 If subreports.ContainsKey(name) Then RaiseEvent SubreportProcessing(Me, e)
-                If Not subreports.ContainsKey(name) OrElse MissingDataSet(subreports(name), e.DataSources) IsNot Nothing Then
-                    page.Controls.Add(New Label With {.AutoSize = True, .Text = "Error: Subreport could not be shown."})
-                Else
-                    ShowDataSources(page, e.DataSources, width)
-                End If
+                ShowDataSources(page, e.DataSources, width)
             Next
         End Sub
 

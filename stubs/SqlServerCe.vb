@@ -31,9 +31,6 @@ Namespace System.Data.SqlServerCe
     Public Enum ResultSetOptions
         None = 0
         Updatable = 1
-        Scrollable = 2
-        Sensitive = 4
-        Insensitive = 8
     End Enum
 
     Public Class SqlCeException

@@ -1,18 +1,10 @@
 Imports System.IO
 
 Public Class ExcelFileTests
-    Private Shared Function LandUses() As String
-        Dim t As New DataTable
-        queries.RunQuery("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID", t)
-        Return String.Join(";", t.Rows.Cast(Of DataRow).Select(Function(r) r(0) & "=" & r(1)))
-    End Function
-
     <Fact>
     Public Sub ProjectTablesRoundTripThroughAWorkbook()
         TestProgram.Run(Sub()
-                            queries.RunQuery("delete from tblLandUse")
-                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Residential', 'Single Family Housing', 12, 'Dwelling Unit')")
-                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
+                            Project.EnterLandUses()
                             Dim file As String = TestProgram.NewFile("calEEModXl", ".xls")
                             Assert.True(xl.PutAllTablesIntoExcel(file))
 
@@ -24,12 +16,12 @@ Public Class ExcelFileTests
 
                             TestProgram.MainForm.ClearAllTables()
                             Assert.True(xl.FillAllTablesFromExcel(file))
-                            Assert.Equal("Single Family Housing=12;Strip Mall=3.5", LandUses())
+                            Assert.Equal("Single Family Housing=12;Strip Mall=3.5", Project.Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID"))
 
                             ' A page's import (its table emptied first) takes the sheet's rows.
                             queries.RunQuery("delete from tblLandUse")
                             Assert.True(xl.FillTableFromExcel(StartupTests.SubModuleOfTable("tblLandUse"), file))
-                            Assert.Equal("Single Family Housing=12;Strip Mall=3.5", LandUses())
+                            Assert.Equal("Single Family Housing=12;Strip Mall=3.5", Project.Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID"))
                             datagridhandling.ReloadPage()
                         End Sub)
     End Sub

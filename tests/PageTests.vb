@@ -4,6 +4,9 @@ Public Class PageTests
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
                             Project.EnterProjectCharacteristics()
+                            ' Moving on once applies the defaults that follow a newly chosen location.
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""))
                             ' A typed value, committed as the user leaves the field.
                             f.txtWindSpeed.Text = "3.5"
                             GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.txtWindSpeed, New Object() {EventArgs.Empty})

@@ -18,4 +18,18 @@ Public Module Project
         Next
         f.txtProjectCharacteristicsRemarks.Text = "Test project"
     End Sub
+
+    ''' <summary>The project's two land uses: 12 single family dwellings and a 3,500 sq ft strip mall.</summary>
+    Public Sub EnterLandUses()
+        queries.RunQuery("delete from tblLandUse")
+        queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Residential', 'Single Family Housing', 12, 'Dwelling Unit')")
+        queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
+    End Sub
+
+    ''' <summary>A query's rows as text: fields joined by "=", rows by ";".</summary>
+    Public Function Rows(sql As String) As String
+        Dim t As New DataTable
+        queries.RunQuery(sql, t)
+        Return String.Join(";", t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("=", r.ItemArray)))
+    End Function
 End Module

@@ -1,24 +1,16 @@
 Imports System.IO
 
 Public Class ProjectFileTests
-    Private Shared Function Rows(sql As String) As String
-        Dim t As New DataTable
-        queries.RunQuery(sql, t)
-        Return String.Join(";", t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("=", r.ItemArray)))
-    End Function
-
     <Fact>
     Public Sub SavedProjectReopensWithItsLandUsesAndPhases()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
                             Project.EnterProjectCharacteristics()
-                            queries.RunQuery("delete from tblLandUse")
-                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Residential', 'Single Family Housing', 12, 'Dwelling Unit')")
-                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
+                            Project.EnterLandUses()
                             ' The defaults a new project gets follow from its land uses (construction phases among them).
                             datagridhandling.RecalcAllDefaults(True)
-                            Dim landUses As String = Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID")
-                            Dim phases As String = Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName")
+                            Dim landUses As String = Project.Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID")
+                            Dim phases As String = Project.Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName")
                             Assert.NotEqual("", phases)
                             Dim file As String = TestProgram.NewFile("calEEModProject", ".xls")
                             TestProgram.FileToPick = file
@@ -31,8 +23,8 @@ Public Class ProjectFileTests
                             queries.RunQuery("delete from tblConstructionPhase")
                             f.OpenProjectToolStripMenuItem.PerformClick()
                             Assert.Equal("Single Family Housing=12;Strip Mall=3.5", landUses)
-                            Assert.Equal(landUses, Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID"))
-                            Assert.Equal(phases, Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName"))
+                            Assert.Equal(landUses, Project.Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID"))
+                            Assert.Equal(phases, Project.Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName"))
                             Assert.Equal(file, gProjectFileName)
                         End Sub)
     End Sub
@@ -47,14 +39,14 @@ Public Class ProjectFileTests
                             IO.File.WriteAllText(file, "LandUseType,LandUseSubType,LandUseUnitAmount,LandUseSizeMetric" & vbLf & "Commercial,Strip Mall,7,1000sqft" & vbLf)
                             TestProgram.FileToPick = file
                             f.Button169.PerformClick()
-                            Assert.Equal("Strip Mall=7", Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse"))
+                            Assert.Equal("Strip Mall=7", Project.Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse"))
                             Assert.Equal("Strip Mall", f.DataGridLandUse.Rows(0).Cells("LandUseSubType").Value)
 
                             IO.File.WriteAllText(file, "LandUseType,Colour" & vbLf & "Commercial,Red" & vbLf)
                             TestProgram.Messages.Clear()
                             f.Button169.PerformClick()
                             Assert.Contains(TestProgram.Messages, Function(m) m.Contains("Error: Field Colour not found in the table."))
-                            Assert.Equal("", Rows("select LandUseSubType from tblLandUse"))
+                            Assert.Equal("", Project.Rows("select LandUseSubType from tblLandUse"))
                         End Sub)
     End Sub
 
@@ -64,8 +56,8 @@ Public Class ProjectFileTests
                             queries.RunQuery("delete from tblLandUse")
                             queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
                             TestProgram.MainForm.NewProjectToolStripMenuItem.PerformClick()
-                            Assert.Equal("", Rows("select LandUseSubType from tblLandUse"))
-                            Assert.Equal("", Rows("select EMFAC_ID from tblProjectCharacteristics where EMFAC_ID is not null"))
+                            Assert.Equal("", Project.Rows("select LandUseSubType from tblLandUse"))
+                            Assert.Equal("", Project.Rows("select EMFAC_ID from tblProjectCharacteristics where EMFAC_ID is not null"))
                         End Sub)
     End Sub
 End Class

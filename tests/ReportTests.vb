@@ -21,9 +21,7 @@ Public Class ReportTests
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
                             Project.EnterProjectCharacteristics()
-                            queries.RunQuery("delete from tblLandUse")
-                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (1, 'Residential', 'Single Family Housing', 12, 'Dwelling Unit')")
-                            queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
+                            Project.EnterLandUses()
                             datagridhandling.RecalcAllDefaults(True)
                             Assert.True(f.ChangeToSubModule("Reporting", "", ""))
                             datagridhandling.LoadSeasonChoices()
