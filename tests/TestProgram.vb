@@ -64,10 +64,9 @@ Public Module TestProgram
 
     Private Sub Loop_()
         ' Between test bodies the thread keeps handling window messages, as the program's own
-        ' message loop would (its timers' threads Invoke onto it), until the test run ends.
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() work.CompleteAdding()
+        ' message loop would (its timers' threads Invoke onto it).
         Dim a As Action = Nothing
-        Do Until work.IsCompleted
+        Do
             If work.TryTake(a, 50) Then a() Else Application.DoEvents()
         Loop
     End Sub
