@@ -39,6 +39,9 @@ Public Class ReportTests
                             Dim rog = Sum("select sum(ROG) from clcEmissionsDetail as d inner join sysSubModule as s on s.SubModuleID=d.SubModuleID where s.ModuleName='Area' and Season='A' and MitigationFlag is null")
                             Assert.True(rog > 0)
                             Assert.Equal(rog, CDbl(area("ROG")), 4)
+                            ' Mobile, from the installed vehicle emission factors and fleet mix the defaults fill in.
+                            Dim mobile = tables("CalEEModDataSet_rptReportGenericEmissions").Select("RowDescription='Mobile' and FilteringInfo like '22A%' and DescriptionColumnHeader='Unmitigated Operational'").Single()
+                            Assert.True(CDbl(mobile("NOx")) > 0)
 
                             ' Low VOC cleaning supplies lower the mitigated consumer product ROG only.
                             Dim consumer = "select sum(ROG) from clcEmissionsDetail where Season='A' and SubModuleID=" & StartupTests.SubModuleOfTable("tblConsumerProducts").SubModuleID & " and MitigationFlag is "

@@ -90,3 +90,20 @@ ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM25_UnpavedRain_EF] float NU
 ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM10_UnpavedRain_EF] float NULL;
 ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM25_Unpaved_EF] float NULL;
 ALTER TABLE [clcEmissionsScratchTable] ADD COLUMN [PM10_Unpaved_EF] float NULL;
+
+-- Operational vehicle emission factors and fleet mix by EMFAC area, season and year (copied per project to
+-- lkpEMFAC / lkpEMFAC_FleetMix by ReloadEMFACEmissionsTables): IDLEX, STREX, DIURN, HTSK and RESTL in g per trip,
+-- RUNEX and RUNLS in g per mile, for a light-duty auto (LDA) times each vehicle class's multiplier; winter 10 % higher,
+-- 2 % lower each year after 2020. One set for every area.
+INSERT INTO [lkpEMFACFull] WITH [f]([EmissionType], [EF]) AS (VALUES
+ ('NOx_RUNEX', 0.05), ('NOx_STREX', 0.15), ('NOx_IDLEX', 0.01), ('CO_RUNEX', 0.8), ('CO_STREX', 2.0), ('CO_IDLEX', 0.1),
+ ('SO2_RUNEX', 0.003), ('SO2_STREX', 0.001), ('SO2_IDLEX', 0.0001), ('PM10_RUNEX', 0.002), ('PM10_STREX', 0.002), ('PM10_IDLEX', 0.0001),
+ ('PM25_RUNEX', 0.0018), ('PM25_STREX', 0.0018), ('PM25_IDLEX', 0.0001), ('CO2_NBIO_RUNEX', 280), ('CO2_NBIO_STREX', 60), ('CO2_NBIO_IDLEX', 10),
+ ('CH4_RUNEX', 0.004), ('CH4_STREX', 0.05), ('CH4_IDLEX', 0.001), ('N2O_RUNEX', 0.006), ('N2O_STREX', 0.03), ('N2O_IDLEX', 0.001),
+ ('ROG_RUNEX', 0.01), ('ROG_STREX', 0.2), ('ROG_IDLEX', 0.01), ('ROG_DIURN', 0.1), ('ROG_HTSK', 0.08), ('ROG_RESTL', 0.05), ('ROG_RUNLS', 0.05),
+ ('TOG_RUNEX', 0.015), ('TOG_STREX', 0.22), ('TOG_IDLEX', 0.015), ('TOG_DIURN', 0.1), ('TOG_HTSK', 0.08), ('TOG_RESTL', 0.05), ('TOG_RUNLS', 0.05)),
+ [s]([Season], [M]) AS (VALUES ('A', 1.0), ('S', 1.0), ('W', 1.1))
+ SELECT [EMFAC_ID], [EmissionType], [Season], [OperationalYear], [x], 1.2 * [x], 1.3 * [x], 1.6 * [x], 3 * [x], 3.5 * [x], 8 * [x], 15 * [x], 10 * [x], 12 * [x], 2 * [x], 10 * [x], 6 * [x]
+ FROM (SELECT [EMFAC_ID], [OperationalYear], [EmissionType], [Season], [EF] * [M] * (1 - 0.02 * ([OperationalYear] - 2020)) AS [x] FROM [lkpEMFAC_ID], [lkpOperationalYear], [f], [s]);
+INSERT INTO [lkpEMFACFull] SELECT [EMFAC_ID], 'FleetMix', 'A', [OperationalYear], 0.556, 0.06, 0.19, 0.12, 0.02, 0.005, 0.015, 0.02, 0.002, 0.002, 0.005, 0.001, 0.004
+ FROM [lkpEMFAC_ID], [lkpOperationalYear];
