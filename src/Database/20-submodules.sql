@@ -102,17 +102,17 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (5,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (5,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,0,NULL,0,0),
- (5,'OffRoadEquipmentType','Off-Road Equipment Type',3,200,'T100','T100','OffRoadEquipmentType',NULL,1,0,1,NULL,1,0),
- (5,'OffRoadEquipmentUnitAmount','Amount',4,60,'I','I',NULL,'Constant=1',0,0,1,NULL,1,0),
- (5,'UsageHours','Usage Hours',5,90,'N','D10',NULL,'Constant=8',0,0,1,NULL,1,0),
+ (5,'OffRoadEquipmentType','Off-Road Equipment Type',3,200,'T100','T100','OffRoadEquipmentType','DefaultOffRoadEquipmentType',1,0,1,NULL,1,0),
+ (5,'OffRoadEquipmentUnitAmount','Amount',4,60,'I','I',NULL,'OffRoadEquipmentUnitAmount',0,0,1,NULL,1,0),
+ (5,'UsageHours','Usage Hours',5,90,'N','D10',NULL,'OffRoadEquipmentUsageHours',0,0,1,NULL,1,0),
  (5,'HorsePower','Horse Power',6,60,'I','I',NULL,'OffRoadEquipmentHorsePower',0,0,1,NULL,1,0),
  (5,'LoadFactor','Load Factor',7,90,'N','D10',NULL,'OffRoadEquipmentLoadFactor',0,0,1,NULL,1,0);
 -- TripsAndVMT
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (6,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (6,'PhaseName','Phase Name',2,160,'T100','T100','ConstructionPhaseName',NULL,0,0,1,NULL,1,0),
- (6,'OffRoadEquipmentCount','Off-Road Equipment Count',3,60,'I','I',NULL,NULL,0,0,1,NULL,1,0),
- (6,'WorkerTripNumber','Worker Trip Number',4,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (6,'OffRoadEquipmentCount','Off-Road Equipment Count',3,60,'I','I',NULL,'OffRoadEquipmentCountByPhase',0,0,1,NULL,1,0),
+ (6,'WorkerTripNumber','Worker Trip Number',4,90,'N','D10',NULL,'WorkerTripNumber',0,0,1,NULL,1,0),
  (6,'VendorTripNumber','Vendor Trip Number',5,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (6,'HaulingTripNumber','Hauling Trip Number',6,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (6,'WorkerTripLength','Worker Trip Length',7,90,'N','D10',NULL,'Constant=10.8',0,0,1,NULL,1,0),
@@ -125,7 +125,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (7,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (7,'PhaseName','Phase Name',2,160,'T100','T100','ConstructionPhaseName',NULL,0,0,1,NULL,1,0),
- (7,'WorkerPercentPave','Worker Percent Pave',3,90,'N','D10',NULL,'Constant=100',0,0,1,NULL,1,0),
+ (7,'WorkerPercentPave','Worker Percent Pave',3,90,'N','D10',NULL,'OnRoadDustWorkerPercentPave',0,0,1,NULL,1,0),
  (7,'VendorPercentPave','Vendor Percent Pave',4,90,'N','D10',NULL,'Constant=100',0,0,1,NULL,1,0),
  (7,'HaulingPercentPave','Hauling Percent Pave',5,90,'N','D10',NULL,'Constant=100',0,0,1,NULL,1,0),
  (7,'RoadSiltLoading','Road Silt Loading',6,90,'N','D10',NULL,'Constant=0.1',0,0,1,NULL,1,0),
@@ -138,7 +138,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (8,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (8,'PhaseName','Phase Name',2,160,'T100','T100','DemolitionPhaseName',NULL,0,0,1,NULL,1,0),
  (8,'DemolitionSizeMetric','Size Metric',3,180,'T100','T100','DemolitionSizeMetric',NULL,0,0,1,NULL,1,0),
- (8,'DemolitionUnitAmount','Amount',4,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (8,'DemolitionUnitAmount','Amount',4,90,'N','D10',NULL,'DemolitionUnitAmount',0,0,1,NULL,1,0),
  (8,'DemolitionTons','Tons',5,0,'N','D10',NULL,NULL,0,0,0,NULL,0,0);
 -- Grading
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
@@ -148,14 +148,14 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (9,'MaterialImported','Material Imported',4,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (9,'MaterialExported','Material Exported',5,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (9,'ImportExportPhased','Import Export Phased',6,60,'B','B',NULL,NULL,0,0,1,NULL,1,0),
- (9,'AcresOfGrading','Acres of Grading',7,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0);
+ (9,'AcresOfGrading','Acres of Grading',7,90,'N','D10',NULL,'AcresOfGrading',0,0,1,NULL,1,0);
 -- ArchitecturalCoating
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (10,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (10,'PhaseName','Phase Name',2,160,'T100','T100','CoatingPhaseName',NULL,0,0,1,NULL,1,0),
  (10,'ArchitecturalCoatingStartDate','Start Date',3,0,'X','X',NULL,NULL,0,0,0,NULL,0,0),
  (10,'ArchitecturalCoatingEndDate','End Date',4,0,'X','X',NULL,NULL,0,0,0,NULL,0,0),
- (10,'ConstArea_Residential_Interior','Area Residential Interior',5,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
+ (10,'ConstArea_Residential_Interior','Area Residential Interior',5,90,'N','D10',NULL,'CoatingResidentialInterior',0,0,1,NULL,1,0),
  (10,'ConstArea_Residential_Exterior','Area Residential Exterior',6,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (10,'ConstArea_Nonresidential_Interior','Area Nonresidential Interior',7,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
  (10,'ConstArea_Nonresidential_Exterior','Area Nonresidential Exterior',8,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0),
@@ -164,7 +164,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (11,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (11,'PhaseName','Phase Name',2,0,'T100','T100',NULL,NULL,0,0,0,NULL,0,0),
- (11,'PavingAcres','Paving Acres',3,90,'N','D10',NULL,'Constant=null',0,0,1,NULL,1,0);
+ (11,'PavingAcres','Paving Acres',3,90,'N','D10',NULL,'PavingAcres',0,0,1,NULL,1,0);
 -- VehicleTrips
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
  (12,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
@@ -495,8 +495,8 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (35,'LineID','Line ID',1,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
  (35,'FleetMixLandUseSubType','Land Use Subtype',2,200,'T100','T100',NULL,'FleetMixLandUseSubType',0,0,1,NULL,1,0),
  (35,'FleetMixYear','Year',3,0,'I','I',NULL,NULL,0,0,0,NULL,0,0),
- (35,'FleetMixSeason','Season',4,0,'T1','T1',NULL,'Constant=''A''',0,0,0,NULL,0,0),
- (35,'FleetMixEmissionType','Emission Type',5,0,'T100','T100',NULL,'Constant=''FleetMix''',0,0,0,NULL,0,0),
+ (35,'FleetMixSeason','Season',4,0,'T1','T1',NULL,'FleetMixSeason',0,0,0,NULL,0,0),
+ (35,'FleetMixEmissionType','Emission Type',5,0,'T100','T100',NULL,'FleetMixEmissionType',0,0,0,NULL,0,0),
  (35,'LDA','LDA',6,70,'N','D6',NULL,'FleetMixLDA',0,0,1,NULL,1,0),
  (35,'LDT1','LDT1',7,70,'N','D6',NULL,'FleetMixLDT1',0,0,1,NULL,1,0),
  (35,'LDT2','LDT2',8,70,'N','D6',NULL,'FleetMixLDT2',0,0,1,NULL,1,0),
