@@ -58,6 +58,8 @@ Partial Public Class frmMain
         ' This is captured before the commits below clear the dirty state. Triggers at the end of
         ' this handler run only if the cell was dirty on entry.
         DirtyCheck = dgrid.IsCurrentCellDirty
+        ' Mono's grid never reports its current cell dirty: there an edited value is parsed into the cell here and counts as the change.
+        If Not DirtyCheck AndAlso dgrid.IsCurrentCellInEditMode AndAlso DbValueToString(e.FormattedValue) <> DbValueToString(dgcell.FormattedValue) Then dgcell.Value = If(TypeOf dgcell Is DataGridViewComboBoxCell, dgcell.ParseFormattedValue(e.FormattedValue, dgcell.InheritedStyle, Nothing, Nothing), e.FormattedValue) : DirtyCheck = True
         udtActiveTable = New DataTable
 
         'check to see if the value changed

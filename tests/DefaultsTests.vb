@@ -1,29 +1,48 @@
 Public Class DefaultsTests
+    ''' <summary>Types a value into a grid cell as a user does, then moves on to another cell of the row.</summary>
+    Private Shared Sub Type(grid As DataGridView, row As Integer, column As String, text As String, nextColumn As String)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.CurrentCell = grid.Rows(row).Cells(nextColumn)
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub LandUsesGiveTheirDefaultedRowsAndTheDefaultButtonRestoresThem()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
                             Project.EnterProjectCharacteristics()
                             Project.EnterLandUses()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
                             datagridhandling.RecalcAllDefaults(True)
+                            datagridhandling.ReloadPage()
                             ' Size defaults follow the land use's unit amount (12 dwelling units x 0.32 acres).
                             Assert.Equal("Single Family Housing=3.84", Project.Rows("select LandUseSubType, LotAcreage from tblLandUse where LineID = 1"))
-                            ' Each land use gets its row on the pages that follow the land uses.
+                            ' Each land use gets its row on the pages that follow the land uses, the fleet mix its shares.
                             Assert.Equal("Single Family Housing;Strip Mall", Project.Rows("select VehicleTripsLandUseSubType from tblVehicleTrips order by VehicleTripsLandUseSubType"))
                             Assert.Equal("Single Family Housing;Strip Mall", Project.Rows("select WaterLandUseSubType from tblWater order by WaterLandUseSubType"))
-                            Assert.NotEqual("", Project.Rows("select PhaseName from tblConstructionPhase"))
+                            Assert.Equal("Single Family Housing=0.556;Strip Mall=0.556", Project.Rows("select FleetMixLandUseSubType, LDA from tblFleetMix order by FleetMixLandUseSubType"))
+                            ' Each phase gets its equipment list, and its worker trips from the equipment count (1.25 a piece).
+                            Assert.Equal("Demolition", Project.Rows("select PhaseName from tblConstructionPhase where PhaseType = 'Demolition'"))
+                            Assert.Equal("Concrete/Industrial Saws=1=8;Excavators=3=8;Rubber Tired Dozers=2=8", Project.Rows("select OffRoadEquipmentType, OffRoadEquipmentUnitAmount, UsageHours from tblOffRoadEquipment where PhaseName = 'Demolition' order by OffRoadEquipmentType"))
+                            Assert.Equal("6=7.5=10.8", Project.Rows("select OffRoadEquipmentCount, WorkerTripNumber, WorkerTripLength from tblTripsAndVMT where PhaseName = 'Demolition'"))
+                            Assert.Equal("Demolition", Project.Rows("select PhaseName from tblDemolition"))
 
-                            ' A changed amount recalculates the size defaults that depend on it.
-                            queries.RunQuery("update tblLandUse set LandUseUnitAmount = 24 where LineID = 1")
-                            datagridhandling.RecalcAllDefaults(True)
-                            Assert.Equal("7.68", Project.Rows("select DefaultLotAcreage from defLandUse where LineID = 1"))
+                            ' A changed amount, typed into the grid, recalculates the size defaults that depend on it.
+                            Dim grid = f.DataGridLandUse
+                            Type(grid, 0, "LandUseUnitAmount", "24", "LotAcreage")
+                            Assert.Equal(7.68, CDbl(grid.Rows(0).Cells("LotAcreage").Value), 6)
 
-                            ' An edited value on a page goes back to its default with the page's Default button.
-                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
-                            Dim cell = f.DataGridLandUse.Rows(0).Cells("LotAcreage")
-                            cell.Value = 99
+                            ' An overridden default is highlighted; the page's Default button puts the default back.
+                            Type(grid, 0, "LotAcreage", "99", "LandUseUnitAmount")
+                            Assert.Equal(Drawing.Color.Yellow, grid.Rows(0).Cells("LotAcreage").Style.BackColor)
+                            grid.CurrentCell = grid.Rows(0).Cells("LotAcreage")
                             f.Button170.PerformClick()
-                            Assert.Equal(7.68, CDbl(f.DataGridLandUse.Rows(0).Cells("LotAcreage").Value))
+                            Assert.Equal(7.68, CDbl(grid.Rows(0).Cells("LotAcreage").Value), 6)
+                            Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal("24=7.68", Project.Rows("select LandUseUnitAmount, LotAcreage from tblLandUse where LineID = 1"))
                         End Sub)
     End Sub
 End Class
