@@ -5,7 +5,7 @@ Public Class PageTests
                             Dim f = TestProgram.MainForm
                             Project.EnterProjectCharacteristics()
                             ' Moving on once applies the defaults that follow a newly chosen location.
-                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""))
                             ' A typed value, committed as the user leaves the field.
                             f.txtWindSpeed.Text = "3.5"
