@@ -13,6 +13,7 @@ Public Class DefaultsTests
     Public Sub LandUsesGiveTheirDefaultedRowsAndTheDefaultButtonRestoresThem()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
+                            f.NewProjectToolStripMenuItem.PerformClick()
                             Project.EnterProjectCharacteristics()
                             Project.EnterLandUses()
                             Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))

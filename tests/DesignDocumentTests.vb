@@ -77,9 +77,11 @@ Public Class DesignDocumentTests
                 Try
                     System.IO.File.WriteAllBytes(beside, {})
                     conn.Close()
+                    ' A new main window, with the globals a new process starts with.
                     CalEEMod.My.MyProject.Forms.frmMain = Nothing
                     gIinitializing = True
                     gMainSubmoduleOnPage = 0
+                    gEMFACID = ""
                     TestProgram.FileToPick = file
                     TestProgram.Answer = "OK"
                     TestProgram.Messages.Clear()
@@ -111,6 +113,7 @@ Public Class DesignDocumentTests
                     CalEEMod.My.MyProject.Forms.frmMain = Nothing
                     gIinitializing = True
                     gMainSubmoduleOnPage = 0
+                    gEMFACID = ""
                     TestProgram.MainForm.Show()
                     Application.DoEvents()
                 End Try

@@ -20,9 +20,12 @@ Public Class ReportTests
     Public Sub RunReportShowsTheProjectsEmissions()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
+                            f.NewProjectToolStripMenuItem.PerformClick()
                             Project.EnterProjectCharacteristics()
                             Project.EnterLandUses()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
                             datagridhandling.RecalcAllDefaults(True)
+                            datagridhandling.ReloadPage()
                             Assert.True(f.ChangeToSubModule("Reporting", "", ""))
                             datagridhandling.LoadSeasonChoices()
                             f.cbxSeason.SelectedIndex = f.cbxSeason.FindStringExact("Annual")
