@@ -42,8 +42,15 @@ Public Class DefaultsTests
                             grid.CurrentCell = grid.Rows(0).Cells("LotAcreage")
                             f.Button170.PerformClick()
                             Assert.Equal(7.68, CDbl(grid.Rows(0).Cells("LotAcreage").Value), 6)
+
+                            ' A value picked in a drop-down cell cascades too (24 low rise apartments x 0.06 acres).
+                            grid.CurrentCell = grid.Rows(0).Cells("LandUseSubType")
+                            grid.BeginEdit(True)
+                            CType(grid.EditingControl, ComboBox).SelectedIndex = CType(grid.EditingControl, ComboBox).FindStringExact("Apartments Low Rise")
+                            grid.CurrentCell = grid.Rows(0).Cells("LotAcreage")
+                            Application.DoEvents()
                             Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""), String.Join("|", TestProgram.Messages))
-                            Assert.Equal("24=7.68", Project.Rows("select LandUseUnitAmount, LotAcreage from tblLandUse where LineID = 1"))
+                            Assert.Equal("Apartments Low Rise=24=1.44", Project.Rows("select LandUseSubType, LandUseUnitAmount, LotAcreage from tblLandUse where LineID = 1"))
                         End Sub)
     End Sub
 End Class
