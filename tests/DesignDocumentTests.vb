@@ -29,6 +29,17 @@ Public Class DesignDocumentTests
         Return String.Join(",", From r In t.Rows.Cast(Of DataRow)() Where r(0) = table Select r(1) & " " & r(2))
     End Function
 
+    ''' <summary>Starts a new main window, with the globals a new process starts with.</summary>
+    Private Shared Sub StartAgain()
+        conn.Close()
+        CalEEMod.My.MyProject.Forms.frmMain = Nothing
+        gIinitializing = True
+        gMainSubmoduleOnPage = 0
+        gEMFACID = ""
+        TestProgram.MainForm.Show()
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub ADesignWorkbookBuildsTheTablesAndLoadsTheSheets()
         TestProgram.Run(
@@ -76,17 +87,10 @@ Public Class DesignDocumentTests
                 System.IO.File.Copy(beside, beside & ".keep", True)
                 Try
                     System.IO.File.WriteAllBytes(beside, {})
-                    conn.Close()
-                    ' A new main window, with the globals a new process starts with.
-                    CalEEMod.My.MyProject.Forms.frmMain = Nothing
-                    gIinitializing = True
-                    gMainSubmoduleOnPage = 0
-                    gEMFACID = ""
                     TestProgram.FileToPick = file
                     TestProgram.Answer = "OK"
                     TestProgram.Messages.Clear()
-                    TestProgram.MainForm.Show()
-                    Application.DoEvents()
+                    StartAgain()
                     Assert.Contains(TestProgram.Messages, Function(m) m.Contains("Database is missing or corrupt.  Please select a definition file."))
                     Assert.Contains(TestProgram.Messages, Function(m) m.Contains("Import Complete"))
                     ' The lookup sheet's extra column is reported and skipped; its rows load.
@@ -109,13 +113,7 @@ Public Class DesignDocumentTests
                 Finally
                     System.IO.File.Copy(beside & ".keep", beside, True)
                     System.IO.File.Delete(beside & ".keep")
-                    conn.Close()
-                    CalEEMod.My.MyProject.Forms.frmMain = Nothing
-                    gIinitializing = True
-                    gMainSubmoduleOnPage = 0
-                    gEMFACID = ""
-                    TestProgram.MainForm.Show()
-                    Application.DoEvents()
+                    StartAgain()
                 End Try
             End Sub)
     End Sub
