@@ -59,15 +59,20 @@ Partial Public Class frmMain
         ' this handler run only if the cell was dirty on entry.
         DirtyCheck = dgrid.IsCurrentCellDirty
         ' Mono's grid never reports its current cell dirty: there an edited value is parsed into the cell here and counts as the change.
-        If Not DirtyCheck AndAlso dgrid.IsCurrentCellInEditMode AndAlso DbValueToString(e.FormattedValue) <> DbValueToString(dgcell.FormattedValue) Then dgcell.Value = If(TypeOf dgcell Is DataGridViewComboBoxCell, dgcell.ParseFormattedValue(e.FormattedValue, dgcell.InheritedStyle, Nothing, Nothing), e.FormattedValue) : DirtyCheck = True
+        ' The comparisons below use the cell's value from before that.
+        Dim cellValue As Object = dgcell.Value
+        If Not DirtyCheck AndAlso dgrid.IsCurrentCellInEditMode AndAlso DbValueToString(e.FormattedValue) <> DbValueToString(dgcell.FormattedValue) Then
+            dgcell.Value = If(TypeOf dgcell Is DataGridViewComboBoxCell, dgcell.ParseFormattedValue(e.FormattedValue, dgcell.InheritedStyle, Nothing, Nothing), e.FormattedValue)
+            DirtyCheck = True
+        End If
         udtActiveTable = New DataTable
 
         'check to see if the value changed
         If InStr(1, gSubModule(Val(sender.tag)).DirtyFieldList & ", ", ", " & dgcell.OwningColumn.Tag & ", ") = 0 And _
         gSubModule(Val(sender.tag)).DirtyFieldList <> "All" And _
-        IIf(IsNumeric(DbValueToString(dgcell.Value)) And IsNumeric(e.FormattedValue), _
-            Val(Replace(DbValueToString(dgcell.Value), ", ", "")) <> Val(Replace(DbValueToString(e.FormattedValue), ", ", "")), _
-            DbValueToString(dgcell.Value) <> DbValueToString(e.FormattedValue)) Then
+        IIf(IsNumeric(DbValueToString(cellValue)) And IsNumeric(e.FormattedValue), _
+            Val(Replace(DbValueToString(cellValue), ", ", "")) <> Val(Replace(DbValueToString(e.FormattedValue), ", ", "")), _
+            DbValueToString(cellValue) <> DbValueToString(e.FormattedValue)) Then
 
             gSubModule(Val(sender.tag)).DirtyFieldList = gSubModule(Val(sender.tag)).DirtyFieldList & ", " & dgcell.OwningColumn.Tag
         End If
@@ -75,7 +80,7 @@ Partial Public Class frmMain
         If gDisableFieldChanges Then
 
         Else
-            If DbValueToString(dgcell.Value) <> DbValueToString(e.FormattedValue) AndAlso (dgcell.OwningColumn.Tag = "NumDays" Or dgcell.OwningColumn.Tag = "NumDaysWeek" Or dgcell.OwningColumn.Tag = "PhaseEndDate" Or dgcell.OwningColumn.Tag = "PhaseStartDate") Then
+            If DbValueToString(cellValue) <> DbValueToString(e.FormattedValue) AndAlso (dgcell.OwningColumn.Tag = "NumDays" Or dgcell.OwningColumn.Tag = "NumDaysWeek" Or dgcell.OwningColumn.Tag = "PhaseEndDate" Or dgcell.OwningColumn.Tag = "PhaseStartDate") Then
                 'try to calculumate num of days, numofdaysperweek, endate
                 For Each cell As DataGridViewCell In dgrid.Rows.Item(e.RowIndex).Cells
                     If cell.OwningColumn.Tag = "PhaseStartDate" Then

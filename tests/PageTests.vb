@@ -32,8 +32,52 @@ Public Class PageTests
                             Assert.Equal("3.5", f.txtWindSpeed.Text)
                             Dim row = f.DataGridPollutants.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("LineID").Value, lineID))
                             Assert.Equal(False, row.Cells("PollutantSelection").Value)
-                            queries.RunQuery("update tblPollutants set PollutantSelection = 1")
-                            datagridhandling.ReloadPage()
+
+                            ' Clear All and Select All set the whole column as the check boxes show it, and each choice is saved on its own.
+                            f.btnClearAllPollutants.PerformClick()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal("", Project.Rows("select LineID from tblPollutants where PollutantSelection = 1"))
+                            Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""))
+                            f.btnSelectAllPollutants.PerformClick()
+                            Assert.All(f.DataGridPollutants.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(True, r.Cells("PollutantSelection").FormattedValue))
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal("", Project.Rows("select LineID from tblPollutants where PollutantSelection = 0"))
+                        End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PhaseEditIsSavedOnItsOwnAndReCalculateChainsThePhases()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            f.NewProjectToolStripMenuItem.PerformClick()
+                            Project.EnterProjectCharacteristics()
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
+                            Dim g = f.DataGridConstructionPhase
+                            Dim row = g.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("PhaseType").Value, "Demolition"))
+                            Dim endDate = CDate(row.Cells("PhaseEndDate").Value)
+                            ' Five more working days move the phase's end date on.
+                            g.Focus()
+                            g.CurrentCell = row.Cells("NumDays")
+                            g.BeginEdit(True)
+                            g.EditingControl.Text = CStr(CInt(row.Cells("NumDays").Value) + 5)
+                            g.CurrentCell = row.Cells("PhaseName")
+                            Application.DoEvents()
+                            Assert.True(CDate(row.Cells("PhaseEndDate").Value) > endDate)
+                            endDate = CDate(row.Cells("PhaseEndDate").Value)
+
+                            ' Re-Calculate starts each phase the day after the one before it ends, also when pressed again.
+                            f.ButtonRecalculatePhase.PerformClick()
+                            f.ButtonRecalculatePhase.PerformClick()
+                            For i = 1 To g.Rows.Count - 2
+                                Assert.Equal(g.Columns.Count, g.Rows(i).Cells.Count)
+                                Assert.Equal(CDate(g.Rows(i - 1).Cells("PhaseEndDate").Value).AddDays(1), CDate(g.Rows(i).Cells("PhaseStartDate").Value))
+                            Next
+
+                            ' The edit, the only change on the page, is saved when the page is left (its justification given).
+                            f.txtConstructionPhaseRemarks.Text = "Longer demolition"
+                            TestProgram.Messages.Clear()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal(endDate.ToString("yyyy-MM-dd"), CDate(Project.Rows("select PhaseEndDate from tblConstructionPhase where PhaseType = 'Demolition'")).ToString("yyyy-MM-dd"))
                         End Sub)
     End Sub
 End Class
