@@ -123,8 +123,12 @@ Partial Public Class frmMain
         Next
         Dim row As DataGridViewRow
         For Each row In DGV.Rows
-            row.Cells(intCol).Value = 1
+            row.Cells(intCol).Value = True
         Next
+        ' The column counts as changed, as after a hand edit, so that the page saves it.
+        If InStr(1, gSubModule(Val(DGV.Tag)).DirtyFieldList & ", ", ", PollutantSelection, ") = 0 And gSubModule(Val(DGV.Tag)).DirtyFieldList <> "All" Then
+            gSubModule(Val(DGV.Tag)).DirtyFieldList = gSubModule(Val(DGV.Tag)).DirtyFieldList & ", PollutantSelection"
+        End If
     End Sub
 
     Private Sub btnClearAllPollutants_Click(sender As Object, e As System.EventArgs) Handles btnClearAllPollutants.Click
@@ -139,8 +143,12 @@ Partial Public Class frmMain
         Next
         Dim row As DataGridViewRow
         For Each row In DGV.Rows
-            row.Cells(intCol).Value = 0
+            row.Cells(intCol).Value = False
         Next
+        ' The column counts as changed, as after a hand edit, so that the page saves it.
+        If InStr(1, gSubModule(Val(DGV.Tag)).DirtyFieldList & ", ", ", PollutantSelection, ") = 0 And gSubModule(Val(DGV.Tag)).DirtyFieldList <> "All" Then
+            gSubModule(Val(DGV.Tag)).DirtyFieldList = gSubModule(Val(DGV.Tag)).DirtyFieldList & ", PollutantSelection"
+        End If
 
     End Sub
 
@@ -346,7 +354,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub dtpConstructionPhaseStartDate_TextChanged(sender As Object, e As EventArgs) Handles dtpConstructionPhaseStartDate.TextChanged
+    Private Sub dtpConstructionPhaseStartDate_TextChanged(sender As Object, e As EventArgs) Handles dtpConstructionPhaseStartDate.TextChanged, dtpConstructionPhaseStartDate.ValueChanged
         ' During a file import, changes to the date do not reach ResetTimer. Only edits made
         ' outside an import restart the timer.
         If Not gImportingDataFromFile Then
