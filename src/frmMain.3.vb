@@ -63,6 +63,9 @@ Partial Public Class frmMain
         ElseIf answer = 6 Then
             'see if file save is allowed
 
+            ' A field reports its change when it loses focus (Validated), which a menu click does not
+            ' cause: the field being typed in reports it here, before the page is saved.
+            If gLastControlFocus IsNot Nothing AndAlso gLastControlFocus.Focused Then Field_Change(gLastControlFocus, EventArgs.Empty)
             If datagridhandling.SavePage(0, 0, True) = True Then 'true = going to hidden change tab
                 If sender.name = "SaveAsToolStripMenuItem" Or gProjectFileName = "" Then
                     ' The dialog starts in the user folder when no project file is set yet,

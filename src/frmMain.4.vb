@@ -22,6 +22,9 @@ Partial Public Class frmMain
         Dim sFiles() As String
         Dim i As Integer
 
+        ' A field reports its change when it loses focus (Validated), which a menu click does not
+        ' cause: the field being typed in reports it here, before the page is saved.
+        If gLastControlFocus IsNot Nothing AndAlso gLastControlFocus.Focused Then Field_Change(gLastControlFocus, EventArgs.Empty)
         ' Nothing is written to the file unless the current page's edits are saved to the tables
         ' first.
         If datagridhandling.SavePage(0, 0, CascadeDefaultsCheckbox.Checked) Then

@@ -9,13 +9,23 @@ Public Class ProjectFileTests
                             Project.EnterLandUses()
                             ' The defaults a new project gets follow from its land uses (construction phases among them).
                             datagridhandling.RecalcAllDefaults(True)
+                            ' A new start of construction re-dates the phases (once the picker settles).
+                            f.dtpConstructionPhaseStartDate.Value = New Date(2026, 11, 2)
+                            Dim settled = Date.Now.AddSeconds(5)
+                            Do While Date.Now < settled AndAlso Project.Rows("select min(PhaseStartDate) from tblConstructionPhase") <> "11/2/2026 12:00:00 AM"
+                                Application.DoEvents()
+                            Loop
                             Dim landUses As String = Project.Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID")
-                            Dim phases As String = Project.Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName")
-                            Assert.NotEqual("", phases)
+                            Dim phases As String = Project.Rows("select PhaseName, PhaseType, PhaseStartDate from tblConstructionPhase order by PhaseName")
+                            Assert.Contains("=11/2/2026 12:00:00 AM", phases)
                             Dim file As String = TestProgram.NewFile("calEEModProject", ".xls")
                             TestProgram.FileToPick = file
                             TestProgram.Messages.Clear()
                             f.SaveAsToolStripMenuItem.PerformClick()
+                            ' A name typed just before Save, the field still being typed in.
+                            f.txtProjectName.Focus()
+                            f.txtProjectName.Text = "Typed project"
+                            f.SaveToolStripMenuItem.PerformClick()
                             Assert.Contains(TestProgram.Messages, Function(m) m.Contains("File was saved successfully."))
                             Assert.True(IO.File.Exists(file))
 
@@ -24,7 +34,8 @@ Public Class ProjectFileTests
                             f.OpenProjectToolStripMenuItem.PerformClick()
                             Assert.Equal("Single Family Housing=12;Strip Mall=3.5", landUses)
                             Assert.Equal(landUses, Project.Rows("select LandUseSubType, LandUseUnitAmount from tblLandUse order by LineID"))
-                            Assert.Equal(phases, Project.Rows("select PhaseName, PhaseType from tblConstructionPhase order by PhaseName"))
+                            Assert.Equal(phases, Project.Rows("select PhaseName, PhaseType, PhaseStartDate from tblConstructionPhase order by PhaseName"))
+                            Assert.Equal("Typed project=11/2/2026 12:00:00 AM", Project.Rows("select ProjectName, ConstructionPhaseStartDate from tblProjectCharacteristics"))
                             Assert.Equal(file, gProjectFileName)
                         End Sub)
     End Sub
