@@ -34,6 +34,9 @@ Public Class HelpTests
                             Dim args As String = HelpArguments()
                             Assert.Contains("page=" & page & "=OpenActions", args)
                             Assert.Contains("HelpFileCalEEMod.pdf", args)
+                            ' Every page a sub-module asks for is in the help document.
+                            Dim count = CInt(Text.RegularExpressions.Regex.Match(File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(frmMain).Assembly.Location), "HelpFileCalEEMod.pdf")), "/Count (\d+)").Groups(1).Value)
+                            Assert.InRange(gSubModule.Max(Function(s) s.HelpFilePageNumber), 1, count)
 
                             Assert.True(TestProgram.MainForm.ChangeToSubModule("Reporting", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.Contains("page=31=OpenActions", HelpArguments())
