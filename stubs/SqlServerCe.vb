@@ -61,13 +61,6 @@ Namespace System.Data.SqlServerCe
         Private ReadOnly schema As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.OrdinalIgnoreCase)
         Private Shared registered As Boolean
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(connectionString As String)
-            cs = connectionString
-        End Sub
-
         Friend Shared Function FileOf(connectionString As String) As String
             Dim b As New DbConnectionStringBuilder With {.ConnectionString = connectionString}
             Dim f As Object = Nothing
@@ -142,10 +135,6 @@ Namespace System.Data.SqlServerCe
 
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As DbTransaction
             Return New SqlCeTransaction(Me, Inner.BeginTransaction())
-        End Function
-
-        Public Shadows Function BeginTransaction() As SqlCeTransaction
-            Return BeginDbTransaction(IsolationLevel.Unspecified)
         End Function
 
         Protected Overrides Function CreateDbCommand() As DbCommand
@@ -357,14 +346,6 @@ Namespace System.Data.SqlServerCe
         Public Shadows Property Connection As SqlCeConnection
         Public Shadows Property Transaction As SqlCeTransaction
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(commandText As String, Optional connection As SqlCeConnection = Nothing)
-            Me.CommandText = commandText
-            Me.Connection = connection
-        End Sub
-
         Protected Overrides Property DbConnection As DbConnection
             Get
                 Return Connection
@@ -453,13 +434,6 @@ Namespace System.Data.SqlServerCe
 
     Public Class SqlCeDataAdapter
         Inherits DbDataAdapter
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(selectCommand As SqlCeCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
 
         Public Shadows Property SelectCommand As SqlCeCommand
             Get
