@@ -7,9 +7,9 @@ Public Class CalculationTests
             queries.RunQuery("delete from " & t)
         Next
         queries.RunQuery("insert into tblConstructionPhase (LineID,PhaseNumber,PhaseName,PhaseType,PhaseStartDate,PhaseEndDate,NumDaysWeek,NumDays) values (1,1,'Grading','Grading','2024/01/01','2024/01/31',5,23)")
-        queries.RunQuery("insert into tblOffRoadEquipment (LineID,PhaseName,OffRoadEquipmentType,OffRoadEquipmentUnitAmount,UsageHours,HorsePower,LoadFactor) values (1,'Grading','Graders',1," & hours & ",187,0.41)")
+        Project.Run("insert into tblOffRoadEquipment (LineID,PhaseName,OffRoadEquipmentType,OffRoadEquipmentUnitAmount,UsageHours,HorsePower,LoadFactor) values (1,'Grading','Graders',1,@p0,187,0.41)", hours)
         queries.RunQuery("insert into tblTripsAndVMT (LineID,PhaseName,WorkerTripNumber,VendorTripNumber,HaulingTripNumber,WorkerTripLength,VendorTripLength,HaulingTripLength,WorkerVehicleClass) values (1,'Grading',15,0,0,10,6.5,20,'LD_Mix')")
-        queries.RunQuery("insert into tblConstEquipMitigation (LineID,ConstMitigationEquipmentType,FuelType,Tier,NumberOfEquipmentMitigated,TotalNumberOfEquipmentMitigated,DPF,OxidationCatalyst) values (1,'Graders','Diesel','" & tier & "',1,1,'No Change',0)")
+        Project.Run("insert into tblConstEquipMitigation (LineID,ConstMitigationEquipmentType,FuelType,Tier,NumberOfEquipmentMitigated,TotalNumberOfEquipmentMitigated,DPF,OxidationCatalyst) values (1,'Graders','Diesel',@p0,1,1,'No Change',0)", tier)
         Dim empty As udtSubModuleInfo
         calcs.RecalculateEmissions(empty, "", "")
         Dim dt As New DataTable

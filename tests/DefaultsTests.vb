@@ -13,12 +13,7 @@ Public Class DefaultsTests
     Public Sub LandUsesGiveTheirDefaultedRowsAndTheDefaultButtonRestoresThem()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
-                            f.NewProjectToolStripMenuItem.PerformClick()
-                            Project.EnterProjectCharacteristics()
-                            Project.EnterLandUses()
-                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
-                            datagridhandling.RecalcAllDefaults(True)
-                            datagridhandling.ReloadPage()
+                            Project.NewWithLandUses()
                             ' Size defaults follow the land use's unit amount (12 dwelling units x 0.32 acres).
                             Assert.Equal("Single Family Housing=3.84", Project.Rows("select LandUseSubType, LotAcreage from tblLandUse where LineID = 1"))
                             ' Each land use gets its row on the pages that follow the land uses, the fleet mix its shares.

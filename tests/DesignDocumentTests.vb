@@ -17,12 +17,6 @@ Public Class DesignDocumentTests
         Return t
     End Function
 
-    Private Shared Function Query(sql As String) As String
-        Dim t As New DataTable
-        queries.RunQuery(sql, t)
-        Return String.Join(";", t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
-    End Function
-
     Private Shared Function Columns(table As String) As String
         Dim t As New DataTable
         queries.RunQuery("select TABLE_NAME, COLUMN_NAME, DATA_TYPE from INFORMATION_SCHEMA.COLUMNS order by TABLE_NAME, ORDINAL_POSITION", t)
@@ -99,17 +93,17 @@ Public Class DesignDocumentTests
                     Assert.Equal("LineID int,PhaseName nvarchar,PhaseType nvarchar,NumDaysWeek float,PhaseStartDate datetime,PhaseEndDate datetime,PhaseNumber int", Columns("tblConstructionPhase"))
                     Assert.Equal("LineID int,DefaultPhaseName nvarchar,DefaultNumDaysWeek float", Columns("defConstructionPhase"))
                     Assert.Equal("LineID int,PollutantFullName nvarchar,PollutantName nvarchar,PollutantSelection bit,PollutantType nvarchar,DisplayOrder int", Columns("tblPollutants"))
-                    Assert.Contains("tblConstructionPhase|IX_PhaseName", Query("select TABLE_NAME, INDEX_NAME from INFORMATION_SCHEMA.INDEXES").Split(";"c))
-                    Assert.Equal("A|Annual;S|Summer;W|Winter", Query("select Season, SeasonName from lkpSeason order by Season"))
-                    Assert.Equal("Demolition|1;Grading|2", Query("select ConstructionPhaseType, DisplayOrder from lkpPhaseType order by DisplayOrder"))
+                    Assert.Contains("tblConstructionPhase=IX_PhaseName", Project.Rows("select TABLE_NAME, INDEX_NAME from INFORMATION_SCHEMA.INDEXES").Split(";"c))
+                    Assert.Equal("A=Annual;S=Summer;W=Winter", Project.Rows("select Season, SeasonName from lkpSeason order by Season"))
+                    Assert.Equal("Demolition=1;Grading=2", Project.Rows("select ConstructionPhaseType, DisplayOrder from lkpPhaseType order by DisplayOrder"))
                     ' The main window opens on the new database, its defaults recalculated: the phases follow the new phase types.
                     Assert.True(TestProgram.MainForm.Visible)
                     Assert.Equal("ModuleProjectCharacteristics", TestProgram.MainForm.Tab.SelectedTab.Name)
-                    Assert.Equal("Demolition|5;Grading|5", Query("select PhaseName, NumDaysWeek from tblConstructionPhase order by PhaseNumber"))
+                    Assert.Equal("Demolition=5;Grading=5", Project.Rows("select PhaseName, NumDaysWeek from tblConstructionPhase order by PhaseNumber"))
                     ' Grouped fields share the group's lowest order (constants 999); pollutants become calculated fields and rows.
-                    Assert.Equal("PhaseName|1;PhaseType|1;NumDaysWeek|999;ROG|;CO2E|", Query("select DataFieldName, DefaultGroupingOrder from sysSubModuleFields where SubModuleID=3 and GridFieldOrder between 1 and 3 order by IsCalculatedField, GridFieldOrder"))
-                    Assert.Equal("ROG|Criteria;CO2E|GHG", Query("select PollutantName, PollutantType from tblPollutants order by LineID"))
-                    Assert.Equal("3", Query("select Success from sysSuccessfullyCreated"))
+                    Assert.Equal("PhaseName=1;PhaseType=1;NumDaysWeek=999;ROG=;CO2E=", Project.Rows("select DataFieldName, DefaultGroupingOrder from sysSubModuleFields where SubModuleID=3 and GridFieldOrder between 1 and 3 order by IsCalculatedField, GridFieldOrder"))
+                    Assert.Equal("ROG=Criteria;CO2E=GHG", Project.Rows("select PollutantName, PollutantType from tblPollutants order by LineID"))
+                    Assert.Equal("3", Project.Rows("select Success from sysSuccessfullyCreated"))
                 Finally
                     System.IO.File.Copy(beside & ".keep", beside, True)
                     System.IO.File.Delete(beside & ".keep")

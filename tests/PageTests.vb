@@ -22,7 +22,7 @@ Public Class PageTests
                             Dim t As New DataTable
                             queries.RunQuery("select WindSpeed from tblProjectCharacteristics", t)
                             Assert.Equal(3.5, CDbl(t.Rows(0)(0)))
-                            queries.RunQuery("select PollutantSelection from tblPollutants where LineID=" & lineID, t)
+                            t = Project.Run("select PollutantSelection from tblPollutants where LineID=@p0", lineID)
                             Assert.Equal(False, t.Rows(0)(0))
 
                             ' Back on the page, an unsaved edit is dropped by Undo, which shows the saved values.

@@ -26,10 +26,32 @@ Public Module Project
         queries.RunQuery("insert into tblLandUse (LineID, LandUseType, LandUseSubType, LandUseUnitAmount, LandUseSizeMetric) values (2, 'Commercial', 'Strip Mall', 3.5, '1000sqft')")
     End Sub
 
-    ''' <summary>A query's rows as text: fields joined by "=", rows by ";".</summary>
-    Public Function Rows(sql As String) As String
+    ''' <summary>A new project with the two land uses, its defaults calculated, on the Land Use page.</summary>
+    Public Sub NewWithLandUses()
+        Dim f = TestProgram.MainForm
+        f.NewProjectToolStripMenuItem.PerformClick()
+        EnterProjectCharacteristics()
+        EnterLandUses()
+        Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+        datagridhandling.RecalcAllDefaults(True)
+        datagridhandling.ReloadPage()
+    End Sub
+
+    ''' <summary>A statement's result; its values are the parameters @p0, @p1, ...</summary>
+    Public Function Run(sql As String, ParamArray values() As Object) As DataTable
         Dim t As New DataTable
-        queries.RunQuery(sql, t)
-        Return String.Join(";", t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("=", r.ItemArray)))
+        Using query As New System.Data.SqlServerCe.SqlCeCommand With {.Connection = conn, .CommandText = sql}
+            For i = 0 To values.Length - 1
+                query.Parameters.Add("@p" & i, values(i))
+            Next
+            Dim adapter As New System.Data.SqlServerCe.SqlCeDataAdapter With {.SelectCommand = query}
+            adapter.Fill(t)
+        End Using
+        Return t
+    End Function
+
+    ''' <summary>A query's rows as text: fields joined by "=", rows by ";".</summary>
+    Public Function Rows(sql As String, ParamArray values() As Object) As String
+        Return String.Join(";", Run(sql, values).Rows.Cast(Of DataRow).Select(Function(r) String.Join("=", r.ItemArray)))
     End Function
 End Module

@@ -10,22 +10,15 @@ Public Class ReportTests
         Return result
     End Function
 
-    Private Shared Function Sum(sql As String) As Double
-        Dim t As New DataTable
-        queries.RunQuery(sql, t)
-        Return CDbl(t.Rows(0)(0))
+    Private Shared Function Sum(sql As String, ParamArray values() As Object) As Double
+        Return CDbl(Project.Run(sql, values).Rows(0)(0))
     End Function
 
     <Fact>
     Public Sub RunReportShowsTheProjectsEmissions()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
-                            f.NewProjectToolStripMenuItem.PerformClick()
-                            Project.EnterProjectCharacteristics()
-                            Project.EnterLandUses()
-                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
-                            datagridhandling.RecalcAllDefaults(True)
-                            datagridhandling.ReloadPage()
+                            Project.NewWithLandUses()
                             Assert.True(f.ChangeToSubModule("Reporting", "", ""))
                             datagridhandling.LoadSeasonChoices()
                             f.cbxSeason.SelectedIndex = f.cbxSeason.FindStringExact("Annual")
@@ -47,12 +40,13 @@ Public Class ReportTests
                             Assert.True(CDbl(mobile("NOx")) > 0)
 
                             ' Low VOC cleaning supplies lower the mitigated consumer product ROG only.
-                            Dim consumer = "select sum(ROG) from clcEmissionsDetail where Season='A' and SubModuleID=" & StartupTests.SubModuleOfTable("tblConsumerProducts").SubModuleID & " and MitigationFlag is "
+                            Dim consumer = "select sum(ROG) from clcEmissionsDetail where Season='A' and SubModuleID=@p0 and MitigationFlag is "
+                            Dim id = StartupTests.SubModuleOfTable("tblConsumerProducts").SubModuleID
                             Dim empty As udtSubModuleInfo
                             queries.RunQuery("update tblAreaMitigation set UseLowVOCCleaningSuppliesCheck=1")
                             calcs.RecalculateEmissions(empty, "", "")
                             queries.RunQuery("update tblAreaMitigation set UseLowVOCCleaningSuppliesCheck=0")
-                            Assert.True(Sum(consumer & "not null") < Sum(consumer & "null"))
+                            Assert.True(Sum(consumer & "not null", id) < Sum(consumer & "null", id))
                         End Sub)
     End Sub
 End Class
