@@ -560,7 +560,7 @@ Partial Public Class DataGridHandler
     ''' field name, hidden Default and lookup columns) and filled from GetGridFillQueryString. The
     ''' grid is unbound, so the per-row combo cells stay when it is shown or sorted. The LineIDs and
     ''' phases read are kept for the save, and Timer1 then checks the cells and highlights. With a
-    ''' row, only that row's drop-down cells are rebuilt, and a new row gets the current season.
+    ''' row, only that row's drop-down cells are rebuilt.
     ''' Drop-down and date columns are forced: date columns hold CalendarCells, and each drop-down
     ''' cell becomes a combo filled from the lookups of its own row.
     ''' </summary>
@@ -570,7 +570,6 @@ Partial Public Class DataGridHandler
         Dim dt As New DataTable
         Dim dd As New DataTable
         Dim lst As DataTable
-        Dim lists As New Dictionary(Of String, DataTable)
         Dim dr As DataRow
         Dim ddRows() As DataRow
         Dim col As DataGridViewColumn
@@ -644,9 +643,6 @@ Partial Public Class DataGridHandler
                     If dt.Columns.Contains("PhaseNumber") Then SubModule.OriginalPhaseNumbers(n) = CStr(Val(DbValueToString(dr("PhaseNumber"))))
                     If dt.Columns.Contains("PhaseName") Then SubModule.OriginalPhaseNames(n) = DbValueToString(dr("PhaseName"))
                 Next
-            ElseIf row.IsNewRow And SubModule.RequiresSeason And dg.Columns.Contains("Season") Then
-                ' Nothing else stamps the season on a new seasonal row.
-                row.Cells("Season").Value = gSeason
             End If
 
             ' A failure leaves an editable combo holding the value, so Timer1 does not reload again.
@@ -670,27 +666,14 @@ Partial Public Class DataGridHandler
                                 queries.GetLookupValuesForDefaultOrDropDown(ddRows(0), objRow.Cells(col.Index), objRow, False, lookupvalues)
                                 SaveStatement = queries.GetDropDownQueryString(ddRows(0)("dropdowntypename"), False, lookupvalues, DefaultTextField, DefaultValueField)
                             End If
-                            ' Rows with the same lookups share one list.
-                            If lists.ContainsKey(SaveStatement) Then
-                                lst = lists(SaveStatement)
-                            Else
-                                lst = New DataTable
-                                lists.Add(SaveStatement, lst)
-                                queries.RunQuery(SaveStatement, lst)
-                            End If
+                            lst = New DataTable
+                            queries.RunQuery(SaveStatement, lst)
                             If lst.Columns.Count = 0 OrElse DbValueToBoolean(ddRows(0)("UserCanOverride")) Then
                                 FillComboManually(comboCell, lst, "TextField", "ValueField")
                             Else
                                 comboCell.DisplayMember = "TextField"
                                 comboCell.ValueMember = "ValueField"
                                 comboCell.DataSource = lst
-                                ' A stored value missing from a fixed list is added to a copy, so
-                                ' DataError does not clear it.
-                                If CellValue <> "" AndAlso Not ComboContains(comboCell, CellValue) Then
-                                    lst = lst.Copy
-                                    lst.Rows.Add(CellValue, CellValue)
-                                    comboCell.DataSource = lst
-                                End If
                                 comboCell.Tag = "UserCannotEdit"
                             End If
                         Catch ex As Exception
