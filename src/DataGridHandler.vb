@@ -683,8 +683,12 @@ Partial Public Class DataGridHandler
                         comboCell.DisplayStyleForCurrentCellOnly = True
                         comboCell.AutoComplete = True
                         objRow.Cells(col.Index) = comboCell
-                        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped.
-                        If objRow.Cells.Count > dg.Columns.Count Then objRow.Cells.RemoveAt(col.Index + 1)
+                        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped. Mono's
+                        ' grid keeps a dropped current cell as current, so the new cell takes its place.
+                        If objRow.Cells.Count > dg.Columns.Count Then
+                            If dg.CurrentCell Is objRow.Cells(col.Index + 1) Then dg.CurrentCell = comboCell
+                            objRow.Cells.RemoveAt(col.Index + 1)
+                        End If
                         comboCell.Value = IIf(CellValue = "" And comboCell.Tag = "UserCannotEdit", DBNull.Value, CellValue)
                     Next
                 End If
@@ -1720,6 +1724,13 @@ keepgoing:
         Dim CellNum As Integer
         Dim TopLevel As Boolean
 
+        ' Mono reads the cells of the grid's new row as empty until the edit that adds the row has
+        ' ended, so the triggers of a field changed there run once it has.
+        If Not dataGridViewCell Is Nothing AndAlso dataGridViewCell.OwningRow.IsNewRow Then
+            dataGridViewCell.DataGridView.BeginInvoke(New MethodInvoker(Sub() If Not dataGridViewCell.OwningRow.IsNewRow Then CheckForTriggers(subModule, onScreenOnly, dataGridViewCell, control, cascadingFieldName)))
+            Exit Sub
+        End If
+
         owningGrid = Nothing
         If (Not dataGridViewCell Is Nothing) Then
             j = dataGridViewCell.ColumnIndex
@@ -2146,7 +2157,12 @@ keepgoing:
 
                 Try
                     rowgrid.Cells.Item(dgCellIdx) = comboCell
-                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then rowgrid.Cells.RemoveAt(dgCellIdx + 1)
+                    ' Where assigning a cell inserts it (Mono), the displaced cell is dropped. Mono's grid
+                    ' keeps a dropped current cell as current, so the new cell takes its place.
+                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then
+                        If rowgrid.DataGridView.CurrentCell Is rowgrid.Cells(dgCellIdx + 1) Then rowgrid.DataGridView.CurrentCell = comboCell
+                        rowgrid.Cells.RemoveAt(dgCellIdx + 1)
+                    End If
                 Catch ex1 As Exception
                     Logger.Log(LoggerType.Error, "Error in clsDataGridHandling.", ex1)
                 End Try

@@ -53,4 +53,28 @@ Public Class DefaultsTests
                             Assert.Equal("Apartments Low Rise=24=1.44", Project.Rows("select LandUseSubType, LandUseUnitAmount, LotAcreage from tblLandUse where LineID = 1"))
                         End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ATypePickedInANewLandUseRowNarrowsItsSubtypes()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            f.NewProjectToolStripMenuItem.PerformClick()
+                            Project.EnterProjectCharacteristics()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            ' A click into the empty grid's new row gives the type's list there.
+                            Dim grid = f.DataGridLandUse
+                            grid.Focus()
+                            grid.CurrentCell = grid.Rows(0).Cells("LandUseType")
+                            GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, 0)})
+                            grid.BeginEdit(True)
+                            Dim combo As ComboBox = grid.EditingControl
+                            combo.SelectedIndex = combo.FindStringExact("Residential")
+                            ' A type picked there narrows the subtypes to its own, in the cell the user moves on to.
+                            grid.CurrentCell = grid.Rows(0).Cells("LandUseSubType")
+                            Application.DoEvents()
+                            Dim subtypes = CType(grid.Rows(0).Cells("LandUseSubType"), DataGridViewComboBoxCell).Items.Cast(Of DataRowView).Select(Function(r) CStr(r("ValueField")))
+                            Assert.Equal(Project.Rows("select distinct LandUseSubType from lkpLandUseTypes where LandUseType = 'Residential' order by LandUseSubType"), String.Join(";", subtypes))
+                            Assert.Same(grid.Rows(0).Cells("LandUseSubType"), grid.CurrentCell)
+                        End Sub)
+    End Sub
 End Class
