@@ -560,7 +560,7 @@ Partial Public Class DataGridHandler
     ''' field name, hidden Default and lookup columns) and filled from GetGridFillQueryString. The
     ''' grid is unbound, so the per-row combo cells stay when it is shown or sorted. The LineIDs and
     ''' phases read are kept for the save, and Timer1 then checks the cells and highlights. With a
-    ''' row, only that row's drop-down cells are rebuilt, and a new row gets the current season.
+    ''' row, only that row's drop-down cells are rebuilt.
     ''' Drop-down and date columns are forced: date columns hold CalendarCells, and each drop-down
     ''' cell becomes a combo filled from the lookups of its own row.
     ''' </summary>
@@ -570,7 +570,6 @@ Partial Public Class DataGridHandler
         Dim dt As New DataTable
         Dim dd As New DataTable
         Dim lst As DataTable
-        Dim lists As New Dictionary(Of String, DataTable)
         Dim dr As DataRow
         Dim ddRows() As DataRow
         Dim col As DataGridViewColumn
@@ -644,9 +643,6 @@ Partial Public Class DataGridHandler
                     If dt.Columns.Contains("PhaseNumber") Then SubModule.OriginalPhaseNumbers(n) = CStr(Val(DbValueToString(dr("PhaseNumber"))))
                     If dt.Columns.Contains("PhaseName") Then SubModule.OriginalPhaseNames(n) = DbValueToString(dr("PhaseName"))
                 Next
-            ElseIf row.IsNewRow And SubModule.RequiresSeason And dg.Columns.Contains("Season") Then
-                ' Nothing else stamps the season on a new seasonal row.
-                row.Cells("Season").Value = gSeason
             End If
 
             ' A failure leaves an editable combo holding the value, so Timer1 does not reload again.
@@ -670,27 +666,14 @@ Partial Public Class DataGridHandler
                                 queries.GetLookupValuesForDefaultOrDropDown(ddRows(0), objRow.Cells(col.Index), objRow, False, lookupvalues)
                                 SaveStatement = queries.GetDropDownQueryString(ddRows(0)("dropdowntypename"), False, lookupvalues, DefaultTextField, DefaultValueField)
                             End If
-                            ' Rows with the same lookups share one list.
-                            If lists.ContainsKey(SaveStatement) Then
-                                lst = lists(SaveStatement)
-                            Else
-                                lst = New DataTable
-                                lists.Add(SaveStatement, lst)
-                                queries.RunQuery(SaveStatement, lst)
-                            End If
+                            lst = New DataTable
+                            queries.RunQuery(SaveStatement, lst)
                             If lst.Columns.Count = 0 OrElse DbValueToBoolean(ddRows(0)("UserCanOverride")) Then
                                 FillComboManually(comboCell, lst, "TextField", "ValueField")
                             Else
                                 comboCell.DisplayMember = "TextField"
                                 comboCell.ValueMember = "ValueField"
                                 comboCell.DataSource = lst
-                                ' A stored value missing from a fixed list is added to a copy, so
-                                ' DataError does not clear it.
-                                If CellValue <> "" AndAlso Not ComboContains(comboCell, CellValue) Then
-                                    lst = lst.Copy
-                                    lst.Rows.Add(CellValue, CellValue)
-                                    comboCell.DataSource = lst
-                                End If
                                 comboCell.Tag = "UserCannotEdit"
                             End If
                         Catch ex As Exception
@@ -700,8 +683,12 @@ Partial Public Class DataGridHandler
                         comboCell.DisplayStyleForCurrentCellOnly = True
                         comboCell.AutoComplete = True
                         objRow.Cells(col.Index) = comboCell
-                        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped.
-                        If objRow.Cells.Count > dg.Columns.Count Then objRow.Cells.RemoveAt(col.Index + 1)
+                        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped. Mono's
+                        ' grid keeps a dropped current cell as current, so the new cell takes its place.
+                        If objRow.Cells.Count > dg.Columns.Count Then
+                            If dg.CurrentCell Is objRow.Cells(col.Index + 1) Then dg.CurrentCell = comboCell
+                            objRow.Cells.RemoveAt(col.Index + 1)
+                        End If
                         comboCell.Value = IIf(CellValue = "" And comboCell.Tag = "UserCannotEdit", DBNull.Value, CellValue)
                     Next
                 End If
@@ -1737,6 +1724,13 @@ keepgoing:
         Dim CellNum As Integer
         Dim TopLevel As Boolean
 
+        ' Mono reads the cells of the grid's new row as empty until the edit that adds the row has
+        ' ended, so the triggers of a field changed there run once it has.
+        If Not dataGridViewCell Is Nothing AndAlso dataGridViewCell.OwningRow.IsNewRow Then
+            dataGridViewCell.DataGridView.BeginInvoke(New MethodInvoker(Sub() If Not dataGridViewCell.OwningRow.IsNewRow Then CheckForTriggers(subModule, onScreenOnly, dataGridViewCell, control, cascadingFieldName)))
+            Exit Sub
+        End If
+
         owningGrid = Nothing
         If (Not dataGridViewCell Is Nothing) Then
             j = dataGridViewCell.ColumnIndex
@@ -2163,7 +2157,12 @@ keepgoing:
 
                 Try
                     rowgrid.Cells.Item(dgCellIdx) = comboCell
-                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then rowgrid.Cells.RemoveAt(dgCellIdx + 1)
+                    ' Where assigning a cell inserts it (Mono), the displaced cell is dropped. Mono's grid
+                    ' keeps a dropped current cell as current, so the new cell takes its place.
+                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then
+                        If rowgrid.DataGridView.CurrentCell Is rowgrid.Cells(dgCellIdx + 1) Then rowgrid.DataGridView.CurrentCell = comboCell
+                        rowgrid.Cells.RemoveAt(dgCellIdx + 1)
+                    End If
                 Catch ex1 As Exception
                     Logger.Log(LoggerType.Error, "Error in clsDataGridHandling.", ex1)
                 End Try
