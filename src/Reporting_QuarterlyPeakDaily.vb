@@ -352,7 +352,7 @@ Partial Public Class Reporting
             If MitFlag Then
                 'Do the normal
                 TableName += "" & Quarter.TOTAL_ROG / LBSPERTON & ", " & Quarter.TOTAL_NOX / LBSPERTON & ", " & Quarter.TOTAL_ROG_And_NOX / LBSPERTON & ", "
-                TableName += "" & QuarterMax.TOTAL_ROG * QuarterFactor / LBSPERTON & ", " & QuarterMax.TOTAL_NOX / LBSPERTON & ", " & QuarterMax.TOTAL_ROG_And_NOX / LBSPERTON & ")"
+                TableName += "" & QuarterMax.TOTAL_ROG / LBSPERTON & ", " & QuarterMax.TOTAL_NOX / LBSPERTON & ", " & QuarterMax.TOTAL_ROG_And_NOX / LBSPERTON & ")"
 
             Else
                 TableName += "" & Quarter.MAX_ROG * QuarterFactor / LBSPERTON & ", " & Quarter.MAX_NOX * QuarterFactor / LBSPERTON & ", " & Quarter.MAX_ROG_And_NOX * QuarterFactor / LBSPERTON & ", "

@@ -10,7 +10,8 @@
 '   is rewritten as 'yyyy-MM-dd HH:mm:ss', except a whole value written to a column that is not datetime.
 ' - CREATE TABLE keeps the declared types as written; each nvarchar/nchar/ntext/varchar/char/text column
 '   gets " COLLATE NOCASE" appended to its definition. Every ORDER BY and GROUP BY term gets COLLATE NOCASE.
-'   NOCASE itself is replaced on the stand-in's connections so that text also compares without trailing blanks.
+'   NOCASE itself is replaced on the stand-in's connections so that text also compares without trailing blanks;
+'   the connections build no automatic indexes, which would miss such text in joins.
 ' - CREATE INDEX X ON T (...) makes the index "T__X"; INFORMATION_SCHEMA.INDEXES reports X for table T
 '   and PK_T for the primary key (indexes of UNIQUE constraints keep SQLite's names).
 ' Errors from SQLite and from the conversions above surface as SqlCeException with their message.
@@ -128,6 +129,11 @@ Namespace System.Data.SqlServerCe
             Catch ex As SqliteException
                 Throw New SqlCeException(ex.Message, ex)
             End Try
+            ' The automatic indexes SQLite builds for a join miss rows whose text differs from the
+            ' looked-up value by trailing blanks only, so joins go without them.
+            Using c As New SqliteCommand("PRAGMA automatic_index = OFF", Inner)
+                c.ExecuteNonQuery()
+            End Using
         End Sub
 
         Public Overrides Sub Close()

@@ -45,6 +45,12 @@ Public Class ReportTests
                             ' Mobile, from the installed vehicle emission factors and fleet mix the defaults fill in.
                             Dim mobile = tables("CalEEModDataSet_rptReportGenericEmissions").Select("RowDescription='Mobile' and FilteringInfo like '22A%' and DescriptionColumnHeader='Unmitigated Operational'").Single()
                             Assert.True(CDbl(mobile("NOx")) > 0)
+                            ' Construction with no measure: each quarter's mitigated ROG is the unmitigated, and the
+                            ' summary's annual GHG has unmitigated and mitigated CO2e for each construction year.
+                            Dim quarters = tables("CalEEModDataSet_rptConstMaxROGNOX").Rows.Cast(Of DataRow)().ToList()
+                            Assert.NotEmpty(quarters)
+                            Assert.All(quarters, Sub(q) Assert.Equal(CDbl(q("UnMit_ROG")), CDbl(q("Mit_ROG")), 6))
+                            Assert.Equal(Project.Rows("select distinct EmissionsYear from clcPhaseYearBreakdown order by EmissionsYear"), Project.Rows("select Year from rptAnnualGHGSub where GHG_Activity='Construction' and UnMit_CO2e>0 and Mit_CO2e>0 order by Year"))
 
                             ' Low VOC cleaning supplies lower the mitigated consumer product ROG only.
                             Dim consumer = "select sum(ROG) from clcEmissionsDetail where Season='A' and SubModuleID=" & StartupTests.SubModuleOfTable("tblConsumerProducts").SubModuleID & " and MitigationFlag is "
