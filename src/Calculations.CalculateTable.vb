@@ -11,6 +11,8 @@ Partial Public Class Calculations
     Private Shared ReadOnly ExhaustFactors() As String = {"ROG", "NOx", "CO", "SO2", "PM10", "PM25", "CO2", "CH4", "N2O"}
     Private Shared ReadOnly ExhaustColumns() As String = {"ROG", "NOx", "CO", "SO2", "PM10_EX", "PM25_EX", "CO2_NBIO", "CH4", "N2O"}
     Private Shared ReadOnly TripTypes() As String = {"Worker", "Vendor", "Hauling"}
+    ' The vehicle class of each trip type's exhaust when its tblTripsAndVMT line names none.
+    Private Shared ReadOnly TripClasses() As String = {"LD_Mix", "HDT_Mix", "HHDT"}
     Private Shared ReadOnly CoatingCategories() As String = {"Residential_Interior", "Residential_Exterior", "Nonresidential_Interior", "Nonresidential_Exterior", "Parking"}
     ' The eight road-dust factor columns of clcEmissionsScratchTable (each name gets "_EF"), in the
     ' order DustRoad_Const and DustRoad_ConstMit write them. Factors are lb per vehicle mile.
@@ -193,21 +195,31 @@ Partial Public Class Calculations
 
     ''' <summary>
     ''' Worker, vendor and hauling exhaust per tblTripsAndVMT line, one row per TripType, lb/day =
-    ''' VMT/day x factor (g/mile, lkpConstTripEF by VehicleClass, else the trip type's own row) /
-    ''' 453.59237 g/lb. The construction mitigation page has no trip measure: mitigated = unmitigated.
+    ''' VMT/day x factor / 453.59237 g/lb, and tons/yr = lb/day x working days of the year / 2000.
+    ''' The factor (g/mile) is the lkpConstEMFAC row of the pollutant (EmissionType) for the line's
+    ''' VehicleClass (else the trip type's class in TripClasses), the phase year and the row's season.
+    ''' The construction mitigation page has no trip measure: mitigated = unmitigated.
     ''' </summary>
     Private Shared Sub ConstructionTripEmissions(ByVal id As Integer, ByVal phase As Long)
-        Dim daily(UBound(ExhaustFactors)) As String
+        Dim seasons() As String = {"S", "W", "A"}
+        Dim values()() As String = {New String(UBound(ExhaustFactors)) {}, New String(UBound(ExhaustFactors)) {}, New String(UBound(ExhaustFactors)) {}}
         Dim fromClause As String
+        Dim e As String
         Dim i As Integer
-        For Each tripType As String In TripTypes
-            fromClause = "from tblTripsAndVMT as a inner join clcPhaseYearBreakdown as z on z.PhaseName=a.PhaseName inner join tblTripsAndVMT as t on t.LineID=a.LineID" & PhaseDaysJoin &
-                " left join lkpConstTripEF as e on e.VehicleClass=a." & tripType & "VehicleClass left join lkpConstTripEF as d on d.VehicleClass='" & tripType & "'"
-            For i = 0 To UBound(ExhaustFactors)
-                daily(i) = TripVMT(tripType) & "*coalesce(e." & ExhaustFactors(i) & ",d." & ExhaustFactors(i) & ",0)/" & GramsPerPound
+        Dim j As Integer
+        Dim k As Integer
+        For j = 0 To UBound(TripTypes)
+            fromClause = "from tblTripsAndVMT as a inner join clcPhaseYearBreakdown as z on z.PhaseName=a.PhaseName inner join tblTripsAndVMT as t on t.LineID=a.LineID" & PhaseDaysJoin
+            For k = 0 To 2
+                For i = 0 To UBound(ExhaustFactors)
+                    e = "e" & k & "_" & i
+                    fromClause = fromClause & " left join lkpConstEMFAC as " & e & " on " & e & ".VehicleClass=coalesce(a." & TripTypes(j) & "VehicleClass,'" & TripClasses(j) & "') and " &
+                        e & ".[Year]=z.EmissionsYear and " & e & ".Season='" & seasons(k) & "' and " & e & ".EmissionType='" & ExhaustFactors(i) & "'"
+                    values(k)(i) = TripVMT(TripTypes(j)) & "*coalesce(" & e & ".EmissionFactor,0)/" & GramsPerPound & IIf(k = 2, "*z.NumberOfDaysAnnual/2000.0", "")
+                Next
             Next
-            InsertConstructionRows(id, phase, "null", ",TripType", ",'" & tripType & "'", ExhaustColumns, daily, Nothing, fromClause)
-            InsertConstructionRows(id, phase, "'M'", ",TripType", ",'" & tripType & "'", ExhaustColumns, daily, Nothing, fromClause)
+            InsertRows(id, phase, "null", "a.LineID,a.PhaseName,z.EmissionsYear", ",TripType", ",'" & TripTypes(j) & "'", ExhaustColumns, values, fromClause & PhaseWhere)
+            InsertRows(id, phase, "'M'", "a.LineID,a.PhaseName,z.EmissionsYear", ",TripType", ",'" & TripTypes(j) & "'", ExhaustColumns, values, fromClause & PhaseWhere)
         Next
     End Sub
 

@@ -27,16 +27,6 @@ INSERT INTO [lkpConstEquipMitigationEF] VALUES ('FuelType', 'Diesel', 1, 1, 1, 1
 INSERT INTO [lkpConstEquipMitigationEF] VALUES ('FuelType', 'CNG', 1.2, 0.7, 1.5, 0, 0.1, 0.1, 0.8, 5, 1);
 INSERT INTO [lkpConstEquipMitigationEF] VALUES ('FuelType', 'Electric', 0, 0, 0, 0, 0, 0, 0, 0, 0);
 
--- Construction worker, vendor and hauling vehicle exhaust, g per vehicle mile, by vehicle class; the rows
--- named Worker, Vendor and Hauling are each trip type's own factors, used when its class is not listed.
-CREATE TABLE [lkpConstTripEF] ([VehicleClass] nvarchar(50) COLLATE NOCASE NULL, [ROG] float NULL, [NOx] float NULL, [CO] float NULL, [SO2] float NULL, [PM10] float NULL, [PM25] float NULL, [CO2] float NULL, [CH4] float NULL, [N2O] float NULL);
-INSERT INTO [lkpConstTripEF] VALUES ('Worker', 0.05, 0.1, 1.2, 0.003, 0.003, 0.003, 330, 0.01, 0.008);
-INSERT INTO [lkpConstTripEF] VALUES ('Vendor', 0.15, 3.0, 0.9, 0.012, 0.06, 0.055, 1200, 0.008, 0.05);
-INSERT INTO [lkpConstTripEF] VALUES ('Hauling', 0.2, 4.5, 1.0, 0.016, 0.08, 0.075, 1700, 0.01, 0.06);
-INSERT INTO [lkpConstTripEF] VALUES ('LD_Mix', 0.05, 0.1, 1.2, 0.003, 0.003, 0.003, 330, 0.01, 0.008);
-INSERT INTO [lkpConstTripEF] VALUES ('HDT_Mix', 0.15, 3.0, 0.9, 0.012, 0.06, 0.055, 1200, 0.008, 0.05);
-INSERT INTO [lkpConstTripEF] VALUES ('HHDT', 0.2, 4.5, 1.0, 0.016, 0.08, 0.075, 1700, 0.01, 0.06);
-
 -- Construction area sources: Demolition PM in lb per ton of debris, Grading PM in lb per acre graded,
 -- Material Handling PM in lb per cubic yard moved, Paving ROG in lb per acre paved.
 CREATE TABLE [lkpConstSourceEF] ([SourceName] nvarchar(50) COLLATE NOCASE NULL, [Units] nvarchar(50) COLLATE NOCASE NULL, [ROG] float NULL, [PM10] float NULL, [PM25] float NULL);
@@ -107,3 +97,20 @@ INSERT INTO [lkpEMFACFull] WITH [f]([EmissionType], [EF]) AS (VALUES
  FROM (SELECT [EMFAC_ID], [OperationalYear], [EmissionType], [Season], [EF] * [M] * (1 - 0.02 * ([OperationalYear] - 2020)) AS [x] FROM [lkpEMFAC_ID], [lkpOperationalYear], [f], [s]);
 INSERT INTO [lkpEMFACFull] SELECT [EMFAC_ID], 'FleetMix', 'A', [OperationalYear], 0.556, 0.06, 0.19, 0.12, 0.02, 0.005, 0.015, 0.02, 0.002, 0.002, 0.005, 0.001, 0.004
  FROM [lkpEMFAC_ID], [lkpOperationalYear];
+
+-- Construction worker, vendor and hauling vehicle exhaust by EMFAC area, year, season and vehicle class, g per vehicle
+-- mile of the pollutant named by EmissionType (CO2 fossil), copied per project to lkpConstEMFAC by
+-- ReloadEMFACEmissionsTables: each class's factors x the area's multiplier; winter 10 % higher, 2 % lower each year
+-- after 2020.
+INSERT INTO [lkpConstEMFACFull] WITH [c]([VehicleClass], [EmissionType], [EF]) AS (VALUES
+ ('LD_Mix', 'ROG', 0.05), ('LD_Mix', 'NOx', 0.1), ('LD_Mix', 'CO', 1.2), ('LD_Mix', 'SO2', 0.003), ('LD_Mix', 'PM10', 0.003),
+ ('LD_Mix', 'PM25', 0.003), ('LD_Mix', 'CO2', 330), ('LD_Mix', 'CH4', 0.01), ('LD_Mix', 'N2O', 0.008),
+ ('HDT_Mix', 'ROG', 0.15), ('HDT_Mix', 'NOx', 3.0), ('HDT_Mix', 'CO', 0.9), ('HDT_Mix', 'SO2', 0.012), ('HDT_Mix', 'PM10', 0.06),
+ ('HDT_Mix', 'PM25', 0.055), ('HDT_Mix', 'CO2', 1200), ('HDT_Mix', 'CH4', 0.008), ('HDT_Mix', 'N2O', 0.05),
+ ('HHDT', 'ROG', 0.2), ('HHDT', 'NOx', 4.5), ('HHDT', 'CO', 1.0), ('HHDT', 'SO2', 0.016), ('HHDT', 'PM10', 0.08),
+ ('HHDT', 'PM25', 0.075), ('HHDT', 'CO2', 1700), ('HHDT', 'CH4', 0.01), ('HHDT', 'N2O', 0.06)),
+ [s]([Season], [M]) AS (VALUES ('A', 1.0), ('S', 1.0), ('W', 1.1)),
+ [l]([EMFAC_ID], [M]) AS (VALUES ('Bay Area AQMD', 0.95), ('South Coast AQMD', 1.0), ('San Joaquin Valley APCD', 1.1),
+  ('Sacramento County', 1.05), ('Los Angeles County', 1.0), ('Kern County', 1.15), ('Statewide', 1.0))
+ SELECT [l].[EMFAC_ID], [OperationalYear], [Season], [VehicleClass], [EmissionType], [EF] * [l].[M] * [s].[M] * (1 - 0.02 * ([OperationalYear] - 2020))
+ FROM [lkpEMFAC_ID] INNER JOIN [l] ON [l].[EMFAC_ID] = [lkpEMFAC_ID].[EMFAC_ID], [lkpOperationalYear], [c], [s];
