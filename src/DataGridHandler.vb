@@ -783,6 +783,8 @@ Partial Public Class DataGridHandler
                             ExpandComboToIncludeValue(combo, FieldValue)
                             combo.Text = FieldValue
                         Else
+                            ' Text from an earlier list would stay where nothing is selected (Mono).
+                            combo.Text = ""
                             combo.DisplayMember = "TextField"
                             combo.ValueMember = "ValueField"
                             combo.DataSource = lst
@@ -798,6 +800,10 @@ Partial Public Class DataGridHandler
                     ' HasDefaultValue 1 marks a Default row; the others are the fields themselves.
                     If pass = 2 And DbValueToString(dr("HasDefaultValue")) <> "1" Then
                         ctl.Tag = ModuleNum
+                        ' A twin with no default column (the land-use totals) holds the field's own value.
+                        If DbValueToString(dr("HasDefaultValue")) = "0" And Not frmMain.GetControlByName("txtDefault" & FieldName) Is Nothing Then
+                            frmMain.GetControlByName("txtDefault" & FieldName).Text = FieldValue
+                        End If
                         If Not SubModule.LoadedAtLeastOnce Then
                             AddHandler ctl.GotFocus, AddressOf frmMain.Field_GotFocus
                             ' Only the user's own edits count: values the code puts in do not re-enter.
@@ -808,6 +814,10 @@ Partial Public Class DataGridHandler
                             Else
                                 AddHandler ctl.Validated, AddressOf frmMain.Field_Change
                             End If
+                        End If
+                        ' A highlight left from before goes first: CheckHighlight keeps it where the default is now empty.
+                        If ctl.BackColor = Color.Yellow Then
+                            ctl.BackColor = Color.White
                         End If
                         CheckHighlight(Nothing, ctl)
                     End If
