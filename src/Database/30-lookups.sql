@@ -1,6 +1,6 @@
 -- Drop-down and default-value definitions (sysDropDownType) and the lookup tables they read.
 -- A type with no IndexFieldName but a DataFieldName substitutes that field's value into its expression;
--- OperationalYearDefault finds no row on purpose: start-up sets the operational year from the construction start
+-- OperationalYearDefault finds no row on purpose (filter 1=0): start-up sets the operational year from the construction start
 -- and clears DefaultOperationalYear (SqlQueries.UpdateConstructionPhaseFromDefault).
 BEGIN;
 INSERT INTO sysDropDownType (DropDownTypeName,SourceTableName,FieldNameForValue,FieldNameForText,DDDisplayFormat,LookupFilter,SortFields,DefaultValueGrouping,DataFieldName1,DataFieldName2,DataFieldName3,DataFieldName4,DataFieldName5,DataFieldName6,DataFieldName7,IndexFieldName1,IndexFieldName2,IndexFieldName3,IndexFieldName4,IndexFieldName5,IndexFieldName6,IndexFieldName7) VALUES
@@ -16,7 +16,7 @@ INSERT INTO sysDropDownType (DropDownTypeName,SourceTableName,FieldNameForValue,
  ('LocationWindSpeed','lkpEMFAC_ID','WindSpeed',NULL,'','ForceInnerJoin',NULL,'Location','EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL,'EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL),
  ('LocationPrecipitationFrequency','lkpEMFAC_ID','PrecipitationFrequency',NULL,'','ForceInnerJoin',NULL,'Location','EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL,'EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL),
  ('LocationCARB_PM_VMT','lkpEMFAC_ID','UseCARBDefaultMethodUnpavedRoad',NULL,'','ForceInnerJoin',NULL,'LocationCARB_PM_VMT','EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL,'EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL),
- ('OperationalYearDefault','lkpEMFAC_ID','null as OperationalYear',NULL,'','ForceInnerJoin',NULL,'OperationalYearDefault','EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL,'EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL),
+ ('OperationalYearDefault','lkpEMFAC_ID','null as OperationalYear',NULL,'','1=0 ForceInnerJoin',NULL,'OperationalYearDefault','EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL,'EMFAC_ID',NULL,NULL,NULL,NULL,NULL,NULL),
  ('AreaCoatingYearOfProject','tblProjectCharacteristics','OperationalYear',NULL,'',NULL,NULL,'AreaCoatingYearOfProject','OperationalYear',NULL,NULL,NULL,NULL,NULL,NULL,'OperationalYear',NULL,NULL,NULL,NULL,NULL,NULL),
  ('UtilityCO2IntensityFactor','lkpUtility','CO2IntensityFactor',NULL,'','ForceInnerJoin',NULL,'Utility','UtilityCompany',NULL,NULL,NULL,NULL,NULL,NULL,'UtilityCompany',NULL,NULL,NULL,NULL,NULL,NULL),
  ('UtilityCH4IntensityFactor','lkpUtility','CH4IntensityFactor',NULL,'','ForceInnerJoin',NULL,'Utility','UtilityCompany',NULL,NULL,NULL,NULL,NULL,NULL,'UtilityCompany',NULL,NULL,NULL,NULL,NULL,NULL),
