@@ -51,6 +51,27 @@ Public Class DefaultsTests
                             Application.DoEvents()
                             Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.Equal("Apartments Low Rise=24=1.44", Project.Rows("select LandUseSubType, LandUseUnitAmount, LotAcreage from tblLandUse where LineID = 1"))
+
+                            ' After the land uses are left by Next (every default cascades), a changed amount is a
+                            ' default-driven change: the page is left again with no remark anywhere.
+                            f.txtProjectCharacteristicsRemarks.Text = ""
+                            queries.RunQuery("delete from tblRemarks")
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Type(grid, 0, "LandUseUnitAmount", "48", "LotAcreage")
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
+
+                            ' New Project shows the emptied database: no county, no highlight left, no totals or defaults.
+                            Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""), String.Join("|", TestProgram.Messages))
+                            Project.Choose(f.cbxUrbanizationLevel, f.cbxUrbanizationLevel.FindStringExact("Rural"))
+                            f.NewProjectToolStripMenuItem.PerformClick()
+                            Assert.Equal("", f.cbxEMFAC_ID.Text)
+                            Assert.NotEqual(Drawing.Color.Yellow, f.cbxUrbanizationLevel.BackColor)
+                            Project.EnterProjectCharacteristics()
+                            f.txtProjectCharacteristicsRemarks.Text = ""
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal("", f.txtDefaultTotalPopulation.Text)
                         End Sub)
     End Sub
 End Class
