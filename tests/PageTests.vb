@@ -80,4 +80,16 @@ Public Class PageTests
                             Assert.Equal(endDate.ToString("yyyy-MM-dd"), CDate(Project.Rows("select PhaseEndDate from tblConstructionPhase where PhaseType = 'Demolition'")).ToString("yyyy-MM-dd"))
                         End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RemarkAloneIsSaved()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            Project.NewWithLandUses()
+                            Assert.True(f.ChangeToSubModule("FleetMix", "", ""), String.Join("|", TestProgram.Messages))
+                            f.txtFleetMixRemarks.Text = "Fleet remark"
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal("Fleet remark", Project.Rows("select Remarks from tblRemarks where Remarks = @p0", "Fleet remark"))
+                        End Sub)
+    End Sub
 End Class
