@@ -555,6 +555,17 @@ Partial Public Class DataGridHandler
     End Sub
 
     ''' <summary>
+    ''' Where assigning a cell into a row inserts it (Mono), the displaced cell after it is dropped.
+    ''' Mono's grid keeps a dropped current cell as current, so the new cell takes its place.
+    ''' </summary>
+    Friend Sub DropDisplacedCell(ByVal row As DataGridViewRow, ByVal index As Integer)
+        If row.Cells.Count > row.DataGridView.Columns.Count Then
+            If row.DataGridView.CurrentCell Is row.Cells(index + 1) Then row.DataGridView.CurrentCell = row.Cells(index)
+            row.Cells.RemoveAt(index + 1)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Inverse of SaveDataEntryGridToDatabase. With no row, the grid of the current season is
     ''' rebuilt from GetGridDisplayParametersQueryString (one column per field, Name and Tag the
     ''' field name, hidden Default and lookup columns) and filled from GetGridFillQueryString. The
@@ -683,12 +694,7 @@ Partial Public Class DataGridHandler
                         comboCell.DisplayStyleForCurrentCellOnly = True
                         comboCell.AutoComplete = True
                         objRow.Cells(col.Index) = comboCell
-                        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped. Mono's
-                        ' grid keeps a dropped current cell as current, so the new cell takes its place.
-                        If objRow.Cells.Count > dg.Columns.Count Then
-                            If dg.CurrentCell Is objRow.Cells(col.Index + 1) Then dg.CurrentCell = comboCell
-                            objRow.Cells.RemoveAt(col.Index + 1)
-                        End If
+                        DropDisplacedCell(objRow, col.Index)
                         comboCell.Value = IIf(CellValue = "" And comboCell.Tag = "UserCannotEdit", DBNull.Value, CellValue)
                     Next
                 End If
@@ -2167,12 +2173,7 @@ keepgoing:
 
                 Try
                     rowgrid.Cells.Item(dgCellIdx) = comboCell
-                    ' Where assigning a cell inserts it (Mono), the displaced cell is dropped. Mono's grid
-                    ' keeps a dropped current cell as current, so the new cell takes its place.
-                    If rowgrid.Cells.Count > rowgrid.DataGridView.Columns.Count Then
-                        If rowgrid.DataGridView.CurrentCell Is rowgrid.Cells(dgCellIdx + 1) Then rowgrid.DataGridView.CurrentCell = comboCell
-                        rowgrid.Cells.RemoveAt(dgCellIdx + 1)
-                    End If
+                    DropDisplacedCell(rowgrid, dgCellIdx)
                 Catch ex1 As Exception
                     Logger.Log(LoggerType.Error, "Error in clsDataGridHandling.", ex1)
                 End Try

@@ -93,8 +93,7 @@ Partial Public Class frmMain
         DataGridConstructionPhase.Sort(DataGridConstructionPhase.Columns(0), ListSortDirection.Ascending)
 
         DataGridConstructionPhase("NumDaysWeek", 0) = comboboxcell(0)
-        ' Where assigning a cell inserts it (Mono), the displaced cell is dropped.
-        If DataGridConstructionPhase.Rows(0).Cells.Count > DataGridConstructionPhase.Columns.Count Then DataGridConstructionPhase.Rows(0).Cells.RemoveAt(DataGridConstructionPhase.Columns("NumDaysWeek").Index + 1)
+        datagridhandling.DropDisplacedCell(DataGridConstructionPhase.Rows(0), DataGridConstructionPhase.Columns("NumDaysWeek").Index)
 
         DataGridConstructionPhase("PhaseEndDate", 0).Value = CDate(DataGridConstructionPhase("PhaseEndDate", 0).Value).ToString("MM/dd/yyyy")
 
@@ -144,7 +143,7 @@ Partial Public Class frmMain
                 DataGridConstructionPhase("PhaseEndDate", counter).Value = CDate(strphaseenddate).ToString("MM/dd/yyyy")
                 datagridhandling.CheckHighlight(DataGridConstructionPhase("NumDays", counter), Nothing)
                 DataGridConstructionPhase("NumDaysWeek", counter) = comboboxcell(counter)
-                If DataGridConstructionPhase.Rows(counter).Cells.Count > DataGridConstructionPhase.Columns.Count Then DataGridConstructionPhase.Rows(counter).Cells.RemoveAt(DataGridConstructionPhase.Columns("NumDaysWeek").Index + 1)
+                datagridhandling.DropDisplacedCell(DataGridConstructionPhase.Rows(counter), DataGridConstructionPhase.Columns("NumDaysWeek").Index)
 
             Next counter
         End If

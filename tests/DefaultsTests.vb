@@ -1,14 +1,4 @@
 Public Class DefaultsTests
-    ''' <summary>Types a value into a grid cell as a user does, then moves on to another cell of the row.</summary>
-    Private Shared Sub Type(grid As DataGridView, row As Integer, column As String, text As String, nextColumn As String)
-        grid.Focus()
-        grid.CurrentCell = grid.Rows(row).Cells(column)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = text
-        grid.CurrentCell = grid.Rows(row).Cells(nextColumn)
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub LandUsesGiveTheirDefaultedRowsAndTheDefaultButtonRestoresThem()
         TestProgram.Run(Sub()
@@ -28,11 +18,11 @@ Public Class DefaultsTests
 
                             ' A changed amount, typed into the grid, recalculates the size defaults that depend on it.
                             Dim grid = f.DataGridLandUse
-                            Type(grid, 0, "LandUseUnitAmount", "24", "LotAcreage")
+                            Project.Type(grid, 0, "LandUseUnitAmount", "24", "LotAcreage")
                             Assert.Equal(7.68, CDbl(grid.Rows(0).Cells("LotAcreage").Value), 6)
 
                             ' An overridden default is highlighted; the page's Default button puts the default back.
-                            Type(grid, 0, "LotAcreage", "99", "LandUseUnitAmount")
+                            Project.Type(grid, 0, "LotAcreage", "99", "LandUseUnitAmount")
                             Assert.Equal(Drawing.Color.Yellow, grid.Rows(0).Cells("LotAcreage").Style.BackColor)
                             grid.CurrentCell = grid.Rows(0).Cells("LotAcreage")
                             f.Button170.PerformClick()
@@ -54,7 +44,7 @@ Public Class DefaultsTests
                             Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
-                            Type(grid, 0, "LandUseUnitAmount", "48", "LotAcreage")
+                            Project.Type(grid, 0, "LandUseUnitAmount", "48", "LotAcreage")
                             Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
 
                             ' New Project shows the emptied database: no county, no highlight left, no totals or defaults.

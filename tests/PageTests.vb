@@ -56,12 +56,7 @@ Public Class PageTests
                             Dim row = g.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("PhaseType").Value, "Demolition"))
                             Dim endDate = CDate(row.Cells("PhaseEndDate").Value)
                             ' Five more working days move the phase's end date on.
-                            g.Focus()
-                            g.CurrentCell = row.Cells("NumDays")
-                            g.BeginEdit(True)
-                            g.EditingControl.Text = CStr(CInt(row.Cells("NumDays").Value) + 5)
-                            g.CurrentCell = row.Cells("PhaseName")
-                            Application.DoEvents()
+                            Project.Type(g, row.Index, "NumDays", CStr(CInt(row.Cells("NumDays").Value) + 5), "PhaseName")
                             Assert.True(CDate(row.Cells("PhaseEndDate").Value) > endDate)
                             endDate = CDate(row.Cells("PhaseEndDate").Value)
 

@@ -19,6 +19,16 @@ Public Module Project
         f.txtProjectCharacteristicsRemarks.Text = "Test project"
     End Sub
 
+    ''' <summary>Types a value into a grid cell as a user does, then moves on to another cell of the row.</summary>
+    Public Sub Type(grid As DataGridView, row As Integer, column As String, text As String, nextColumn As String)
+        grid.Focus()
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.CurrentCell = grid.Rows(row).Cells(nextColumn)
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The project's two land uses: 12 single family dwellings and a 3,500 sq ft strip mall.</summary>
     Public Sub EnterLandUses()
         queries.RunQuery("delete from tblLandUse")
