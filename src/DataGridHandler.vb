@@ -147,6 +147,10 @@ Partial Public Class DataGridHandler
                         If HighlightedFieldsForActiveModules.Item(gActiveSubModules(m)) <> "," Then
                             If String.IsNullOrEmpty(frmMain.GetModuleRemarkControlValue(gSubModule(gActiveSubModules(m)))) OrElse String.IsNullOrEmpty(frmMain.GetModuleRemarkControlValue(gSubModule(gActiveSubModules(m))).Trim()) Then
                                 MsgBox("You have entered a non-default value (highlighted in yellow).  You must provide reason or justification (e.g., cite updated reference) for the change in the Remarks before continuing.  To restore the defaults on this page, press the 'Default' button.")
+                                ' Under Mono the window gets no focus back from a message box once it has been
+                                ' active, and a click into a RichTextBox (the Remarks) then does not focus it.
+                                ' Focusing the window hands the focus to its active control, as Windows does.
+                                frmMain.Focus()
                                 Exit Function
                             End If
                         End If

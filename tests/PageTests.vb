@@ -77,6 +77,33 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub RemarksTakeAClickAfterTheJustificationMessage()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            f.NewProjectToolStripMenuItem.PerformClick()
+                            Project.EnterProjectCharacteristics()
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
+                            Dim g = f.DataGridConstructionPhase
+                            Dim row = g.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("PhaseType").Value, "Demolition"))
+                            Project.Type(g, row.Index, "NumDays", "25", "PhaseName")
+                            ' Next >> twice without a remark: the message each time, and the page stays.
+                            TestProgram.Messages.Clear()
+                            f.Button60.PerformClick()
+                            f.Button60.PerformClick()
+                            Application.DoEvents()
+                            Assert.Equal(2, TestProgram.Messages.Count)
+                            Assert.Same(f.SubModuleConstructionPhase, f.TabConstruction.SelectedTab)
+                            ' A click into the Remarks selects the box, which then takes the typing.
+                            f.txtConstructionPhaseRemarks.Select()
+                            Assert.True(f.txtConstructionPhaseRemarks.Focused)
+                            f.txtConstructionPhaseRemarks.Text = "Longer demolition"
+                            f.Button60.PerformClick()
+                            Assert.Same(f.SubModuleOffRoadEquipment, f.TabConstruction.SelectedTab)
+                            Assert.Equal("25", Project.Rows("select NumDays from tblConstructionPhase where PhaseType = 'Demolition'"))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RemarkAloneIsSaved()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
