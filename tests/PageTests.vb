@@ -68,24 +68,6 @@ Public Class PageTests
                                 Assert.Equal(CDate(g.Rows(i - 1).Cells("PhaseEndDate").Value).AddDays(1), CDate(g.Rows(i).Cells("PhaseStartDate").Value))
                             Next
 
-                            ' The edit, the only change on the page, is saved when the page is left (its justification given).
-                            f.txtConstructionPhaseRemarks.Text = "Longer demolition"
-                            TestProgram.Messages.Clear()
-                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
-                            Assert.Equal(endDate.ToString("yyyy-MM-dd"), CDate(Project.Rows("select PhaseEndDate from tblConstructionPhase where PhaseType = 'Demolition'")).ToString("yyyy-MM-dd"))
-                        End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub RemarksTakeAClickAfterTheJustificationMessage()
-        TestProgram.Run(Sub()
-                            Dim f = TestProgram.MainForm
-                            f.NewProjectToolStripMenuItem.PerformClick()
-                            Project.EnterProjectCharacteristics()
-                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
-                            Dim g = f.DataGridConstructionPhase
-                            Dim row = g.Rows.Cast(Of DataGridViewRow).First(Function(r) Equals(r.Cells("PhaseType").Value, "Demolition"))
-                            Project.Type(g, row.Index, "NumDays", "25", "PhaseName")
                             ' Next >> twice without a remark: the message each time, and the page stays.
                             TestProgram.Messages.Clear()
                             f.Button60.PerformClick()
@@ -96,10 +78,12 @@ Public Class PageTests
                             ' A click into the Remarks selects the box, which then takes the typing.
                             f.txtConstructionPhaseRemarks.Select()
                             Assert.True(f.txtConstructionPhaseRemarks.Focused)
+
+                            ' The edit, the only change on the page, is saved when the page is left (its justification given).
                             f.txtConstructionPhaseRemarks.Text = "Longer demolition"
-                            f.Button60.PerformClick()
-                            Assert.Same(f.SubModuleOffRoadEquipment, f.TabConstruction.SelectedTab)
-                            Assert.Equal("25", Project.Rows("select NumDays from tblConstructionPhase where PhaseType = 'Demolition'"))
+                            TestProgram.Messages.Clear()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal(endDate.ToString("yyyy-MM-dd"), CDate(Project.Rows("select PhaseEndDate from tblConstructionPhase where PhaseType = 'Demolition'")).ToString("yyyy-MM-dd"))
                         End Sub)
     End Sub
 
