@@ -10,6 +10,7 @@ Imports System.Threading
 Public Module TestProgram
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private uiThread As Thread
+    Private stopping As Boolean
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The messages shown while the main window started.</summary>
     Public StartupMessages As String()
@@ -40,6 +41,9 @@ Public Module TestProgram
                 uiThread = New Thread(AddressOf Loop_) With {.IsBackground = True}
                 uiThread.SetApartmentState(ApartmentState.STA)
                 uiThread.Start()
+                ' The thread ends before the runner exits: aborted there, amid a query of the
+                ' program's own Paint handler, it could leave the process hanging.
+                AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopLoop
                 Post(Sub() StartProgram())
             End If
         End SyncLock
@@ -68,7 +72,12 @@ Public Module TestProgram
         Dim a As Action = Nothing
         Do
             If work.TryTake(a, 50) Then a() Else Application.DoEvents()
-        Loop
+        Loop Until stopping
+    End Sub
+
+    Private Sub StopLoop(sender As Object, e As EventArgs)
+        stopping = True
+        uiThread.Join(10000)
     End Sub
 
     Private Sub StartProgram()
