@@ -1485,7 +1485,8 @@ keepgoing:
                 cbx.DataSource = ds.Tables("PhaseDD" & i)
                 If Not DbValueToString(PhaseNumber) = "" Then
                     If ComboContains(cbx, DbValueToString(PhaseNumber)) Then
-                        cbx.SelectedValue = DbValueToString(PhaseNumber)
+                        ' In the column's own type: Mono's combo matches the value without converting it.
+                        cbx.SelectedValue = Convert.ChangeType(PhaseNumber, ds.Tables("PhaseDD" & i).Columns("ValueField").DataType)
                     Else
                         ' If the current phase no longer exists, the first phase is selected and
                         ' gPhaseName follows it. With no phases the selection is DBNull.

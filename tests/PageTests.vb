@@ -98,4 +98,23 @@ Public Class PageTests
                             Assert.Equal("Fleet remark", Project.Rows("select Remarks from tblRemarks where Remarks = @p0", "Fleet remark"))
                         End Sub)
     End Sub
+    <Fact>
+    Public Sub OffRoadEquipmentShowsThePhaseItListsAndStepsThroughThePhases()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            f.NewProjectToolStripMenuItem.PerformClick()
+                            Project.EnterProjectCharacteristics()
+                            f.OffRoadEquipmentToolStripMenuItem.PerformClick()
+                            Dim phases = Project.Rows("select PhaseName from tblConstructionPhase order by PhaseNumber").Split(";"c)
+                            Dim listed = Function() Project.Rows("select distinct PhaseName from tblOffRoadEquipment where LineID in (" & String.Join(",", f.DataGridOffRoadEquipment.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells("LineID").Value)) & ")")
+                            ' The page opens on the first phase, named above the equipment the grid lists.
+                            Assert.Equal(phases(0), f.cbxPhaseNameOffRoadEquipment.Text)
+                            Assert.Equal(phases(0), listed())
+                            f.Button62.PerformClick()
+                            Assert.Equal(phases(1), f.cbxPhaseNameOffRoadEquipment.Text)
+                            Assert.Equal(phases(1), listed())
+                            f.Button63.PerformClick()
+                            Assert.Equal(phases(0), f.cbxPhaseNameOffRoadEquipment.Text)
+                        End Sub)
+    End Sub
 End Class
