@@ -61,6 +61,25 @@ Public Class DefaultsTests
     End Sub
 
     <Fact>
+    Public Sub LandUseTotalsAreTheirOwnDefaultsSoProjectCharacteristicsNeedNoJustification()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            Project.NewWithLandUses()
+                            ' An amount typed in the grid sums the totals; Next >> cascades the defaults.
+                            Project.Type(f.DataGridLandUse, 0, "LandUseUnitAmount", "40", "LotAcreage")
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""), String.Join("|", TestProgram.Messages))
+                            ' A new name alone, with no remark, is saved without a message.
+                            f.txtProjectCharacteristicsRemarks.Text = ""
+                            queries.RunQuery("delete from tblRemarks")
+                            f.txtProjectName.Text = "Renamed"
+                            TestProgram.Messages.Clear()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+                            Assert.Equal("Renamed=29.92=114", Project.Rows("select ProjectName, WorkerTripFactor, TotalPopulation from tblProjectCharacteristics"))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ATypePickedInANewLandUseRowNarrowsItsSubtypes()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm

@@ -60,7 +60,7 @@ INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridF
  (1,'TotalPopulation','Total Population',15,90,'N','D10',NULL,NULL,0,0,1,NULL,1,0),
  (1,'TotalLotAcreage','Total Lot Acreage',16,90,'N','D10',NULL,NULL,0,0,1,NULL,1,0),
  (1,'TotalEmployment','Total Employment',17,90,'N','D10',NULL,NULL,0,0,1,NULL,1,0),
- (1,'WorkerTripFactor','Worker Trip Factor',18,90,'N','D10',NULL,'Constant=1.25',0,0,1,NULL,1,0),
+ (1,'WorkerTripFactor','Worker Trip Factor',18,90,'N','D10',NULL,NULL,0,0,1,NULL,1,0),
  (1,'UsingHistoricalEnergyUseData','Using Historical Energy Use Data',19,60,'B','B',NULL,NULL,0,0,1,NULL,1,0);
 -- Pollutants
 INSERT INTO sysSubModuleFields (SubModuleID,DataFieldName,GridColumnHeader,GridFieldOrder,GridFieldWidth,DataType,DisplayFormatType,DropDownTypeName,DefaultMethodName,UserCanOverride,ForceDefaultValue,HighlightMismatches,UnitNameDefault,IsVisible,IsCalculatedField) VALUES
