@@ -68,7 +68,7 @@ Partial Public Class frmMain
             ' square feet of retail give 36 + 16 = 52.
             Select Case DbValueToString(dgvRecord.Cells(col_landusetype).Value)
                 Case "Residential"
-                    If DbValueToString(dgvRecord.Cells(col_landusesubtype).Value) = "Single Family House" Then
+                    If DbValueToString(dgvRecord.Cells(col_landusesubtype).Value) = "Single Family Housing" Then
                         totalworkertripfactor = totalworkertripfactor + 0.36 * Val(DbValueToString(dgvRecord.Cells(col_unitamount).Value))
                     Else
 

@@ -65,7 +65,7 @@ Public Class DefaultsTests
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
                             Project.NewWithLandUses()
-                            ' An amount typed in the grid sums the totals; Next >> cascades the defaults.
+                            ' An amount typed in the grid sums the totals (worker trip factor 0.36 a house, 0.00032 a commercial sq ft); Next >> cascades the defaults.
                             Project.Type(f.DataGridLandUse, 0, "LandUseUnitAmount", "40", "LotAcreage")
                             Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""), String.Join("|", TestProgram.Messages))
@@ -75,7 +75,7 @@ Public Class DefaultsTests
                             f.txtProjectName.Text = "Renamed"
                             TestProgram.Messages.Clear()
                             Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
-                            Assert.Equal("Renamed=29.92=114", Project.Rows("select ProjectName, WorkerTripFactor, TotalPopulation from tblProjectCharacteristics"))
+                            Assert.Equal("Renamed=15.52=114", Project.Rows("select ProjectName, WorkerTripFactor, TotalPopulation from tblProjectCharacteristics"))
                         End Sub)
     End Sub
 
