@@ -1,5 +1,6 @@
 -- The rows the program's own default recalculation (RecalcAllDefaults, as New Project runs it) leaves in an empty project:
--- the default construction phases (FillDefaultPhaseSequence) and what their defaults cascade to, and the submodules' next IDs.
+-- the default construction phases (FillDefaultPhaseSequence) and what their defaults cascade to, and the submodules' next IDs;
+-- and the empty Project Characteristics rows, where start-up writes the construction start and operational year (frmMain_Load).
 BEGIN;
 UPDATE sysSubModule SET NextID=7 WHERE SubModuleID=4;
 UPDATE sysSubModule SET NextID=20 WHERE SubModuleID=5;
@@ -52,6 +53,7 @@ INSERT INTO defOnRoadDust(LineID,DefaultWorkerPercentPave,DefaultVendorPercentPa
 INSERT INTO defOnRoadDust(LineID,DefaultWorkerPercentPave,DefaultVendorPercentPave,DefaultHaulingPercentPave,DefaultRoadSiltLoading,DefaultMaterialSiltContent,DefaultMaterialMoistureContent,DefaultAverageVehicleWeight,DefaultMeanVehicleSpeed) VALUES(5,100.0,100.0,100.0,0.1,8.5,0.5,2.4,40.0);
 INSERT INTO defOnRoadDust(LineID,DefaultWorkerPercentPave,DefaultVendorPercentPave,DefaultHaulingPercentPave,DefaultRoadSiltLoading,DefaultMaterialSiltContent,DefaultMaterialMoistureContent,DefaultAverageVehicleWeight,DefaultMeanVehicleSpeed) VALUES(6,100.0,100.0,100.0,0.1,8.5,0.5,2.4,40.0);
 INSERT INTO defPaving(LineID,DefaultPavingAcres) VALUES(1,0.0);
+INSERT INTO defProjectCharacteristics(DefaultLocation,DefaultWindSpeed,DefaultPrecipitationFrequency,DefaultUrbanizationLevel,DefaultOperationalYear,DefaultCO2IntensityFactor,DefaultCH4IntensityFactor,DefaultN2OIntensityFactor,DefaultWorkerTripFactor,DefaultConstructionPhaseStartDate) VALUES(NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL);
 INSERT INTO defRoadDust(DefaultCARB_PM_VMT,DefaultMaterialMoistureContent,DefaultMaterialSiltContent,DefaultMeanVehicleSpeed,DefaultMobileAverageVehicleWeight,DefaultRoadPercentPave,DefaultRoadSiltLoading) VALUES(0,0.5,4.3,40.0,2.4,100.0,0.1);
 INSERT INTO defTripsAndVMT(LineID,DefaultOffRoadEquipmentCount,DefaultWorkerTripNumber,DefaultVendorTripNumber,DefaultHaulingTripNumber,DefaultWorkerTripLength,DefaultVendorTripLength,DefaultHaulingTripLength) VALUES(1,1,1.25,0.0,0.0,10.8,7.3,20.0);
 INSERT INTO defTripsAndVMT(LineID,DefaultOffRoadEquipmentCount,DefaultWorkerTripNumber,DefaultVendorTripNumber,DefaultHaulingTripNumber,DefaultWorkerTripLength,DefaultVendorTripLength,DefaultHaulingTripLength) VALUES(2,9,11.25,0.0,0.0,10.8,7.3,20.0);
@@ -103,6 +105,7 @@ INSERT INTO tblOnRoadDust(LineID,PhaseName,WorkerPercentPave,VendorPercentPave,H
 INSERT INTO tblOnRoadDust(LineID,PhaseName,WorkerPercentPave,VendorPercentPave,HaulingPercentPave,RoadSiltLoading,MaterialSiltContent,MaterialMoistureContent,AverageVehicleWeight,MeanVehicleSpeed) VALUES(5,'Paving',100.0,100.0,100.0,0.1,8.5,0.5,2.4,40.0);
 INSERT INTO tblOnRoadDust(LineID,PhaseName,WorkerPercentPave,VendorPercentPave,HaulingPercentPave,RoadSiltLoading,MaterialSiltContent,MaterialMoistureContent,AverageVehicleWeight,MeanVehicleSpeed) VALUES(6,'Site Preparation',100.0,100.0,100.0,0.1,8.5,0.5,2.4,40.0);
 INSERT INTO tblPaving(LineID,PhaseName,PavingAcres) VALUES(1,'Paving',0.0);
+INSERT INTO tblProjectCharacteristics(ProjectName,LocationScope,EMFAC_ID,Location,WindSpeed,PrecipitationFrequency,ClimateZone,UrbanizationLevel,OperationalYear,ConstructionPhaseStartDate,UtilityCompany,CO2IntensityFactor,CH4IntensityFactor,N2OIntensityFactor,TotalPopulation,TotalLotAcreage,TotalEmployment,WorkerTripFactor,UsingHistoricalEnergyUseData) VALUES(NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,NULL,0);
 INSERT INTO tblRoadDust(CARB_PM_VMT,MaterialMoistureContent,MaterialSiltContent,MeanVehicleSpeed,MobileAverageVehicleWeight,RoadPercentPave,RoadSiltLoading) VALUES(0,0.5,4.3,40.0,2.4,100.0,0.1);
 INSERT INTO tblTripsAndVMT(LineID,PhaseName,OffRoadEquipmentCount,WorkerTripNumber,VendorTripNumber,HaulingTripNumber,WorkerTripLength,VendorTripLength,HaulingTripLength,WorkerVehicleClass,VendorVehicleClass,HaulingVehicleClass) VALUES(1,'Architectural Coating',1,1.25,0.0,0.0,10.8,7.3,20.0,NULL,NULL,NULL);
 INSERT INTO tblTripsAndVMT(LineID,PhaseName,OffRoadEquipmentCount,WorkerTripNumber,VendorTripNumber,HaulingTripNumber,WorkerTripLength,VendorTripLength,HaulingTripLength,WorkerVehicleClass,VendorVehicleClass,HaulingVehicleClass) VALUES(2,'Building Construction',9,11.25,0.0,0.0,10.8,7.3,20.0,NULL,NULL,NULL);
