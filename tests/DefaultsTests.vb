@@ -71,7 +71,6 @@ Public Class DefaultsTests
                             Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""), String.Join("|", TestProgram.Messages))
                             ' A new name alone, with no remark, is saved without a message.
                             f.txtProjectCharacteristicsRemarks.Text = ""
-                            queries.RunQuery("delete from tblRemarks")
                             f.txtProjectName.Text = "Renamed"
                             TestProgram.Messages.Clear()
                             Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
