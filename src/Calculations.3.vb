@@ -134,7 +134,7 @@ Partial Public Class Calculations
                     ' spans, written as an a+b expression that the database adds up.
                     strsql = "insert into clcPhaseYearBreakdown (PhaseName,EmissionsYear,StartDate,NumDays,NumberOfDaysAnnual,NumberOfDaysSummer,NumberOfDaysWinter) " &
                                                     "select '" & Replace(CStr(row("PhaseName")), "'", "''") & "'," & CStr(Yr) & "," &
-                                                    IIf(DateDiff("d", CStr(Yr) & "/01/01", CDate(row("PhaseStartDate")).ToString("yyyy/MM/dd")) < 0, CStr(Yr) & "/01/01", CDate(row("PhaseStartDate")).ToString("yyyy/MM/dd")) &
+                                                    "'" & IIf(DateDiff("d", CStr(Yr) & "/01/01", CDate(row("PhaseStartDate")).ToString("yyyy/MM/dd")) < 0, CStr(Yr) & "/01/01", CDate(row("PhaseStartDate")).ToString("yyyy/MM/dd")) & "'" &
                                                     "," & GetDaysinRange(CDate(row("PhaseStartDate")).ToString("yyyy/MM/dd"),
                                                                          CDate(row("PhaseEndDate")).ToString("yyyy/MM/dd"),
                                                                          CStr(Yr) & "/01/01",
