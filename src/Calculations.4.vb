@@ -77,7 +77,7 @@ Partial Public Class Calculations
             .lblWaitMessage.Text = "Totaling Emissions by Phase"
             .lblWaitMessage.Refresh()
         End With
-        Filter1 = "where submoduleid=" & SubModule.SubModuleID & " "
+        ' Filter1 still holds the same submodule, season and phase conditions used by the delete above.
 
         ' Each "[col]" in CList becomes "sum([col])", so "[NOx],[CO]" turns into
         ' "sum([NOx]),sum([CO])" and stays aligned with the insert column list.
