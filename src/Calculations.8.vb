@@ -15,9 +15,10 @@ Partial Public Class Calculations
         ' The moisture used is never below d.MaterialMoistureContent, which also bounds the
         ' divisor in the unpaved formulas.
         Dim MoistureContBackUse As String = "(CASE WHEN " & MoistureCont & " < d.MaterialMoistureContent THEN d.MaterialMoistureContent ELSE " & MoistureCont & " END)"
-        ' Reassigned so every later concatenation uses the capped and floored forms.
-        VehSpeed = VehSpeedActual
-        MoistureCont = MoistureContBackUse
+        ' Reassigned so every later concatenation uses the capped and floored forms, raised to
+        ' the 0.5 (speed) and 0.2 (moisture) exponents of the unpaved formulas.
+        VehSpeed = "POWER(CAST(" & VehSpeedActual & " as float),0.5)"
+        MoistureCont = "POWER(CAST(" & MoistureContBackUse & " as float),0.2)"
         ' Each ']' becomes '_EF]', so "[PM10]" targets "[PM10_EF]". INSERT maps by position, so
         ' the eight factor expressions must follow chemliststring's order.
         Dim queryvar As String = "INSERT INTO clcEmissionsScratchTable " & _

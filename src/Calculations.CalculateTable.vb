@@ -242,13 +242,12 @@ Partial Public Class Calculations
             If flag = "null" Then
                 RunCalcQuery(DustRoad_Const(DustFactorList, id, "tblOnRoadDust"), id, phase)
             Else
-                ' The mitigated speed and moisture enter DustRoad_ConstMit's unpaved formula as
-                ' the powers the unmitigated formula uses (speed^0.5, moisture^0.2), taken from
-                ' the measure only when it lowers speed or raises moisture, so that with no measure
-                ' both formulas give the same factor.
+                ' The mitigated speed and moisture are taken from the measure only when it lowers
+                ' speed or raises moisture, so that with no measure both formulas give the same
+                ' factor. DustRoad_ConstMit raises them to the unpaved formula's powers.
                 RunCalcQuery(DustRoad_ConstMit(DustFactorList,
-                    "POWER(case when a.WaterUnpavedRoadVehicleSpeedCheck=1 and a.WaterUnpavedRoadVehicleSpeed<d.MeanVehicleSpeed then a.WaterUnpavedRoadVehicleSpeed else d.MeanVehicleSpeed end,0.5)",
-                    "POWER(case when a.WaterUnpavedRoadMoistureContentCheck=1 and a.WaterUnpavedRoadMoistureContent>d.MaterialMoistureContent then a.WaterUnpavedRoadMoistureContent else d.MaterialMoistureContent end,0.2)"), id, phase)
+                    "case when a.WaterUnpavedRoadVehicleSpeedCheck=1 and a.WaterUnpavedRoadVehicleSpeed<d.MeanVehicleSpeed then a.WaterUnpavedRoadVehicleSpeed else d.MeanVehicleSpeed end",
+                    "case when a.WaterUnpavedRoadMoistureContentCheck=1 and a.WaterUnpavedRoadMoistureContent>d.MaterialMoistureContent then a.WaterUnpavedRoadMoistureContent else d.MaterialMoistureContent end"), id, phase)
             End If
             For Each tripType As String In TripTypes
                 pave = "coalesce(a." & tripType & "PercentPave,0)/100.0"
