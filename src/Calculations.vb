@@ -42,7 +42,7 @@ Partial Public Class Calculations
         sql = "select min(datepart(Year,[Date])) as minyear, max(datepart(Year,[Date])) as maxyear from clcDates"
         queries.RunQuery(sql, dt)
 
-        If dt.Rows.Count <> 0 Then
+        If dt.Rows.Count <> 0 AndAlso Not IsDBNull(dt.Rows(0)("minyear")) Then
             Dim minyear As Long
             Dim maxyear As Long
 

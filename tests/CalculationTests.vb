@@ -67,6 +67,10 @@ Public Class CalculationTests
                             Dim mitigated = GraderNOx(8, "Tier 4 Final")
                             Assert.Equal(4.05668 * 0.06, mitigated("SM"), 5)
                             Assert.Equal(n("A"), mitigated("A"), 6)
+                            ' With no dated phase there is no construction day to take a maximum over, and the
+                            ' maximum daily step still runs.
+                            queries.RunQuery("update tblConstructionPhase set PhaseStartDate=null,PhaseEndDate=null")
+                            calcs.GetMaximumDailyEmissions()
                         End Sub)
     End Sub
 End Class
