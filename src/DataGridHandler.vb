@@ -86,8 +86,10 @@ Partial Public Class DataGridHandler
                     Exit For
                 End If
             Next
-            ReDim Preserve DelayedRecalcRequiredSubModules(0 To n)
-            DelayedRecalcRequiredSubModules(n) = gActiveSubModules(m)
+            If n > UBound(DelayedRecalcRequiredSubModules) Then
+                ReDim Preserve DelayedRecalcRequiredSubModules(0 To n)
+                DelayedRecalcRequiredSubModules(n) = gActiveSubModules(m)
+            End If
             If Not String.IsNullOrEmpty(gSubModule(gActiveSubModules(m)).DirtyFieldList) Then
 
                 RecalcRequired = True
@@ -193,7 +195,7 @@ Partial Public Class DataGridHandler
                         ' Fields named in NotActuallyShowingList of the other listed modules are
                         ' marked processed, so this cascade skips them.
                         For l1 = 1 To UBound(DelayedRecalcRequiredSubModules)
-                            If Not (L = l1) And gSubModule(l1).DefaultRecalcWasDelayed = False Then
+                            If Not (L = l1) And gSubModule(DelayedRecalcRequiredSubModules(l1)).DefaultRecalcWasDelayed = False Then
                                 gCascadeListProcessed = gCascadeListProcessed & gSubModule(DelayedRecalcRequiredSubModules(l1)).NotActuallyShowingList
                             End If
                         Next
@@ -1141,7 +1143,7 @@ exitvalidationstuffhere:
                                 Decimal.TryParse(CStr(objRow.Cells(HO_TTP).Value), digesterPercentageToCogen)
                                 percentageSum = septicTotal + aerobicTotal + facultativeTotal
 
-                                If septicTotal < 0 And aerobicTotal < 0 And facultativeTotal < 0 Then
+                                If septicTotal < 0 Or aerobicTotal < 0 Or facultativeTotal < 0 Then
                                     MsgBox("The Septic Tank (%), Aerobic (%), and Facultative Lagoons (%) cannot be negative.")
                                     Exit Function
                                 End If
@@ -1886,7 +1888,7 @@ keepgoing:
                         If ((gSubModule(gMainSubmoduleOnPage).DataTableName = SubModuleName.tblLandUse Or gSubModule(gMainSubmoduleOnPage).DataTableName = "tblLandUseChange") And Not (dataGridViewCell Is Nothing)) Then
                             'this logic only applies to landuse - don't cascade to the default until the landuse fields it depends on have been filled in.
                             Select Case dr2("DataFieldName")
-                                Case "LotAcreage", "LandUseSquareFeet", "Population", "Employment", "WorkerTripFactor"
+                                Case "LotAcreage", "LandUseSquareFeet", "Population", "Employment"
                                     RequiredFields = ",LandUseType,LandUseSubType,LandUseSizeMetric,LandUseUnitAmount,"
                                 Case "WorkerTripFactor"
                                     RequiredFields = ",LandUseType,LandUseSubType,LandUseSquareFeet,LandUseUnitAmount,"
@@ -2292,7 +2294,7 @@ keepgoing:
                 queries.RunQuery(tempstring, ds.Tables.Add("DropDown" & fieldtofill))
                 If Not tempstring = "" Then
                     If UserCanOverride Then
-                        If String.IsNullOrEmpty((DbValueToString(combo.Text))) And Not ForceDefault Then
+                        If Not String.IsNullOrEmpty((DbValueToString(combo.Text))) And Not ForceDefault Then
                             defaultvalue = Nothing
                         End If
                         combo.Tag = "UserCanEdit"

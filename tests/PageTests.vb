@@ -88,6 +88,24 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub WastewaterPercentagesAreRefusedWhenOneIsNegative()
+        TestProgram.Run(Sub()
+                            Dim f = TestProgram.MainForm
+                            Project.NewWithLandUses()
+                            Assert.True(f.ChangeToSubModule("Water", "", ""), String.Join("|", TestProgram.Messages))
+                            ' The three shares still add up to 100.
+                            Dim lagoons = CDbl(f.DataGridWater.Rows(0).Cells("AnaerobicandFacultativeLagoonsPercent").Value)
+                            Project.Type(f.DataGridWater, 0, "SepticTankPercent", "-10", "AerobicPercent")
+                            Project.Type(f.DataGridWater, 0, "AerobicPercent", CStr(110 - lagoons), "SepticTankPercent")
+                            f.txtWaterRemarks.Text = "Treatment shares"
+                            TestProgram.Messages.Clear()
+                            Assert.False(f.ChangeToSubModule("LandUse", "", ""))
+                            Assert.Equal("The Septic Tank (%), Aerobic (%), and Facultative Lagoons (%) cannot be negative.", String.Join("|", TestProgram.Messages).Trim())
+                            Assert.Equal("", Project.Rows("select LineID from tblWater where SepticTankPercent < 0"))
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RemarkAloneIsSaved()
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
