@@ -66,16 +66,18 @@ Public Class Encryption
         EncryptFile = False
         Try
 
-            Dim FRead As New IO.FileStream(filename, IO.FileMode.Open)
-            Dim FWrite As New IO.FileStream(filename & ".sec", IO.FileMode.OpenOrCreate)
-            ReDim b(FRead.Length() - 1)
-            FRead.Read(b, 0, FRead.Length())
-            FRead.Close()
+            Using FRead As New IO.FileStream(filename, IO.FileMode.Open)
+                ReDim b(FRead.Length() - 1)
+                FRead.Read(b, 0, FRead.Length())
+                FRead.Close()
+            End Using
             sb.Append(u.GetString(b, 0, b.Length))
-            WriteSecurityInfo(sb, SecurityInfoString)
+            If Not WriteSecurityInfo(sb, SecurityInfoString) Then Exit Function
             b = u.GetBytes(SecurityInfoString)
-            FWrite.Write(b, 0, b.Length)
-            FWrite.Close()
+            Using FWrite As New IO.FileStream(filename & ".sec", IO.FileMode.Create)
+                FWrite.Write(b, 0, b.Length)
+                FWrite.Close()
+            End Using
             EncryptFile = True
 
         Catch Ex As Exception
@@ -89,15 +91,17 @@ Public Class Encryption
         Dim b2() As Byte, SecFile As String
         CheckFile = False
         Try
-            Dim FRead As New IO.FileStream(filename, IO.FileMode.Open)
-            Dim SecRead As New IO.FileStream(filename & ".sec", IO.FileMode.Open)
-            ReDim b(FRead.Length() - 1)
-            FRead.Read(b, 0, FRead.Length())
-            FRead.Close()
+            Using FRead As New IO.FileStream(filename, IO.FileMode.Open)
+                ReDim b(FRead.Length() - 1)
+                FRead.Read(b, 0, FRead.Length())
+                FRead.Close()
+            End Using
             sb.Append(u.GetString(b, 0, b.Length))
-            ReDim b2(SecRead.Length() - 1)
-            SecRead.Read(b2, 0, SecRead.Length())
-            SecRead.Close()
+            Using SecRead As New IO.FileStream(filename & ".sec", IO.FileMode.Open)
+                ReDim b2(SecRead.Length() - 1)
+                SecRead.Read(b2, 0, SecRead.Length())
+                SecRead.Close()
+            End Using
             SecFile = u.GetString(b2, 0, b2.Length)
             CheckFile = SecFileIsValid(sb, SecFile)
         Catch Ex As Exception
