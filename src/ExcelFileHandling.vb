@@ -222,9 +222,8 @@ Public Class ExcelFileHandling
                 MsgBox("Table " & SubModule.DataTableName & " could not be found in the file: " & filename)
                 Exit Function
             End If
+            FillTableFromExcel = True
         End If
-
-        FillTableFromExcel = True
 
     End Function
 
@@ -356,7 +355,7 @@ Public Class ExcelFileHandling
             retval = CreateExcelFile(filename, arrModelTableNames, modeldatatables)
         Catch x As Exception
             ' Errors from any table or from writing the workbook end the export with False.
-            MsgBox("Error: " & x.Message & " while processing table " & arrModelTableNames(lngindex) & ".")
+            MsgBox("Error: " & x.Message & If(lngindex <= UBound(arrModelTableNames), " while processing table " & arrModelTableNames(lngindex), " while writing " & filename) & ".")
             Logger.Log(LoggerType.ErrorType, "Error in PutAllTablesIntoExcel.", x)
         End Try
 
