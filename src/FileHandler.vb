@@ -258,13 +258,15 @@ Public Class FileHandler
         Dim i As Long, outIndex As Long
         Dim retval As Boolean = False
         Dim parts() As String
+        Dim delim As String = vbTab
 
         Try
             parts = Split(linestring, vbTab)
             ' Tab is the delimiter whenever the line contains one. Comma is used only when no tab
             ' is present.
             If UBound(parts) = 0 Then
-                parts = Split(linestring, ",")
+                delim = ","
+                parts = Split(linestring, delim)
             End If
             ReDim retArray(UBound(parts))
             i = 0
@@ -278,11 +280,14 @@ Public Class FileHandler
                         ' The last character is kept out of the doubled-quote replacement so that
                         ' a closing quote is not merged with an escaped one. For example, "x"""
                         ' becomes "x" and then x" once the outer quotes are stripped.
-                        retArray(outIndex) &= Replace(Left(parts(i), Len(parts(i)) - 1), """""", """") & Right(parts(i), 1)
+                        retArray(outIndex) &= Replace(Left(parts(i), Math.Max(Len(parts(i)) - 1, 0)), """""", """") & Right(parts(i), 1)
                         i = i + 1
                         If Right(retArray(outIndex), 1) = """" Then
                             retArray(outIndex) = Left(retArray(outIndex), Len(retArray(outIndex)) - 1)
                             Exit While
+                        End If
+                        If i <= UBound(parts) Then
+                            retArray(outIndex) &= delim
                         End If
                     End While
                     retArray(outIndex) = Mid(retArray(outIndex), 2)
@@ -335,7 +340,7 @@ Public Class FileHandler
                     ' A single-quoted SQL literal is turned into a double-quoted CSV value, and
                     ' its doubled single quotes become single ones.
                     If Left(value, 1) = "'" Then
-                        value = """" & Replace(Mid(value, 2, Len(value) - 2), "''", "'") & """"
+                        value = """" & Replace(Replace(Mid(value, 2, Len(value) - 2), "''", "'"), """", """""") & """"
                     End If
                     lines(i) &= IIf(col.Ordinal = 0, "", ",") & value
                 Next
@@ -346,6 +351,8 @@ Public Class FileHandler
         Catch ex As Exception
             MsgBox("Error: " & ex.Message)
             Logger.Log(LoggerType.Error, "Error in ExportFlatFileFromTable.", ex)
+        Finally
+            writer.Close()
         End Try
         Return retval
     End Function
@@ -526,7 +533,9 @@ Public Class FileHandler
                         answer = MsgBox("The table " & tablenames(n) & " appears empty - load from another source?", MsgBoxStyle.YesNo)
                         If answer = vbYes Then
                             If PickFileOpen(My.Forms.frmMain.OpenFileDialog, files) Then
-                                FillTableFromFlatFile(submodule, files(0), tablenames(n))
+                                If Not FillTableFromFlatFile(submodule, files(0), tablenames(n)) Then
+                                    Return retval
+                                End If
                             End If
                         End If
                     ElseIf Not FillDBTableFromDataTable(submodule, tablenames(n), tables(n)) Then
@@ -585,7 +594,7 @@ Public Class FileHandler
             MsgBox(ex.ToString())
             ' Both n and o are counters from the step that failed, so they point to the sheet and
             ' row being processed.
-            MsgBox("Error: " & ex.Message & " while parsing row " & o & " in table " & tablenames(n))
+            MsgBox("Error: " & ex.Message & " while parsing row " & o & " in table " & If(tablenames IsNot Nothing AndAlso n <= UBound(tablenames), tablenames(n), ""))
             Logger.Log(LoggerType.Error, "Error in CreateDBFromDesignDocument.", ex)
         End Try
         Return retval
