@@ -152,7 +152,7 @@ ExitErrorOut:
                 "from sysSubModuleFields left join sysSubModule on " & _
                     "sysSubModuleFields.SubModuleID=sysSubModule.SubModuleID where " & _
                     "sysSubModuleFields.SubModuleID=" & SubModule.SubModuleID & " and IsCalculatedField=0" & _
-                 "order by GridFieldOrder;"
+                 " order by GridFieldOrder;"
             Else
                 fillquery = "select " & _
                     "'Default'+DataFieldName as DataFieldName,GridColumnHeader,DataType,case when DataType='B' then 1 else 0 end as IsCheckBox,0 as IsDropDown " & _
