@@ -308,6 +308,7 @@ Module Globals
                     sql = "select success from sysSuccessfullyCreated where success>=1"
                     queries.RunQuery(sql, tbl)
                     If tbl.Rows.Count = 0 Then
+                        conn.Close()
                         dberror = True
                         GoTo err
                     End If
