@@ -562,7 +562,7 @@ Partial Public Class Reporting
             "select 'MitigationC" & Format(cnt, "00") & "'," &
             "'Use DPF for Construction Equipment' " &
             "from tblConstEquipMitigation " &
-            "where coalesce(DPF,'') <> 'No Change' and coalesce(Tier,'')<>''"
+            "where coalesce(DPF,'') <> 'No Change' and coalesce(DPF,'')<>''"
 
         cnt += 1
         ' A NULL catalyst value is treated as 0, so only positive values are listed.
