@@ -138,7 +138,7 @@ Partial Public Class Reporting
         CaseFlags = CaseFlags & SqlSelect & "'' "
         CaseUnitsGHG = CaseUnitsGHG & SqlSelect & "'' "
         CaseColumnVisibility = CaseColumnVisibility & SqlSelect & ConvertChemsToFieldVisibility("ALL") & "+'0' "
-        ReportCommand = ReportCommand & SqlSelect & "substring('00" & RowOrder & "',len('00" & RowOrder & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+'',1,1) "
+        ReportCommand = ReportCommand & SqlSelect & "substring('00" & RowOrder & "',len('00" & RowOrder & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
         CaseDescription = CaseDescription & "else null end"
         CaseDescriptionColumnHeader = CaseDescriptionColumnHeader & "else null end"
         CaseDescriptionSubColumnHeader = CaseDescriptionSubColumnHeader & "else null end"
