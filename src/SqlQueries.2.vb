@@ -142,7 +142,7 @@ Partial Public Class SqlQueries
 
         Select Case VB.Left(DisplayFormatType, 1)
             Case "S"
-                sExp = "case when " & FieldName & "=0 then 0 else floor(log(" & FieldName & ")/log(10)) end"
+                sExp = "case when " & FieldName & "=0 then 0 else floor(log(abs(" & FieldName & "))/log(10)) end"
                 sValue = "cast(cast(" & FieldName & "/power(cast(10 as float)," & sExp & ") as decimal(18," & Val(VB.Right(DisplayFormatType, 1)) & ")) as nvarchar)"
                 sValue = sValue & " + 'E' + case when " & sExp & "<0 then '-' else '+' end + substring((replicate('0',2) + cast(abs(" & sExp & ") as nvarchar)),len((replicate('0',2)+cast(abs(" & sExp & ") as nvarchar)))-1, len((replicate('0',2) + cast(abs(" & sExp & ") as nvarchar))))"
                 sValue = "case when " & FieldName & " is null then null else " & sValue & " end"
@@ -180,7 +180,7 @@ Partial Public Class SqlQueries
         Select Case VB.Left(DisplayFormatType, 1)
             Case "S", "D", "I", "N"
                 If IsNumeric(fieldvalue) Then
-                    FormatForDBEntry = Val(VB.Replace(fieldvalue, ",", ""))
+                    FormatForDBEntry = Val(VB.Replace(fieldvalue, ",", "")).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 Else
                     FormatForDBEntry = "null"
                     EncounteredDataTypeErrorFieldList = EncounteredDataTypeErrorFieldList & VB.IIf(EncounteredDataTypeErrorFieldList = "", "", ", ") & FieldName
@@ -198,7 +198,7 @@ Partial Public Class SqlQueries
                 End Select
             Case "X", "Z"
                 If IsDate(fieldvalue) Then
-                    FormatForDBEntry = "'" & CDate(fieldvalue).ToString("yyyy/MM/dd") & "'"
+                    FormatForDBEntry = "'" & CDate(fieldvalue).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Else
                     FormatForDBEntry = "null"
                     EncounteredDataTypeErrorFieldList = EncounteredDataTypeErrorFieldList & VB.IIf(EncounteredDataTypeErrorFieldList = "", "", ", ") & FieldName
