@@ -191,7 +191,7 @@ Partial Public Class SqlQueries
             Return "INSERT INTO [" & tablename & "] (" & Mid(SqlStr, 2) & ") VALUES (" & Mid(SqlFieldList, 2) & ")"
         End If
     End Function
-    Friend Function GetFillTableRowFromFormQueryString(DoingDefaults As Boolean, SubModule As udtSubModuleInfo, displayfieldnames() As String, fieldnames() As String, fielddatatype() As String, fieldvalues() As String, EncounteredDataTypeErrorFieldList As String) As String
+    Friend Function GetFillTableRowFromFormQueryString(DoingDefaults As Boolean, SubModule As udtSubModuleInfo, displayfieldnames() As String, fieldnames() As String, fielddatatype() As String, fieldvalues() As String, ByRef EncounteredDataTypeErrorFieldList As String) As String
         Dim DefaultTable As New DataTable
         Dim recordexists As Boolean
         EncounteredDataTypeErrorFieldList = ""

@@ -25,6 +25,18 @@ Public Class PageTests
                             t = Project.Run("select PollutantSelection from tblPollutants where LineID=@p0", lineID)
                             Assert.Equal(False, t.Rows(0)(0))
 
+                            ' Text in a number field is reported before it is saved as blank.
+                            Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""))
+                            f.txtWindSpeed.Text = "windy"
+                            TestProgram.Messages.Clear()
+                            TestProgram.Answer = "Cancel"
+                            Assert.False(f.ChangeToSubModule("LandUse", "", ""))
+                            TestProgram.Answer = "OK"
+                            Assert.Contains(TestProgram.Messages, Function(m) m.StartsWith("Warning: Invalid data in field(s) Wind Speed"))
+                            Assert.Equal("3.5", Project.Rows("select WindSpeed from tblProjectCharacteristics"))
+                            f.txtWindSpeed.Text = "3.5"
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
+
                             ' Back on the page, an unsaved edit is dropped by Undo, which shows the saved values.
                             Assert.True(f.ChangeToSubModule("ProjectCharacteristics", "", ""))
                             f.txtWindSpeed.Text = "7"
