@@ -110,6 +110,7 @@ Partial Public Class SqlQueries
                             ' This field is always read from the form control, never from a grid
                             ' cell.
                             If Not cell Is Nothing And FieldInfoRow("datafieldname" & j) <> "UsingHistoricalEnergyUseData" Then
+                                DatafieldValue = ""
                                 For Each cellcomp In rowgrid.Cells
                                     ' Check if field name matches name of the lookup field
                                     If cellcomp.OwningColumn.Tag = FieldInfoRow("datafieldname" & j) Then
