@@ -555,7 +555,7 @@ Partial Public Class SqlQueries
 							fldctr = fldctr - 1
 							ReDim Preserve deflookupstrings(fldctr)
 						Else
-							Call MsgBox("bad setup")
+							deflookupstrings(fldctr).LookupGroupByString = deflookupstrings(fldctr).LookupGroupByString & tmpstr
 						End If
 					Else
 						' The new-row flags are appended to the lookup group by list.
