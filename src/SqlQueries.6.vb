@@ -315,7 +315,7 @@ Partial Public Class SqlQueries
             'added 4.22.2014 - moved this process to the end
             If allowCascades Then
                 If deflookupstrings(i).DefaultValueGrouping <> "" Then
-                    gCascadeListProcessedGroupings = Replace(gCascadeListProcessedGroupings & ",", "," & deflookupstrings(i).DefaultValueGrouping & ",", "") & deflookupstrings(i).DefaultValueGrouping
+                    gCascadeListProcessedGroupings = Replace(gCascadeListProcessedGroupings & ",", "," & deflookupstrings(i).DefaultValueGrouping & ",", ",") & deflookupstrings(i).DefaultValueGrouping
                 End If
                 ' Turns mirror column names back into main field names by dropping LineID and the
                 ' Default prefix, e.g. "[DefaultArea]" becomes "Area".
@@ -345,6 +345,7 @@ Partial Public Class SqlQueries
                             ' Only entries waiting on no other field are run. Marking them "done"
                             ' keeps later passes from running them again.
                             If gCascadeFieldTracking(templine2).waitingonfieldlist = "" Then
+                                tsubmodule = gCascadeFieldTracking(templine2).submodule
                                 Call PutFieldInCascadeList(gCascadeFieldTracking(templine2).fieldname, tsubmodule, gCascadeFieldTracking(templine2).cell, gCascadeFieldTracking(templine2).ctl)
                                 gCascadeFieldTracking(templine2).waitingonfieldlist = "done"
                                 My.Forms.frmMain.ProgressBar1.Maximum += 1
