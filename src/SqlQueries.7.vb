@@ -109,10 +109,10 @@ Partial Public Class SqlQueries
 
             End If
             '/default
-            SQLstring = String.Format("update tblConstructionPhase set PhaseStartDate={0},PhaseEndDate='{1}',NumDaysWeek={2},NumDays={3}  where lineid={4}", tBeginDate, tEndDate, iDefaultNumDaysWeek, iDefaultNumDays, dRow1("LineID"))
+            SQLstring = String.Format("update tblConstructionPhase set PhaseStartDate={0},PhaseEndDate={1},NumDaysWeek={2},NumDays={3}  where lineid={4}", IIf(tBeginDate = "", "null", tBeginDate), IIf(tEndDate = "", "null", "'" & tEndDate & "'"), iDefaultNumDaysWeek, iDefaultNumDays, dRow1("LineID"))
             queries.RunQuery(SQLstring)
 
-            SQLstring = String.Format("update defConstructionPhase set DefaultPhaseStartDate={0},DefaultPhaseEndDate= '{1}' where lineid={2}", tBeginDate, tEndDate, dRow1("LineID"))
+            SQLstring = String.Format("update defConstructionPhase set DefaultPhaseStartDate={0},DefaultPhaseEndDate= {1} where lineid={2}", IIf(tBeginDate = "", "null", tBeginDate), IIf(tEndDate = "", "null", "'" & tEndDate & "'"), dRow1("LineID"))
             queries.RunQuery(SQLstring)
 
             'get next start date
@@ -167,7 +167,11 @@ Partial Public Class SqlQueries
 
                     SQLstring = "select " & z & " as PhaseEndDate from (select 0 as junk) as q"
                     queries.RunQuery(SQLstring, SubSet2)
-                    tEndDate = CDate(SubSet2.Rows(0)("PhaseEndDate")).ToString("yyyy/MM/dd")
+                    If Not String.IsNullOrEmpty(Globals.DbValueToString(SubSet2.Rows(0)("PhaseEndDate"))) Then
+                        tEndDate = CDate(SubSet2.Rows(0)("PhaseEndDate")).ToString("yyyy/MM/dd")
+                    Else
+                        tEndDate = ""
+                    End If
                 End If
 
                 SQLstring = "update tblConstructionPhase set " &
