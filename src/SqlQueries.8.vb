@@ -75,9 +75,9 @@ Partial Public Class SqlQueries
         Dim Query As String
 
         If resetOperation Then
-            Query = "UPDATE tblProjectCharacteristics SET ConstructionPhaseStartDate = CAST('" & defaultDate.ToString("MM/dd/yyyy") & "' AS DATETIME), OperationalYear = " & operationYear
+            Query = "UPDATE tblProjectCharacteristics SET ConstructionPhaseStartDate = CAST('" & defaultDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' AS DATETIME), OperationalYear = " & operationYear
         Else
-            Query = "UPDATE tblProjectCharacteristics SET ConstructionPhaseStartDate = CAST('" & defaultDate.ToString("MM/dd/yyyy") & "' AS DATETIME)"
+            Query = "UPDATE tblProjectCharacteristics SET ConstructionPhaseStartDate = CAST('" & defaultDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' AS DATETIME)"
         End If
         ' This runs after the project update and clears the default start date and operational
         ' year on every row.

@@ -751,7 +751,7 @@ Namespace System.Data.SqlServerCe
             "group by order having when then else is in like between distinct union all insert into values update set delete " &
             "asc desc top limit exists create table drop index constraint default primary key unique collate escape").Split(" "c))
         Private Shared ReadOnly DateLit As New Regex("^'(\d{4}[/-]\d{1,2}[/-]\d{1,2}|\d{1,2}/\d{1,2}/\d{4})( \d{1,2}:\d{2}(:\d{2}(\.\d+)?)?( ?[AP]M)?)?'$", RegexOptions.IgnoreCase)
-        Private Shared ReadOnly IsoFormats As String() = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss.FFFFFFF"}
+        Private Shared ReadOnly IsoFormats As String() = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyyMMdd"}
         Private Shared ReadOnly Schema As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
             {"tables", "select name collate nocase as TABLE_NAME, 'TABLE' as TABLE_TYPE from sqlite_master where type='table' and name not like 'sqlite%'"},
             {"columns", "select m.name collate nocase as TABLE_NAME, p.name collate nocase as COLUMN_NAME, p.cid+1 as ORDINAL_POSITION, " &
