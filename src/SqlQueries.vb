@@ -279,10 +279,10 @@ Partial Public Class SqlQueries
             For Each drto In dtto.Rows
                 fieldsNotEqual = False
                 For idx = 0 To fromFields.Count - 1
-                    ' Destination rows are read by the fromFields names, so each of those names
-                    ' must also be a column in the toFields selection. Equals is type-sensitive,
+                    ' Destination rows are read by the toFields name at the same position as
+                    ' each fromFields name. Equals is type-sensitive,
                     ' so an Int32 and an Int64 holding the same number count as different.
-                    If Not dr.Item(fromFields.Item(idx)).Equals(drto.Item(fromFields.Item(idx))) Then
+                    If Not dr.Item(fromFields.Item(idx)).Equals(drto.Item(toFields.Item(idx))) Then
                         fieldsNotEqual = True
                     End If
                 Next
@@ -368,6 +368,7 @@ Partial Public Class SqlQueries
             cmd.CommandText = destinationtablename
 
             resultset = cmd.ExecuteResultSet(ResultSetOptions.Updatable)
+            Try
             rec = resultset.CreateRecord
 
             sourcefields = Split(sourcefieldlist, ",")
@@ -397,6 +398,9 @@ Partial Public Class SqlQueries
                 Next
                 resultset.Insert(rec)
             Next
+            Finally
+                resultset.Dispose()
+            End Try
         End Using
 
 

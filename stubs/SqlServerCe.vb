@@ -698,6 +698,7 @@ Namespace System.Data.SqlServerCe
 
     ' An updatable result set over a table (CommandType.TableDirect); Insert adds a record's values as a row.
     Public Class SqlCeResultSet
+        Implements IDisposable
         Private ReadOnly cmd As SqlCeCommand
 
         Friend Sub New(command As SqlCeCommand)
@@ -720,6 +721,10 @@ Namespace System.Data.SqlServerCe
                 c.CommandText = "insert into [" & cmd.CommandText & "] (" & String.Join(",", cols) & ") values (" & String.Join(",", vals) & ")"
                 c.ExecuteNonQuery()
             End Using
+        End Sub
+
+        ' Each insert runs its own command, so no cursor stays open to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
