@@ -87,12 +87,12 @@ Partial Public Class frmMain
 
                         Try
                             ' The old file is deleted before the new one is written. If the delete
-                            ' fails, the handler returns without setting e.Cancel, so the window
-                            ' still closes unsaved.
+                            ' fails, the handler sets e.Cancel and returns, so the window stays open.
                             Kill(FileList(0))
                         Catch exc As Exception
                             MsgBox("Error: " & exc.ToString)
                             Logger.Log(LoggerType.Error, "Error in frmMain_FormClosing.", exc)
+                            e.Cancel = True
                             Exit Sub
                         End Try
                     Else    'user pressed cancel
@@ -109,6 +109,8 @@ Partial Public Class frmMain
                 If xl.PutAllTablesIntoExcel(FileList(0)) = True Then 'save current file (before it gets replaced)
                     Cursor.Current = Cursors.Arrow
                     MsgBox("File was saved successfully.")
+                Else
+                    e.Cancel = True
                 End If
                 ' The cursor is restored whether or not the write succeeded.
                 Cursor.Current = Cursors.Arrow
@@ -353,17 +355,19 @@ Partial Public Class frmMain
             gSeason = "A"
             gEMFACID = ""
             ' This is set before the file is picked. If the dialog is cancelled, the method
-            ' returns with the tables already cleared, the flag still True and the wait cursor
-            ' shown.
+            ' returns with the tables already cleared, the flag reset and the arrow cursor
+            ' restored.
             gImportingDataFromFile = True
             If filehandling.PickFileOpen(OpenFileDialog, FileList, IIf(gProjectFileName = "", UserFileDirectory, gProjectFileName), "Select Project File to Open", "xls", False) = False Then
+                gImportingDataFromFile = False
+                Cursor.Current = Cursors.Arrow
                 Exit Sub
             End If
 
             ' This compares the last three characters, so "proj.xls" gives "xls" but "proj.xlsx"
-            ' gives "lsx" and is not loaded, and the match is case-sensitive. For any other file,
+            ' gives "lsx" and is not loaded, and the match ignores case. For any other file,
             ' the tables stay cleared while the defaults are still recalculated.
-            If Mid(FileList(0), Len(FileList(0)) - 2) = "xls" Then
+            If LCase(Mid(FileList(0), Len(FileList(0)) - 2)) = "xls" Then
                 ' Cascading is forced on before the load because the recalculation below reads
                 ' this checkbox.
                 CascadeDefaultsCheckbox.Checked = True
