@@ -252,6 +252,7 @@ Partial Public Class frmMain
 
         ' This flag stays True for the whole import and is cleared only at the end.
         gImportingDataFromFile = True
+        Try
 
         ' Each active sub-module's tables are emptied before its file dialog opens, so cancelling
         ' the dialog leaves that table empty.
@@ -269,9 +270,9 @@ Partial Public Class frmMain
 
             If filehandling.PickFileOpen(OpenFileDialog, sFiles, "", "Select File for Importing to " & gSubModule(gActiveSubModules(i)).SubModuleName, "*", False) = True Then
 
-                ' Only names whose last three characters are "xls" go to the spreadsheet reader;
-                ' every other extension is read as a flat file.
-                If Mid(sFiles(0), Len(sFiles(0)) - 2) = "xls" Then
+                ' Only names whose last three characters are "xls", in any case, go to the
+                ' spreadsheet reader; every other extension is read as a flat file.
+                If LCase(Mid(sFiles(0), Len(sFiles(0)) - 2)) = "xls" Then
                     xl.FillTableFromExcel(gSubModule(gActiveSubModules(i)), sFiles(0))
                 Else
                     filehandling.FillTableFromFlatFile(gSubModule(gActiveSubModules(i)), sFiles(0), "")
@@ -299,7 +300,9 @@ Partial Public Class frmMain
         datagridhandling.ReloadPage()
         datagridhandling.ReloadPhaseCombos()
 
+        Finally
         gImportingDataFromFile = False
+        End Try
 
     End Sub
 
