@@ -103,6 +103,7 @@ Partial Public Class frmMain
         ' When no active submodule matches, the For loop leaves the counter one past UBound.
         If intActiveCount > UBound(Globals.gActiveSubModules) Then
             MsgBox("error 10b986bc2b514a849635f092b35c68c9")
+            Exit Sub
         End If
 
         'This forces a reload when the default values have been changed
@@ -474,7 +475,7 @@ Partial Public Class frmMain
                     DataGridOnRoadDust.Columns(e.ColumnIndex).Name.Equals("HaulingPercentPave") Or
                     DataGridOnRoadDust.Columns(e.ColumnIndex).Name.Equals("MeanVehicleSpeed") Or
                     DataGridOnRoadDust.Columns(e.ColumnIndex).Name.Equals("MaterialMoistureContent") Then
-                Dim currentValue As String = CStr(CDbl(DataGridOnRoadDust.Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
+                Dim currentValue As String = CStr(CDbl(If(IsDBNull(DataGridOnRoadDust.Rows(e.RowIndex).Cells(e.ColumnIndex).Value), 0, DataGridOnRoadDust.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)))
                 'Find the highest vehicle speed and lowest moisture content among the records that are not fully paved
                 Dim lowestSpeed As Decimal = 0 'Initiate to Zero
                 Dim highestMoisture As Decimal = 100 'Initiate to max percent moisture
@@ -493,16 +494,16 @@ Partial Public Class frmMain
                         If column.Name.Equals("WorkerPercentPave") Or
                             column.Name.Equals("VendorPercentPave") Or
                             column.Name.Equals("HaulingPercentPave") Then
-                            If Not IsNothing(row.Cells(column.Index).Value) Then
+                            If Not IsNothing(row.Cells(column.Index).Value) AndAlso Not IsDBNull(row.Cells(column.Index).Value) Then
                                 unpavedPct += CDec(row.Cells(column.Index).Value)
                             End If
                         End If
                         If column.Name.Equals("MeanVehicleSpeed") Then
-                            If Not IsNothing(row.Cells(column.Index).Value) Then
+                            If Not IsNothing(row.Cells(column.Index).Value) AndAlso Not IsDBNull(row.Cells(column.Index).Value) Then
                                 unpavedRowSpeed = CDec(row.Cells(column.Index).Value)
                             End If
                         ElseIf column.Name.Equals("MaterialMoistureContent") Then
-                            If Not IsNothing(row.Cells(column.Index).Value) Then unpavedRowMoisture = CDec(row.Cells(column.Index).Value)
+                            If Not IsNothing(row.Cells(column.Index).Value) AndAlso Not IsDBNull(row.Cells(column.Index).Value) Then unpavedRowMoisture = CDec(row.Cells(column.Index).Value)
                         End If
                     Next
 
