@@ -243,7 +243,7 @@ Partial Public Class frmMain
                 For Each ColName As String In ColNames
                     ' Column names match case-insensitively, ignoring surrounding spaces. Empty
                     ' cells add nothing.
-                    If (ColName.Trim().ToUpper().Equals(col.Name.Trim().ToUpper())) AndAlso (Not IsNothing(row.Cells(col.Index).Value)) Then
+                    If (ColName.Trim().ToUpper().Equals(col.Name.Trim().ToUpper())) AndAlso (Not IsNothing(row.Cells(col.Index).Value)) AndAlso (Not IsDBNull(row.Cells(col.Index).Value)) Then
                         sumVal = sumVal + CDec(row.Cells(col.Index).Value)
                     End If
                 Next
