@@ -818,13 +818,13 @@ Public Class frmReport
                 ' Compute returns DBNull when no row matches. Its ToString is empty, so TryParse
                 ' fails and leaves the value at 0. A phase with no fugitive dust rows therefore
                 ' shows zeros and a reduction of 0.
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM10FUGUnMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM10FUGUnMitigated)
                 newrow("PM10FUGUnmitigated") = dblPM10FUGUnMitigated
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM25FUGUnMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM25FUGUnMitigated)
                 newrow("PM25FUGUnmitigated") = dblPM25FUGUnMitigated
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM10FUGMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM10FUGMitigated)
                 newrow("PM10FUGMitigated") = dblPM10FUGMitigated
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM25FUGMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader = 'Fugitive Dust'").ToString, dblPM25FUGMitigated)
                 newrow("PM25FUGMitigated") = dblPM25FUGMitigated
                 newrow("PM10Reduction") = CalculatePercentReduction(dblPM10FUGMitigated, dblPM10FUGUnMitigated)
                 newrow("PM25Reduction") = CalculatePercentReduction(dblPM25FUGMitigated, dblPM25FUGUnMitigated)
@@ -839,13 +839,13 @@ Public Class frmReport
                 newrow = table.NewRow
                 newrow("PhaseName") = rows(i)("RowDescription")
                 newrow("Source") = "Roads"
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM10FUGUnMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM10FUGUnMitigated)
                 newrow("PM10FUGUnmitigated") = dblPM10FUGUnMitigated
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM25FUGUnMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Un%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM25FUGUnMitigated)
                 newrow("PM25FUGUnmitigated") = dblPM25FUGUnMitigated
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM10FUGMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM10FUGMitigated)
                 newrow("PM10FUGMitigated") = dblPM10FUGMitigated
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM25FUGMitigated)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_FUG)", "FilteringInfo like '14%' AND DescriptionColumnHeader LIKE 'Mit%' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "' AND DescriptionColumnSubHeader IN ('Worker', 'Vendor', 'Hauling')").ToString, dblPM25FUGMitigated)
                 newrow("PM25FUGMitigated") = dblPM25FUGMitigated
                 newrow("PM10Reduction") = CalculatePercentReduction(dblPM10FUGMitigated, dblPM10FUGUnMitigated)
                 newrow("PM25Reduction") = CalculatePercentReduction(dblPM25FUGMitigated, dblPM25FUGUnMitigated)
@@ -914,31 +914,31 @@ Public Class frmReport
                 newRow("FilteringInfo") = "144PR"
 
                 '****** getting the UnMitigated values
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedROG)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedNOX)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedCO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedSO2)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedPM10)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedPM25)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedCO2_BIO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedCO2_NBIO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedCO2)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedCH4)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedN2O)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblUnMitigatedCO2E)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedROG)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedNOX)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedCO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedSO2)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedPM10)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedPM25)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedCO2_BIO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedCO2_NBIO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedCO2)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedCH4)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedN2O)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144A' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblUnMitigatedCO2E)
 
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedROG)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedNOX)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedCO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedSO2)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedPM10)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedPM25)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedCO2_BIO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedCO2_NBIO)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedCO2)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedCH4)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedN2O)
-                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString & "'").ToString, dblMitigatedCO2E)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(ROG)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedROG)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(NOX)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedNOX)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedCO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(SO2)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedSO2)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM10_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedPM10)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(PM25_EX)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedPM25)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_BIO)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedCO2_BIO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2_NBIO)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedCO2_NBIO)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedCO2)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CH4)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedCH4)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(N2O)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedN2O)
+                Double.TryParse(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(CO2E)", "FilteringInfo = '144AM' AND RowDescription = '" & rows(i)("RowDescription").ToString.Replace("'", "''") & "'").ToString, dblMitigatedCO2E)
 
                 ' Unmitigated 0 gives 0 here, not a division result.
                 newRow("ROG") = CalculatePercentReduction(dblMitigatedROG, dblUnMitigatedROG)
@@ -992,7 +992,7 @@ Public Class frmReport
     ''' </summary>
     Friend Function CalculatePercentReduction(columnName As String, reportNumber As String, rowDescription As String, mitigatedValue As Double) As Double
         Try
-            Dim dblUnMitigatedValue As Double = DbValueToDouble(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(" & columnName & ")", "FilteringInfo = '" & reportNumber & gSeason & "' AND RowDescription = '" & rowDescription & "'"))
+            Dim dblUnMitigatedValue As Double = DbValueToDouble(dsReportDataSet.Tables("rptReportGenericEmissions").Compute("Sum(" & columnName & ")", "FilteringInfo = '" & reportNumber & gSeason & "' AND RowDescription = '" & rowDescription.Replace("'", "''") & "'"))
             If dblUnMitigatedValue = 0 Then Return 0
             Return 1 - (mitigatedValue / dblUnMitigatedValue)
         Catch ex As Exception
