@@ -527,6 +527,12 @@ Partial Public Class frmMain
                     cbx.Text = fieldvalue
                 Else
 
+                    If Mid(fieldtype, 1, 2) = "RT" Then
+                        Dim rtfbox As RichTextBox = GetControlByName("txt" & fieldname)
+                        rtfbox.Text = fieldvalue
+                        Exit Sub
+                    End If
+
                     If fieldtype = "Z" Then
                         Dim dtp As DateTimePicker = GetControlByName("dtp" & fieldname)
                         dtp.Value = fieldvalue
