@@ -914,7 +914,7 @@ Partial Public Class DataGridHandler
         Dim septicTotal As Decimal
         Dim facultativeTotal As Decimal
         Dim anaerobicTotal As Decimal
-        Dim logLoss As Decimal
+        Dim aerobicAndLagoonsTotal As Decimal
         Dim digesterPercentageToCombustion As Decimal
         Dim digesterPercentageToCogen As Decimal
         Dim percentageSum As Decimal
@@ -1100,30 +1100,27 @@ exitvalidationstuffhere:
                     Case "tblWater"
 
                         m = 0
-                        ' PhaseNumber, NumberOfEquipmentMitigatedColumn, PhaseType and HO_TTP are
-                        ' reused here as the indices of the aerobic, lagoon and two digester
-                        ' columns.
-                        Dim wasteWaterIndex As Integer = -1
-                        PhaseNumber = -1
-                        NumberOfEquipmentMitigatedColumn = -1
-                        PhaseType = -1
-                        HO_TTP = -1
+                        Dim septicTankColumn As Integer = -1
+                        Dim aerobicColumn As Integer = -1
+                        Dim lagoonsColumn As Integer = -1
+                        Dim digesterCombustionColumn As Integer = -1
+                        Dim digesterCogenColumn As Integer = -1
 
                         For Each objColumn In SubModule.DataGrid(j).Columns
                             If objColumn.Tag = "SepticTankPercent" Then
-                                wasteWaterIndex = m
+                                septicTankColumn = m
                             End If
                             If objColumn.Tag = "AerobicPercent" Then
-                                PhaseNumber = m
+                                aerobicColumn = m
                             End If
                             If objColumn.Tag = "AnaerobicandFacultativeLagoonsPercent" Then
-                                NumberOfEquipmentMitigatedColumn = m
+                                lagoonsColumn = m
                             End If
                             If objColumn.Tag = "AnaDigestCombDigestGasPercent" Then
-                                PhaseType = m
+                                digesterCombustionColumn = m
                             End If
                             If objColumn.Tag = "AnaDigestCogenCombDigestGasPercent" Then
-                                HO_TTP = m
+                                digesterCogenColumn = m
                             End If
 
                             m = m + 1
@@ -1134,13 +1131,13 @@ exitvalidationstuffhere:
 
                             ' All five wastewater cells must be non-null. Text that fails to parse
                             ' counts as 0, since TryParse sets its result to 0 on failure.
-                            If Not IsDBNull(objRow.Cells(wasteWaterIndex).Value) And Not IsDBNull(objRow.Cells(PhaseNumber).Value) And Not IsDBNull(objRow.Cells(NumberOfEquipmentMitigatedColumn).Value) And Not IsDBNull(objRow.Cells(PhaseType).Value) And Not IsDBNull(objRow.Cells(HO_TTP).Value) Then
+                            If Not IsDBNull(objRow.Cells(septicTankColumn).Value) And Not IsDBNull(objRow.Cells(aerobicColumn).Value) And Not IsDBNull(objRow.Cells(lagoonsColumn).Value) And Not IsDBNull(objRow.Cells(digesterCombustionColumn).Value) And Not IsDBNull(objRow.Cells(digesterCogenColumn).Value) Then
 
-                                Decimal.TryParse(CStr(objRow.Cells(wasteWaterIndex).Value), septicTotal)
-                                Decimal.TryParse(CStr(objRow.Cells(PhaseNumber).Value), aerobicTotal)
-                                Decimal.TryParse(CStr(objRow.Cells(NumberOfEquipmentMitigatedColumn).Value), facultativeTotal)
-                                Decimal.TryParse(CStr(objRow.Cells(PhaseType).Value), anaerobicTotal)
-                                Decimal.TryParse(CStr(objRow.Cells(HO_TTP).Value), digesterPercentageToCogen)
+                                Decimal.TryParse(CStr(objRow.Cells(septicTankColumn).Value), septicTotal)
+                                Decimal.TryParse(CStr(objRow.Cells(aerobicColumn).Value), aerobicTotal)
+                                Decimal.TryParse(CStr(objRow.Cells(lagoonsColumn).Value), facultativeTotal)
+                                Decimal.TryParse(CStr(objRow.Cells(digesterCombustionColumn).Value), anaerobicTotal)
+                                Decimal.TryParse(CStr(objRow.Cells(digesterCogenColumn).Value), digesterPercentageToCogen)
                                 percentageSum = septicTotal + aerobicTotal + facultativeTotal
 
                                 If septicTotal < 0 Or aerobicTotal < 0 Or facultativeTotal < 0 Then
@@ -1159,18 +1156,18 @@ exitvalidationstuffhere:
                                 ' both digester percentages must total 0. Above 0, each must be
                                 ' non-negative and together they must total exactly 100, e.g. 40
                                 ' and 60.
-                                logLoss = aerobicTotal + facultativeTotal
+                                aerobicAndLagoonsTotal = aerobicTotal + facultativeTotal
                                 digesterPercentageToCombustion = anaerobicTotal + digesterPercentageToCogen
 
-                                If logLoss = 0 And digesterPercentageToCombustion <> 0 Then
+                                If aerobicAndLagoonsTotal = 0 And digesterPercentageToCombustion <> 0 Then
                                     MsgBox("Anaerobic Digester is not needed to digest solid when there is no Aerobic or Facultative Lagoons treatment.  Please turn off the anaerobic digesters by change the (%) to 0.")
                                     Exit Function
                                 End If
-                                If logLoss > 0 And (anaerobicTotal < 0 Or digesterPercentageToCogen < 0) Then
+                                If aerobicAndLagoonsTotal > 0 And (anaerobicTotal < 0 Or digesterPercentageToCogen < 0) Then
                                     MsgBox("The Anaerobic Digester with Combustion of Digester Gas (%) and Anaerobic Digestion with Cogeneration from Combustion of Digester Gas (%) must be positive.")
                                     Exit Function
                                 End If
-                                If logLoss > 0 And digesterPercentageToCombustion <> 100 Then
+                                If aerobicAndLagoonsTotal > 0 And digesterPercentageToCombustion <> 100 Then
                                     MsgBox("The total of Anaerobic Digester with Combustion of Digester Gas (%) and Anaerobic Digestion with Cogeneration from Combustion of Digester Gas (%) must be 100%.")
                                     Exit Function
                                 End If
