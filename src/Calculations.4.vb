@@ -129,7 +129,7 @@ Partial Public Class Calculations
         'Recalculate the output table.
 
         Dim x As String
-        Dim LineList_sauged As String
+        Dim SubModuleLineList As String
         Dim LineList As String
 
         Dim rm0 As DataTable = New DataTable
@@ -185,18 +185,18 @@ Partial Public Class Calculations
             queries.RunQuery(x, rm0)
 
 
-            LineList_sauged = ""
+            SubModuleLineList = ""
             LineList = ""
 
             For Each r0 In rm0.Rows
-                LineList_sauged = LineList_sauged & _
+                SubModuleLineList = SubModuleLineList & _
                     ",'" & SubModule.SubModuleID & ";" & r0("LineID") & "'"
 
                 LineList = LineList & _
                     "," & r0("LineID") & "'"
             Next
 
-            x = "delete from clcEmissionsDetail where subModuleID+';'+LineID in(" & Mid(LineList_sauged, 2) & ")"
+            x = "delete from clcEmissionsDetail where subModuleID+';'+LineID in(" & Mid(SubModuleLineList, 2) & ")"
 
             'Display wait box
             With frmMain
