@@ -17,8 +17,8 @@ Partial Public Class Calculations
         Dim MoistureContBackUse As String = "(CASE WHEN " & MoistureCont & " < d.MaterialMoistureContent THEN d.MaterialMoistureContent ELSE " & MoistureCont & " END)"
         ' Reassigned so every later concatenation uses the capped and floored forms, raised to
         ' the 0.5 (speed) and 0.2 (moisture) exponents of the unpaved formulas.
-        VehSpeed = "POWER(CAST(" & VehSpeedActual & " as float),0.5)"
-        MoistureCont = "POWER(CAST(" & MoistureContBackUse & " as float),0.2)"
+        VehSpeed = "POWER(" & VehSpeedActual & ",0.5)"
+        MoistureCont = "POWER(" & MoistureContBackUse & ",0.2)"
         ' Each ']' becomes '_EF]', so "[PM10]" targets "[PM10_EF]". INSERT maps by position, so
         ' the eight factor expressions must follow chemliststring's order.
         Dim queryvar As String = "INSERT INTO clcEmissionsScratchTable " & _

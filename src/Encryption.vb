@@ -69,14 +69,12 @@ Public Class Encryption
             Using FRead As New IO.FileStream(filename, IO.FileMode.Open)
                 ReDim b(FRead.Length() - 1)
                 FRead.Read(b, 0, FRead.Length())
-                FRead.Close()
             End Using
             sb.Append(u.GetString(b, 0, b.Length))
             If Not WriteSecurityInfo(sb, SecurityInfoString) Then Exit Function
             b = u.GetBytes(SecurityInfoString)
             Using FWrite As New IO.FileStream(filename & ".sec", IO.FileMode.Create)
                 FWrite.Write(b, 0, b.Length)
-                FWrite.Close()
             End Using
             EncryptFile = True
 
@@ -94,13 +92,11 @@ Public Class Encryption
             Using FRead As New IO.FileStream(filename, IO.FileMode.Open)
                 ReDim b(FRead.Length() - 1)
                 FRead.Read(b, 0, FRead.Length())
-                FRead.Close()
             End Using
             sb.Append(u.GetString(b, 0, b.Length))
             Using SecRead As New IO.FileStream(filename & ".sec", IO.FileMode.Open)
                 ReDim b2(SecRead.Length() - 1)
                 SecRead.Read(b2, 0, SecRead.Length())
-                SecRead.Close()
             End Using
             SecFile = u.GetString(b2, 0, b2.Length)
             CheckFile = SecFileIsValid(sb, SecFile)

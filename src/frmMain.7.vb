@@ -475,7 +475,7 @@ Partial Public Class frmMain
                     DataGridOnRoadDust.Columns(e.ColumnIndex).Name.Equals("HaulingPercentPave") Or
                     DataGridOnRoadDust.Columns(e.ColumnIndex).Name.Equals("MeanVehicleSpeed") Or
                     DataGridOnRoadDust.Columns(e.ColumnIndex).Name.Equals("MaterialMoistureContent") Then
-                Dim currentValue As String = CStr(CDbl(If(IsDBNull(DataGridOnRoadDust.Rows(e.RowIndex).Cells(e.ColumnIndex).Value), 0, DataGridOnRoadDust.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)))
+                Dim currentValue As String = CStr(DbValueToDouble(DataGridOnRoadDust.Rows(e.RowIndex).Cells(e.ColumnIndex).Value))
                 'Find the highest vehicle speed and lowest moisture content among the records that are not fully paved
                 Dim lowestSpeed As Decimal = 0 'Initiate to Zero
                 Dim highestMoisture As Decimal = 100 'Initiate to max percent moisture
