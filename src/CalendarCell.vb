@@ -19,7 +19,8 @@ Public Class CalendarCell
     End Property
 
     Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
-        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' The text box cell's own setup is not called: under Mono it puts a text box in place of the
+        ' date picker that the grid has made for this cell.
         Dim ctl As CalendarEditingControl = CType(DataGridView.EditingControl, CalendarEditingControl)
         If IsDate(Me.Value) Then
             ctl.Value = CDate(Me.Value)

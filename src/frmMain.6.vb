@@ -6,6 +6,9 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Dim _previousPhaseName As String
+    ' Set while the phase dates are committed from CellValidating: Mono's CommitEdit validates the
+    ' cell again, and on the new row the value never sticks, so it would recurse without end.
+    Dim _committingPhaseDates As Boolean
 
     Private Sub DataGrid_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles _
         DataGridLandUse.CellValidating, _
@@ -52,6 +55,7 @@ Partial Public Class frmMain
         Dim NumOfDays As Long
 
 
+        If _committingPhaseDates Then Exit Sub
         dgrid = sender
         dgcell = dgrid.Rows(e.RowIndex).Cells(e.ColumnIndex)
 
@@ -91,11 +95,11 @@ Partial Public Class frmMain
                     End If
                     If cell.OwningColumn.Tag = "NumDaysWeek" Then
                         numDaysWeekText = DbValueToString(cell.EditedFormattedValue)
-                        ' Only the first character is kept, and CInt throws if it is not a digit.
+                        ' Only the first character is kept; a blank or a non-digit counts as 0.
                         If numDaysWeekText.Length > 1 Then
                             numDaysWeekText = numDaysWeekText.Substring(0, 1)
                         End If
-                        numdaysofweek = CInt(numDaysWeekText)
+                        numdaysofweek = Val(numDaysWeekText)
                     End If
 
                     If cell.OwningColumn.Tag = "NumDays" Then
@@ -139,8 +143,8 @@ Partial Public Class frmMain
                         ' This block of code handles the case where the user needs to edit both the StartDate 
                         '   and EndDate which would result in an error since the number of days is unknown.
                         If dgcell.OwningColumn.Tag = "PhaseEndDate" Then
-                            dgcell2.Value = GetBusinessDays(CDate(startDateText), numdaysofweek, CDate(endDateText))
-                        Else
+                            If IsDate(endDateText) Then dgcell2.Value = GetBusinessDays(CDate(startDateText), numdaysofweek, CDate(endDateText))
+                        ElseIf numdaysofweek > 0 Then
                             ' Calculate the EndDate based from a startDate 
                             dgcell2.Value = AddBusinessDays(CDate(startDateText), numdaysofweek, NumOfDays)
                         End If
@@ -166,7 +170,9 @@ Partial Public Class frmMain
                     datagridhandling.CheckForTriggers(Nothing, True, dgcell2, Nothing, "")
                     ' The new value is committed so later triggers and validation see it and not
                     ' the pending edit.
+                    _committingPhaseDates = True
                     dgrid.CommitEdit(DataGridViewDataErrorContexts.CurrentCellChange)
+                    _committingPhaseDates = False
                 End If
             End If
         End If

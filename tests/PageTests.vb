@@ -96,6 +96,16 @@ Public Class PageTests
                             TestProgram.Messages.Clear()
                             Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.Equal(endDate.ToString("yyyy-MM-dd"), CDate(Project.Rows("select PhaseEndDate from tblConstructionPhase where PhaseType = 'Demolition'")).ToString("yyyy-MM-dd"))
+
+                            ' A new phase is named, then dated while its days a week are still blank; ten days at
+                            ' five a week then end it on the Friday of the next week.
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""))
+                            Dim n = g.NewRowIndex
+                            Project.Type(g, n, "PhaseName", "Fencing", "PhaseDescription")
+                            Project.Type(g, n, "PhaseStartDate", "01/07/2030", "PhaseDescription")
+                            Project.Type(g, n, "NumDaysWeek", "5", "PhaseName")
+                            Project.Type(g, n, "NumDays", "10", "PhaseName")
+                            Assert.Equal(New Date(2030, 1, 18), CDate(g.Rows(n).Cells("PhaseEndDate").Value))
                         End Sub)
     End Sub
 
