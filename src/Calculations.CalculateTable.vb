@@ -636,14 +636,17 @@ Partial Public Class Calculations
             Dim outdoor As String = "(" & units & "*coalesce(a.OutdoorWaterUseRate,0)" & String.Format(conserve, "Outdoor") &
                 If(flag = "null", "", "*(1-(case when m.TurfReductionCheck=1 then coalesce(m.TurfReductionPercentReduction,0) else 0 end)/100.0)") & ")"
             Dim supply As String = "(coalesce(a.ElectricityIntensityFactorToSupply,0)+coalesce(a.ElectricityIntensityFactorToTreat,0)+coalesce(a.ElectricityIntensityFactorToDistribute,0))"
-            Dim kWh As String = "((" & indoor & "+" & outdoor & ")/1000000.0*" & supply & "+" & indoor & "/1000000.0*coalesce(a.ElectricityIntensityFactorForWastewaterTreatment,0))"
+            Dim kWh As String = "(" & indoor & "/1000000.0*(" & supply & "+coalesce(a.ElectricityIntensityFactorForWastewaterTreatment,0)))"
             Dim ghg() As String = ElectricityGHG(kWh)
             For i As Integer = 1 To 2
                 Dim p As String = Choose(i, "CH4", "N2O")
                 ghg(i) = ghg(i) & "+" & indoor & "/1000000.0*(coalesce(a.SepticTankPercent,0)*coalesce(s." & p & ",0)+coalesce(a.AerobicPercent,0)*coalesce(b." & p & ",0)+coalesce(a.AnaerobicandFacultativeLagoonsPercent,0)*coalesce(g." & p & ",0))/100.0"
             Next
-            InsertYearlyRows(id, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType,IndoorWaterUse,OutdoorWaterUse", ",a.WaterLandUseSubType," & indoor & "," & outdoor,
+            ' Indoor and outdoor use get a row each, as the reports tell them apart.
+            InsertYearlyRows(id, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType,IndoorWaterUse", ",a.WaterLandUseSubType," & indoor,
                              {"CO2_NBIO", "CH4", "N2O"}, ghg, fromWhere)
+            InsertYearlyRows(id, flag, "a.LineID,null,o.OperationalYear", ",LandUseSubType,OutdoorWaterUse", ",a.WaterLandUseSubType," & outdoor,
+                             {"CO2_NBIO", "CH4", "N2O"}, ElectricityGHG("(" & outdoor & "/1000000.0*" & supply & ")"), fromWhere)
         Next
     End Sub
 

@@ -285,7 +285,7 @@ Partial Public Class Reporting
         ReportCommand = ReportCommand & SqlSelect & "substring('00" & RowOrder & "',len('00" & RowOrder & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         RowOrder = 192
-        SqlSelect = "when SubModuleID between 21 and 21 then "
+        SqlSelect = "when (SubModuleID between 21 and 21) and (IndoorWaterUse is not null) then "
         CaseDescription = CaseDescription & SqlSelect & "'Operational Percent Reduction Summary' "
         CaseDescriptionColumnHeader = CaseDescriptionColumnHeader & SqlSelect & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
         CaseDescriptionSubColumnHeader = CaseDescriptionSubColumnHeader & SqlSelect & "'Land Use' "
@@ -299,7 +299,7 @@ Partial Public Class Reporting
         ReportCommand = ReportCommand & SqlSelect & "substring('00" & RowOrder & "',len('00" & RowOrder & "')-2,3)+substring(coalesce(Season,'')+' ',1,1)+substring(upper(coalesce(MitigationFlag,''))+' ',1,1) "
 
         RowOrder = 193
-        SqlSelect = "when SubModuleID between 21 and 21 then "
+        SqlSelect = "when (SubModuleID between 21 and 21) and (OutdoorWaterUse is not null) then "
         CaseDescription = CaseDescription & SqlSelect & "'Operational Percent Reduction Summary' "
         CaseDescriptionColumnHeader = CaseDescriptionColumnHeader & SqlSelect & "case when MitigationFlag='M' then 'M' else 'Unm' end + 'itigated' "
         CaseDescriptionSubColumnHeader = CaseDescriptionSubColumnHeader & SqlSelect & "'Land Use' "

@@ -188,7 +188,7 @@ Partial Public Class Reporting
         queries.RunQuery(TableName, dt)
 
         ' next find the last data 
-        TableName = "select max(CloseDate1) as EndYear from rptConstPeakDaily"
+        TableName = "select max(CloseDate2) as EndYear from rptConstPeakDaily"
         queries.RunQuery(TableName, dt)
         For Each dr In dt.Rows
             If Not IsDBNull(dr("EndYear")) Then

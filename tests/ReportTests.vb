@@ -19,6 +19,13 @@ Public Class ReportTests
         TestProgram.Run(Sub()
                             Dim f = TestProgram.MainForm
                             Project.NewWithLandUses()
+                            ' The last phase runs on into November of its year, its end date picked on the phase page.
+                            Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""))
+                            Dim g = f.DataGridConstructionPhase
+                            Dim last = g.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).OrderBy(Function(r) CDate(r.Cells("PhaseEndDate").Value)).Last()
+                            Dim novemberEnd = New Date(CDate(last.Cells("PhaseEndDate").Value).Year, 11, 30)
+                            Project.Type(g, last.Index, "PhaseEndDate", novemberEnd.ToString("MM/dd/yyyy"), "PhaseName")
+                            f.txtConstructionPhaseRemarks.Text = "Longer last phase"
                             Assert.True(f.ChangeToSubModule("Reporting", "", ""))
                             datagridhandling.LoadSeasonChoices()
                             f.cbxSeason.SelectedIndex = f.cbxSeason.FindStringExact("Annual")
@@ -43,6 +50,9 @@ Public Class ReportTests
                             Dim quarters = tables("CalEEModDataSet_rptConstMaxROGNOX").Rows.Cast(Of DataRow)().ToList()
                             Assert.NotEmpty(quarters)
                             Assert.All(quarters, Sub(q) Assert.Equal(CDbl(q("UnMit_ROG")), CDbl(q("Mit_ROG")), 6))
+                            Assert.True(quarters.Max(Function(q) CDate(q("EndDate"))) >= novemberEnd)
+                            ' Water: indoor and outdoor use each have their row in the operational percent reduction summary.
+                            Assert.Equal({"192A", "192AM", "193A", "193AM"}, tables("CalEEModDataSet_rptReportGenericEmissions").Select("FilteringInfo like '192A%' or FilteringInfo like '193A%'").Select(Function(r) CStr(r("FilteringInfo")).Trim()).Distinct().OrderBy(Function(k) k))
                             Assert.Equal(Project.Rows("select distinct EmissionsYear from clcPhaseYearBreakdown order by EmissionsYear"), Project.Rows("select Year from rptAnnualGHGSub where GHG_Activity='Construction' and UnMit_CO2e>0 and Mit_CO2e>0 order by Year"))
 
                             ' Low VOC cleaning supplies lower the mitigated consumer product ROG only.
