@@ -72,7 +72,10 @@ Public Class Encryption
             End Using
             sb.Append(u.GetString(b, 0, b.Length))
             If Not WriteSecurityInfo(sb, SecurityInfoString) Then Exit Function
-            b = u.GetBytes(SecurityInfoString)
+            ' The signature characters are copied as they are: an encoder would replace an unpaired
+            ' surrogate among them.
+            ReDim b(SecurityInfoString.Length * 2 - 1)
+            Buffer.BlockCopy(SecurityInfoString.ToCharArray(), 0, b, 0, b.Length)
             Using FWrite As New IO.FileStream(filename & ".sec", IO.FileMode.Create)
                 FWrite.Write(b, 0, b.Length)
             End Using
@@ -98,7 +101,9 @@ Public Class Encryption
                 ReDim b2(SecRead.Length() - 1)
                 SecRead.Read(b2, 0, SecRead.Length())
             End Using
-            SecFile = u.GetString(b2, 0, b2.Length)
+            Dim secChars(b2.Length \ 2 - 1) As Char
+            Buffer.BlockCopy(b2, 0, secChars, 0, secChars.Length * 2)
+            SecFile = New String(secChars)
             CheckFile = SecFileIsValid(sb, SecFile)
         Catch Ex As Exception
             Logger.Log(LoggerType.Error, "Error in CheckFile.", Ex)
@@ -118,7 +123,9 @@ Public Class Encryption
             ReDim Preserve bytesToBeSigned(19)  'limit array to SHA1 output
             encryptedtext = DSASignHash(bytesToBeSigned, dsa.ExportParameters(True), "SHA1")
             ReDim Preserve encryptedtext(39)
-            SecurityInfoString = ue.GetString(encryptedtext, 0, encryptedtext.Length) & dsa.ToXmlString(False)
+            Dim signatureChars(19) As Char
+            Buffer.BlockCopy(encryptedtext, 0, signatureChars, 0, encryptedtext.Length)
+            SecurityInfoString = New String(signatureChars) & dsa.ToXmlString(False)
             retval = True
         Catch Ex As Exception
             MsgBox(Ex.Message.ToString)
@@ -136,7 +143,7 @@ Public Class Encryption
         Dim retval As Boolean = False
 
         Try
-            bytesToBeSigned = ue.GetBytes(SecurityInfoString, 0, 20)
+            Buffer.BlockCopy(SecurityInfoString.ToCharArray(0, 20), 0, bytesToBeSigned, 0, 40)
             dsa.FromXmlString(Mid(SecurityInfoString, 21))
             Dim b() As Byte = SHA256HashFile(TextToEncrypt)
             ReDim Preserve b(19)   'limit array to SHA1 output

@@ -614,8 +614,9 @@ Public Class FileHandler
         Dim row As DataRow
         Dim suppresswarnings As Boolean
 
-        ' tblPaving is never loaded here, and the function returns False for it.
+        ' tblPaving is never loaded here, and it counts as loaded so that an import goes on.
         If tablename = "tblPaving" Then
+            retval = True
         Else
             retval = False
             Try

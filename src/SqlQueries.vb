@@ -382,16 +382,14 @@ Partial Public Class SqlQueries
             ' A count mismatch only shows a message, and the copy still goes on.
             If UBound(destfields) <> UBound(sourcefields) Then MsgBox("error 8d0197bf46074529912c235752084962")
 
-            ' Both loops start at 1, so the first name in each comma list is never mapped or
-            ' copied. Example: "LineID,A,B" copies only A and B. Names are split on "," only, so a
-            ' space after a comma stays part of the next name.
-            For i = 1 To UBound(destfields)
+            ' Names are split on "," only, so a space after a comma stays part of the next name.
+            For i = 0 To UBound(destfields)
                 destFieldOrd(i) = rec.GetOrdinal(destfields(i))
                 sourceFieldOrd(i) = sourcetable.Columns(sourcefields(i)).Ordinal
             Next
 
             For Each row In sourcetable.Rows
-                For i = 1 To UBound(destfields)
+                For i = 0 To UBound(destfields)
                     ' Every value is written with SetString whatever the column type, and the same
                     ' record is reused for each insert.
                     rec.SetString(destFieldOrd(i), DbValueToString(row.Item(sourceFieldOrd(i))))

@@ -66,8 +66,9 @@ Public Class DesignDocumentTests
                           "3|NumDaysWeek|Days/Week|3|N||Constant=5|1|0", "3|PhaseStartDate|Start|4|X|||1|0", "3|PhaseEndDate|End|5|Z|||1|0", "3|PhaseNumber||6|I|||0|0",
                           "4|LineID||0|I|||0|0", "4|LandUseSubType|Land Use|1|T50|||1|0", "4|LandUseSquareFeet|Floor Surface Area|2|N||Constant=0|1|0", "4|BuildingSpaceSquareFeet|Building|3|N||Constant=0|1|0",
                           "4|GreenSpaceAllowEdit||4|B||Constant=0|0|0", "4|GreenSpaceSquareFeet|Green Space|5|N||Constant=0|1|0", "4|RecSwimmingAreaAllowEdit||6|B||Constant=0|0|0", "4|RecSwimmingAreaSquareFeet|Pool|7|N||Constant=0|1|0"),
-                    Sheet("PhaseName,PhaseType,NumDaysWeek", "Site Grading|Grading|5")}
-                Dim names = {"", "SystemTableDefinition", "lkpPhaseType", "lkpPollutants", "lkpSeason", "sysDropDownType", "sysIndexes", "sysSubModule", "sysSubModuleFields", "tblConstructionPhase"}
+                    Sheet("PhaseName,PhaseType,NumDaysWeek", "Site Grading|Grading|5"),
+                    Sheet("PhaseName,ParkingLotAcreage", "Paving|1")} ' tblPaving is not loaded, and the import goes on past it.
+                Dim names = {"", "SystemTableDefinition", "lkpPhaseType", "lkpPollutants", "lkpSeason", "sysDropDownType", "sysIndexes", "sysSubModule", "sysSubModuleFields", "tblConstructionPhase", "tblPaving"}
                 ' The workbook is written with the types of the tables in the connected database.
                 queries.RunQuery("create table SystemTableDefinition (TableName nvarchar(100), FieldName nvarchar(100), DataType nvarchar(100), AllowNulls int, ForceUnique int, PrimaryKey int)")
                 Try

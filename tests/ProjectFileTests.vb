@@ -71,4 +71,19 @@ Public Class ProjectFileTests
                             Assert.Equal("", Project.Rows("select EMFAC_ID from tblProjectCharacteristics where EMFAC_ID is not null"))
                         End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SignedFilePassesItsCheckAndAnEditedOneFails()
+        TestProgram.Run(Sub()
+                            ' Signatures are random; over several files some hold characters that are not valid text.
+                            For i = 1 To 10
+                                Dim file As String = TestProgram.NewFile("calEEModSigned", ".txt")
+                                IO.File.WriteAllText(file, "Project " & i, Text.Encoding.Unicode)
+                                Assert.True(gEncrypt.EncryptFile(file))
+                                Assert.True(gEncrypt.CheckFile(file), "file " & i)
+                                IO.File.AppendAllText(file, "!", Text.Encoding.Unicode)
+                                Assert.False(gEncrypt.CheckFile(file))
+                            Next
+                        End Sub)
+    End Sub
 End Class

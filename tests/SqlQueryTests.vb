@@ -35,6 +35,23 @@ Public Class SqlQueryTests
     End Sub
 
     <Fact>
+    Public Sub BulkInsertCopiesEveryListedColumn()
+        TestProgram.Run(Sub()
+                            queries.RunQuery("create table tstCopy (Name nvarchar(20), Amount nvarchar(20))")
+                            Try
+                                Dim source As New DataTable
+                                source.Columns.Add("PhaseName")
+                                source.Columns.Add("NumDays")
+                                source.Rows.Add("Grading", "30")
+                                queries.BulkInsert(source, "tstCopy", "PhaseName,NumDays", "Name,Amount")
+                                Assert.Equal("Grading=30", Project.Rows("select Name, Amount from tstCopy"))
+                            Finally
+                                queries.RunQuery("drop table tstCopy")
+                            End Try
+                        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DatesBitsAndTextCompareAsSqlServerCompactDoes()
         TestProgram.Run(Sub()
                             queries.RunQuery("create table tstDates (Name nvarchar(20), Day datetime, Flag bit)")
