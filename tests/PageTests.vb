@@ -97,15 +97,24 @@ Public Class PageTests
                             Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
                             Assert.Equal(endDate.ToString("yyyy-MM-dd"), CDate(Project.Rows("select PhaseEndDate from tblConstructionPhase where PhaseType = 'Demolition'")).ToString("yyyy-MM-dd"))
 
-                            ' A new phase is named, then dated while its days a week are still blank; ten days at
-                            ' five a week then end it on the Friday of the next week.
+                            ' A new phase is named, then dated while its days a week are still blank, then typed; ten days
+                            ' at five a week end it on the Friday of the next week.
                             Assert.True(f.ChangeToSubModule("ConstructionPhase", "", ""))
+                            ' (once the grid's cells are settled by the page's timer)
+                            Dim settled = Date.Now.AddSeconds(5)
+                            Do While f.Timer1.Enabled AndAlso Date.Now < settled
+                                Application.DoEvents()
+                            Loop
                             Dim n = g.NewRowIndex
+                            Project.Type(g, n, "PhaseDescription", "Fence line", "PhaseName")
                             Project.Type(g, n, "PhaseName", "Fencing", "PhaseDescription")
                             Project.Type(g, n, "PhaseStartDate", "01/07/2030", "PhaseDescription")
+                            Project.Type(g, n, "PhaseType", "Grading", "PhaseDescription")
                             Project.Type(g, n, "NumDaysWeek", "5", "PhaseName")
                             Project.Type(g, n, "NumDays", "10", "PhaseName")
                             Assert.Equal(New Date(2030, 1, 18), CDate(g.Rows(n).Cells("PhaseEndDate").Value))
+                            TestProgram.Messages.Clear()
+                            Assert.True(f.ChangeToSubModule("LandUse", "", ""), String.Join("|", TestProgram.Messages))
                         End Sub)
     End Sub
 

@@ -72,18 +72,30 @@ Public Class ProjectFileTests
                         End Sub)
     End Sub
 
+    ' A fixed signing key: making a new one can take Mono a very long time.
+    Private Const SigningKey As String = "<DSAKeyValue><P>8YvJJitoGC7zEsPxCrNhO4WNrHlgg8Bci46xdfMcTZsM4mgSK4hlCMECvYF3kYgUhnGZAzlO06V2OxTM03qjpqS9piASgC+YuZK1/Rc6hEfYZT8zVaKb3fOH9Hgrm7j0vkz4lezq3tvpmXCpdVPrh/uyggCX9vilUea6LdrHRjs=</P><Q>117KGskgrBPLnsIKzhIV/gtDuC0=</Q><G>uIa1fY3qbuke7Uurk33SRB1jmy74g7bX/L/fXCKdI5GCJcWz3Y2/uKHLEU2WCyGIp70O7VUqjEJJqUmatA69QMFlvMl55P7GrZZtcLR7N1iQn8yqoXMElXL5BYKsdmAkyiyCq/SwsihOIqmVjjE3dQrPz6WqsrG30nsrNAE+bfE=</G><Y>X8zqf0WsS2w+VGvQY1qDKoHXznK4RwPMVrIwsCVoi1hPjy9CeqxpVpY3A5oFsa713TJEswB55X9IChWMUnZR7DHPWU41a+01o88Y0zgRYc5jO8ciZLlz42ayR00dPZoY1HLUDLLLiyR5GWhAGUaNCArfONe1/tE+7G244zffOHg=</Y><J>AAAAAR8dJKZPpMK6PIU0zWuhipEMxc2aeuXxveT+gep3lCo6gij4WvgRpdIkQ8epfNT2RgsDremoarQ2y1NY+qugc22xkKIRkr3wR/P3eXiwnE45weotXyExhr2NCe42pT7yyZ7mYjDMTaYSgvP5Yg==</J><Seed>Ju3P042TZpDKLIENaeFROHfdv3w=</Seed><PgenCounter>Bw==</PgenCounter><X>wNWSMh990NlbD65zgA5IgtZayUg=</X></DSAKeyValue>"
+
     <Fact>
     Public Sub SignedFilePassesItsCheckAndAnEditedOneFails()
         TestProgram.Run(Sub()
-                            ' Signatures are random; over several files some hold characters that are not valid text.
-                            For i = 1 To 10
-                                Dim file As String = TestProgram.NewFile("calEEModSigned", ".txt")
-                                IO.File.WriteAllText(file, "Project " & i, Text.Encoding.Unicode)
-                                Assert.True(gEncrypt.EncryptFile(file))
-                                Assert.True(gEncrypt.CheckFile(file), "file " & i)
-                                IO.File.AppendAllText(file, "!", Text.Encoding.Unicode)
-                                Assert.False(gEncrypt.CheckFile(file))
-                            Next
+                            Dim file As String = TestProgram.NewFile("calEEModSigned", ".txt")
+                            IO.File.WriteAllBytes(file, Text.Encoding.Unicode.GetBytes("Project"))
+                            Dim hash() As Byte = gEncrypt.SHA256HashFile(New Text.StringBuilder("Project"))
+                            ReDim Preserve hash(19)
+                            Dim key As New Security.Cryptography.DSACryptoServiceProvider()
+                            key.FromXmlString(SigningKey)
+                            ' Signatures are random: one whose characters include an unpaired surrogate is taken.
+                            Dim signature() As Byte
+                            Do
+                                signature = gEncrypt.DSASignHash(hash, key.ExportParameters(True), "SHA1")
+                            Loop While Text.Encoding.Unicode.GetBytes(Text.Encoding.Unicode.GetString(signature)).SequenceEqual(signature)
+                            ' The .sec file as the signing writes it: the signature, then the public key.
+                            TestProgram.Messages.Clear()
+                            IO.File.WriteAllBytes(file & ".sec", signature.Concat(Text.Encoding.Unicode.GetBytes(key.ToXmlString(False))).ToArray())
+                            Assert.True(gEncrypt.CheckFile(file))
+                            IO.File.WriteAllBytes(file, Text.Encoding.Unicode.GetBytes("Project!"))
+                            Assert.False(gEncrypt.CheckFile(file))
+                            Assert.Empty(TestProgram.Messages)
                         End Sub)
     End Sub
 End Class
