@@ -114,7 +114,6 @@ Public Class Encryption
 
     Friend Function WriteSecurityInfo(ByVal TextToEncrypt As StringBuilder, ByRef SecurityInfoString As String) As Boolean
         Dim dsa As New DSACryptoServiceProvider()
-        Dim ue As New UnicodeEncoding()
         Dim encryptedtext() As Byte
         Dim retval As Boolean = False
         SecurityInfoString = ""
@@ -138,7 +137,6 @@ Public Class Encryption
 
     Friend Function SecFileIsValid(ByVal TextToEncrypt As StringBuilder, ByVal SecurityInfoString As String) As Boolean
         Dim dsa As New DSACryptoServiceProvider()
-        Dim ue As New UnicodeEncoding()
         Dim bytesToBeSigned(39) As Byte
         Dim retval As Boolean = False
 
